@@ -1,0 +1,658 @@
+Imports System.Drawing.Imaging
+Imports System.Runtime.InteropServices
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+#Region " プレイヤー関連 "
+
+#End Region
+
+#Region " プレイヤーデータ "
+
+    ''' <summary>
+    ''' Builds the weapon sprite path from a bit-packed code. The gender bit, weapon code and pose
+    ''' or attribute code are combined with Or. SayaFileName is set only for ムラマサ variants in the
+    ''' matching poses.
+    ''' </summary>
+    Public Function GetPlayerWeaponFile(ByVal SelectedItem As String, ByVal Gender As Integer, ByRef SayaFileName As String) As String
+        Dim Layer As Integer
+        Dim i As Integer
+        Dim k As Integer
+        Dim WeaponCode As String
+        Dim ShieldCode As Integer
+        Dim TwoHandWeaponCount As Integer
+        Dim MotionWeaponFlag As Integer
+        Dim DataMax As Integer
+        Dim WeaponMax As Integer
+
+
+        Dim Data(,) As Object = {{"なし", CInt(&HFF)}, _
+                                 {"ダガー", CInt(&H0)}, _
+                                 {"ショートソード", CInt(&H1)}, _
+                                 {"レイピア", CInt(&H2)}, _
+                                 {"プレートソード", CInt(&H4)}, _
+                                 {"ファルシオン", CInt(&H5)}, _
+                                 {"ロングソード", CInt(&H3)}, _
+                                 {"ブロードソード", CInt(&H6)}, _
+                                 {"バスタードソード", CInt(&H7)}, _
+                                 {"ナーガブレード", CInt(&H40)}, _
+                                 {"テラブレード", CInt(&H45)}, _
+                                 {"ビスター", CInt(&H53)}, _
+                                 {"古代ビスター", CInt(&H67)}, _
+                                 {"ティナブレード", CInt(&H65)}, _
+                                 {"スタッフ", CInt(&H18)}, _
+                                 {"クラブ", CInt(&H11)}, _
+                                 {"メイス", CInt(&H12)}, _
+                                 {"ロングメイス", CInt(&H13)}, _
+                                 {"ウォーハンマ", CInt(&H29)}, _
+                                 {"フレイル", CInt(&H14)}, _
+                                 {"モール", CInt(&H25)}, _
+                                 {"ヘビーモール", CInt(&H26)}, _
+                                 {"オークハンマー", CInt(&H41)}, _
+                                 {"スパイクフレイル", CInt(&H46)}, _
+                                 {"バトルハンマー", CInt(&H54)}, _
+                                 {"古代バトルハンマー", CInt(&H68)}, _
+                                 {"ギィーガーメイス", CInt(&H66)}, _
+                                 {"ハンドアクス", CInt(&H8)}, _
+                                 {"スモールアクス", CInt(&H9)}, _
+                                 {"バトルアクス", CInt(&H10)}, _
+                                 {"クレセントアクス", CInt(&H30)}, _
+                                 {"ラージアクス", CInt(&H17)}, _
+                                 {"グレートアクス", CInt(&H31)}, _
+                                 {"バーサーカーアクス", CInt(&H39)}, _
+                                 {"ウォーアクス", CInt(&H50)}, _
+                                 {"ジェニックス", CInt(&H57)}, _
+                                 {"古代ジェニックス", CInt(&H71)}, _
+                                 {"ディラーアクス", CInt(&H61)}, _
+                                 {"シャムシェール", CInt(&H24)}, _
+                                 {"クレイモア", CInt(&H15)}, _
+                                 {"ツーハンドソード", CInt(&H16)}, _
+                                 {"タイタンソード", CInt(&H36)}, _
+                                 {"サージソード", CInt(&H47)}, _
+                                 {"エクスソード", CInt(&H55)}, _
+                                 {"古代エクスソード", CInt(&H69)}, _
+                                 {"サーメディソード", CInt(&H64)}, _
+                                 {"スピア", CInt(&H19)}, _
+                                 {"トライデント", CInt(&H20)}, _
+                                 {"ランス", CInt(&H21)}, _
+                                 {"パイク", CInt(&H22)}, _
+                                 {"ハルベルド", CInt(&H23)}, _
+                                 {"サラマンダーパイク", CInt(&H37)}, _
+                                 {"バーブスピア", CInt(&H52)}, _
+                                 {"エックスハルバード", CInt(&H59)}, _
+                                 {"古代エクスハルバード", CInt(&H73)}, _
+                                 {"アビゴルランス", CInt(&H63)}, _
+                                 {"グラブ", CInt(&H32)}, _
+                                 {"フィスト", CInt(&H33)}, _
+                                 {"ガントレット", CInt(&H34)}, _
+                                 {"パタ", CInt(&H35)}, _
+                                 {"ゴーレムフィスト", CInt(&H38)}, _
+                                 {"ソーンズフィスト", CInt(&H51)}, _
+                                 {"スクリューパタ", CInt(&H58)}, _
+                                 {"古代スクリューパタ", CInt(&H72)}, _
+                                 {"ゲイモスフィスト", CInt(&H60)}, _
+                                 {"フレイムタン", CInt(&H27)}, _
+                                 {"アイスブランド", CInt(&H28)}, _
+                                 {"イフリート", CInt(&H42)}, _
+                                 {"マーメイド", CInt(&H43)}, _
+                                 {"ドラゴンブレス", CInt(&H74)}, _
+                                 {"シルフィードリング", CInt(&H84)}, _
+                                 {"魔法の杖", CInt(&H44)}, _
+                                 {"クライズロッド", CInt(&H62)}, _
+                                 {"魂の杖（炎）", CInt(&H48)}, _
+                                 {"魂の杖（氷）", CInt(&H49)}, _
+                                 {"クリスタルスタッフ", CInt(&H56)}, _
+                                 {"古代クリスタルロッド", CInt(&H70)}, _
+                                 {"ティンクルスター", CInt(&H85)}, _
+                                 {"大司祭の杖", CInt(&H86)}, _
+                                 {"フェンリルの杖", CInt(&H87)}, _
+                                 {"フェニクスの杖", CInt(&H88)}, _
+                                 {"のぼり", CInt(&H75)}, _
+                                 {"ブーケ", CInt(&H76)}, _
+                                 {"シルフィードソード", CInt(&H89)}, _
+                                 {"シルフィードブレード", CInt(&H90)}, _
+                                 {"シルフィードランス", CInt(&H91)}, _
+                                 {"シルフィードメイス", CInt(&H92)}, _
+                                 {"シルフィードアックス", CInt(&H93)}, _
+                                 {"シルフィードフィスト", CInt(&H94)}, _
+                                 {"シルフィードスタッフ", CInt(&H95)}, _
+                                 {"ギィーガチェイン", CInt(&H96)}, _
+                                 {"ティナカトラス", CInt(&H97)}, _
+                                 {"ディーラーチョップ", CInt(&H98)}, _
+                                 {"ファルスピアー", CInt(&H99)}, _
+                                 {"ゲイモスクロー", CInt(&H1)}, _
+                                 {"ンゴールファング", CInt(&H11)}, _
+                                 {"クラウンロッド", CInt(&H21)}, _
+                                 {"ブレイジングダガー", CInt(&H31)}, _
+                                 {"クロスガーディアン", CInt(&H41)}, _
+                                 {"グレイブボム", CInt(&H51)}, _
+                                 {"トールハンマー", CInt(&H61)}, _
+                                 {"デスサイズ", CInt(&H71)}, _
+                                 {"ムラマサ", CInt(&H81)}, _
+                                 {"サクラソード", CInt(&H91)}, _
+                                 {"スライムリング", CInt(&H101)}, _
+                                 {"スネークリング", CInt(&H111)}, _
+                                 {"ビーストリング", CInt(&H121)}, _
+                                 {"ドラゴンリング", CInt(&H131)}, _
+                                 {"ミュータントリング", CInt(&H141)}, _
+                                 {"ミミックリング", CInt(&H151)}, _
+                                 {"シビライズリング", CInt(&H161)}, _
+                                 {"ストーンリング", CInt(&H171)}, _
+                                 {"カースリング", CInt(&H181)}, _
+                                 {"バグキャッチャー", CInt(&H191)}, _
+                                 {"アニバーサリーテン", CInt(&H201)}, _
+                                 {"大司教の杖", CInt(&H211)}, _
+                                 {"ガーゴイルロッド", CInt(&H221)}, _
+                                 {"スレイプニルロッド", CInt(&H231)}, _
+                                 {"スラッシュダガー(炎)", CInt(&H241)}, _
+                                 {"スラッシュダガー(氷)", CInt(&H251)}, _
+                                 {"スラッシュダガー(聖)", CInt(&H261)}, _
+                                 {"クロスシューター(炎)", CInt(&H271)}, _
+                                 {"クロスシューター(氷)", CInt(&H281)}, _
+                                 {"クロスシューター(聖)", CInt(&H291)}, _
+                                 {"グレイブボム(炎)", CInt(&H301)}, _
+                                 {"グレイブボム(氷)", CInt(&H311)}, _
+                                 {"グレイブボム(聖)", CInt(&H321)}, _
+                                 {"トールハンマー(炎)", CInt(&H331)}, _
+                                 {"トールハンマー(氷)", CInt(&H341)}, _
+                                 {"トールハンマー(聖)", CInt(&H351)}, _
+                                 {"デスサイズ(炎)", CInt(&H361)}, _
+                                 {"デスサイズ(氷)", CInt(&H371)}, _
+                                 {"デスサイズ(聖)", CInt(&H381)}, _
+                                 {"ムラマサ(炎)", CInt(&H391)}, _
+                                 {"ムラマサ(氷)", CInt(&H401)}, _
+                                 {"ムラマサ(聖)", CInt(&H411)}}
+        ' Length of a two-dimensional array counts every cell, so with two columns it halves to
+        ' the row count, less one for the last index.
+        DataMax = Data.Length \ 2 - 1
+
+
+        ' Attribute names mapped to codes that replace the pose index in the low byte.
+        Dim Weapon(,) As Object = {{"なし", CInt(&HFF)}, _
+                                   {"氷", CInt(&H8)}, _
+                                   {"炎", CInt(&H9)}, _
+                                   {"援護", CInt(&H10)}, _
+                                   {"聖", CInt(&H11)}}
+        WeaponMax = Weapon.Length \ 2 - 1
+
+        MotionWeaponFlag = 0
+        TwoHandWeaponCount = 0
+        ' Cleared first, so callers get "" whenever no sheath file applies, including the "なし"
+        ' return.
+        SayaFileName = ""
+
+        If Gender = 1 Then
+            ' Bit 24 marks the second gender. For any other gender value the bit stays clear.
+            Layer = &H1000000
+        End If
+
+        '順番大丈夫だよね
+        For i = 0 To DataMax
+            ' The first name that matches wins. If nothing matches, Layer keeps only the gender
+            ' bit and a file name is still built.
+            If Data(i, 0).ToString = SelectedItem Then
+                If SelectedItem <> "ゲイモスクロー" AndAlso _
+                SelectedItem <> "ンゴールファング" AndAlso _
+                SelectedItem <> "クラウンロッド" AndAlso _
+                SelectedItem <> "ブレイジングダガー" AndAlso _
+                SelectedItem <> "クロスガーディアン" AndAlso _
+        SelectedItem <> "グレイブボム" AndAlso _
+        SelectedItem <> "トールハンマー" AndAlso _
+        SelectedItem <> "デスサイズ" AndAlso _
+        SelectedItem <> "ムラマサ" AndAlso _
+        SelectedItem <> "サクラソード" AndAlso _
+        SelectedItem <> "スライムリング" AndAlso _
+        SelectedItem <> "スネークリング" AndAlso _
+        SelectedItem <> "ビーストリング" AndAlso _
+        SelectedItem <> "ドラゴンリング" AndAlso _
+        SelectedItem <> "ミュータントリング" AndAlso _
+        SelectedItem <> "ミミックリング" AndAlso _
+        SelectedItem <> "シビライズリング" AndAlso _
+        SelectedItem <> "ストーンリング" AndAlso _
+        SelectedItem <> "カースリング" AndAlso _
+        SelectedItem <> "バグキャッチャー" AndAlso _
+        SelectedItem <> "アニバーサリーテン" AndAlso _
+        SelectedItem <> "大司教の杖" AndAlso _
+        SelectedItem <> "ガーゴイルロッド" AndAlso _
+        SelectedItem <> "スレイプニルロッド" AndAlso _
+        SelectedItem <> "スラッシュダガー(炎)" AndAlso _
+        SelectedItem <> "スラッシュダガー(氷)" AndAlso _
+        SelectedItem <> "スラッシュダガー(聖)" AndAlso _
+        SelectedItem <> "クロスシューター(炎)" AndAlso _
+        SelectedItem <> "クロスシューター(氷)" AndAlso _
+        SelectedItem <> "クロスシューター(聖)" AndAlso _
+        SelectedItem <> "グレイブボム(炎)" AndAlso _
+        SelectedItem <> "グレイブボム(氷)" AndAlso _
+        SelectedItem <> "グレイブボム(聖)" AndAlso _
+        SelectedItem <> "トールハンマー(炎)" AndAlso _
+        SelectedItem <> "トールハンマー(氷)" AndAlso _
+        SelectedItem <> "トールハンマー(聖)" AndAlso _
+        SelectedItem <> "デスサイズ(炎)" AndAlso _
+        SelectedItem <> "デスサイズ(氷)" AndAlso _
+        SelectedItem <> "デスサイズ(聖)" AndAlso _
+        SelectedItem <> "ムラマサ(炎)" AndAlso _
+        SelectedItem <> "ムラマサ(氷)" AndAlso _
+                SelectedItem <> "ムラマサ(聖)" Then
+                    ' Most items put their code in bits 16 and up. Example: ショートソード (&H1) gives
+                    ' 0x10000.
+                    Layer = Layer Or (CInt(Data(i, 1)) << 16)
+                Else
+                    ' The items listed above put their code 12 bits up instead. Example: ゲイモスクロー,
+                    ' also &H1, gives 0x1000, so it does not land on the same value as ショートソード.
+                    Layer = Layer Or (CInt(Data(i, 1)) << 12)
+                End If
+                Exit For
+            End If
+        Next
+
+        ' Checked after the loop, so for "なし" the Layer just built is thrown away and the empty
+        ' string means no weapon file.
+        If SelectedItem = "なし" Then
+            Return ""
+        End If
+
+        ShieldCode = PlayerPoseComboBox.SelectedIndex
+        Select Case ShieldCode
+            Case 8
+                ' Pose index 8 adds 0x100 only for the weapons CheckMotionWeapon lists.
+                MotionWeaponFlag = CheckMotionWeapon(SelectedItem)
+                If MotionWeaponFlag = 1 Then
+                    Layer = Layer Or 256
+                Else
+                    Layer = Layer Or 0
+                End If
+            Case Else
+                If ShieldCode >= 1 AndAlso ShieldCode <= 3 Then
+                    ' Only pose indices 1 to 3 read the attribute box, and they need an item
+                    ' selected there, or ToString fails on Nothing. With "なし", the pose index
+                    ' itself stays as the code.
+                    For i = 0 To WeaponMax
+                        If Weapon(i, 0).ToString = PlayerTwoHandAttributeComboBox.SelectedItem.ToString Then
+                            If PlayerTwoHandAttributeComboBox.SelectedItem.ToString = "なし" Then
+                                Exit For
+                            Else
+                                ShieldCode = CInt(Weapon(i, 1))
+                                TwoHandWeaponCount = 1
+                                Exit For
+                            End If
+                        End If
+                    Next
+                End If
+                ' Holds either the raw pose index or the attribute code that replaced it. If
+                ' SelectedIndex is -1, Or sets every bit of Layer.
+                Layer = Layer Or ShieldCode
+        End Select
+
+
+        ' Seven lowercase hex digits with leading zeros. Example: female, ショートソード, pose index 2,
+        ' no attribute gives 0x1010002, so "1010002". A male with the same choices gives
+        ' "0010002".
+        WeaponCode = Layer.ToString("x7")
+        ' InstallPath is joined with no separator, so it must end with a backslash.
+        WeaponCode = InstallPath + "Char\" + "W" + WeaponCode + SpriteExtension
+
+        If SelectedItem = "ムラマサ" OrElse _
+            SelectedItem = "ムラマサ(炎)" OrElse _
+            SelectedItem = "ムラマサ(氷)" OrElse _
+            SelectedItem = "ムラマサ(聖)" Then
+            ' ShieldCode is 2 only when pose index 2 was chosen with no attribute, because an
+            ' attribute replaces it with 8 or more. TwoHandWeaponCount covers poses 1 to 3 with an
+            ' attribute.
+            If ShieldCode = 2 OrElse TwoHandWeaponCount = 1 Then
+                ' And binds tighter than Or, so this clears the low byte (the pose or attribute
+                ' code) and puts 0x100 there. Example: female, ムラマサ, pose index 2 gives Layer
+                ' 0x1081002, so k is 0x1081100 and the sheath file is W1081100.
+                k = Layer And CInt(&HFFFFF00) Or CInt(&H100)
+                SayaFileName = k.ToString("x7")
+                SayaFileName = InstallPath + "Char\" + "W" + SayaFileName + SpriteExtension
+            End If
+        End If
+
+        Return WeaponCode
+
+    End Function
+
+    ''' <summary>
+    ''' Returns 1 if the name exactly matches an entry in the list, and 0 otherwise, including for
+    ''' Nothing or an empty name.
+    ''' </summary>
+    Public Function CheckMotionWeapon(ByVal SelectedItem As String) As Integer
+
+        Dim i As Integer
+        Dim Flag As Integer
+        Dim WeaponMax As Integer
+        Dim TwoHandWeapons() As String = {"イフリート", "マーメイド", _
+                                          "シルフィードリング", "シルフィードソード", _
+                                          "シルフィードブレード", "シルフィードランス", _
+                                          "シルフィードメイス", "シルフィードアックス", _
+                                          "シルフィードフィスト", _
+                                          "シルフィードスタッフ"}
+        WeaponMax = TwoHandWeapons.Length - 1
+
+        Flag = 0
+        For i = 0 To WeaponMax
+            If TwoHandWeapons(i) = SelectedItem Then
+                Flag = 1
+                Exit For
+            End If
+        Next
+
+        Return Flag
+
+    End Function
+
+    ''' <summary>
+    ''' Returns 0, 1 or 2 from gender, weapon, shield, facing and pose. Both the weapon and shield
+    ''' boxes need an item selected.
+    ''' </summary>
+    Public Function GetPlayerDrawLayer() As Integer
+
+        Dim i As Integer
+        Dim j As Integer
+        Dim k As Integer
+        Dim FistFlag As Integer
+        Dim FistMax As Integer
+        Dim TailFlag As Integer
+        Dim TailMax As Integer
+        Dim Gender As Integer
+        Dim TailShieldFlag As Integer
+        Dim TwoHandWeapon As String
+        Dim TwoHandShield As String
+
+        Dim FistTwoWeaponList() As String = {"グラブ", "フィスト", _
+                                              "ガントレット", "パタ", _
+                                              "ゴーレムフィスト", "ソーンズフィスト", _
+                                              "スクリューパタ", "古代スクリューパタ", _
+                                              "ゲイモスフィスト", "シルフィードフィスト", _
+                                              "ゲイモスクロー", "グレイブボム", _
+                                              "スライムリング", "ミミックリング", _
+                                              "ストーンリング"}
+        FistMax = FistTwoWeaponList.Length - 1
+
+        FistFlag = 0
+
+        Dim TailList() As String = {"ドラゴンテイル", "ドラゴンテイル改", "回避の盾"}
+        TailMax = TailList.Length - 1
+
+        TailFlag = 0
+        If PlayerGenderMaleRadioButton.Checked = True Then
+            Gender = 0
+        Else
+            Gender = 1
+        End If
+
+        TwoHandWeapon = PlayerTwoHandWeaponComboBox.SelectedItem.ToString()
+
+        For i = 0 To FistMax
+            If TwoHandWeapon = FistTwoWeaponList(i) Then
+                FistFlag = 1
+                ' A male with a fist-type weapon returns 0 before the shield, facing or ムラマサ
+                ' checks run. A female only gets the flag here and goes on.
+                If Gender = 0 Then
+                    Return 0
+                End If
+            End If
+        Next
+
+        TwoHandShield = PlayerTwoHandShieldComboBox.SelectedItem.ToString()
+        For i = 0 To TailMax
+            If TwoHandShield = TailList(i) Then
+                TailFlag = 1
+                If Gender = 0 Then
+                    Exit For
+                End If
+            End If
+        Next
+
+        ' If none of the three facing radios is checked, the facing is 3.
+        If PlayerCornerTopRadioButton.Checked = True Then
+            j = 0
+        ElseIf PlayerCornerRightRadioButton.Checked = True Then
+            j = 1
+        ElseIf PlayerCornerBottomRadioButton.Checked = True Then
+            j = 2
+        Else
+            j = 3
+        End If
+
+        If PlayerPoseRadioButton1.Checked = True Then
+            k = 0
+        ElseIf PlayerPoseRadioButton2.Checked = True Then
+            k = 1
+        Else
+            k = 2
+        End If
+
+        TailShieldFlag = PlayerPoseComboBox.SelectedIndex
+
+        If TwoHandWeapon = "ムラマサ" OrElse _
+            TwoHandWeapon = "ムラマサ(炎)" OrElse _
+            TwoHandWeapon = "ムラマサ(氷)" OrElse _
+            TwoHandWeapon = "ムラマサ(聖)" Then
+            ' For ムラマサ, pose indices 0, 6, 7 and 8 are settled here, before the gender rules: 2
+            ' when facing right or bottom, 1 otherwise. Other indices fall through.
+            Select Case TailShieldFlag
+                Case 0, 6, 7, 8
+                    If (j = 1 OrElse j = 2) Then
+                        Return 2
+                    Else
+                        Return 1
+                    End If
+            End Select
+        End If
+
+        ' Within each gender, every check returns 1, so their order does not change the result.
+        ' Whatever none of them catches gets 2.
+        If Gender = 1 Then
+            If TailShieldFlag = 4 OrElse TailShieldFlag = 5 Then
+                If j <> 0 AndAlso j <> 3 Then
+                    Return 1
+                End If
+            End If
+            If TailShieldFlag = 0 OrElse (6 <= TailShieldFlag AndAlso TailShieldFlag <= 8) Then
+                Return 1
+            End If
+            If FistFlag = 1 Then
+                Return 1
+            End If
+            ' Pose index 1 returns 1 unless a tail shield is held, the first pose radio is checked
+            ' and the facing is right or bottom. That case falls through to the later checks.
+            If TailFlag = 0 OrElse k <> 0 OrElse j = 0 OrElse j = 3 Then
+                If TailShieldFlag = 1 Then
+                    Return 1
+                End If
+            End If
+
+            If TailShieldFlag = 2 Then
+                Return 1
+            End If
+
+            If TailShieldFlag = 3 Then
+                If j <> 0 AndAlso j <> 3 Then
+                    Return 1
+                End If
+            End If
+
+        ElseIf Gender = 0 Then
+            If TailShieldFlag = 2 Then
+                If j = 1 OrElse j = 2 Then
+                    Return 1
+                End If
+            End If
+
+            If TailShieldFlag = 3 Then
+                Return 1
+            End If
+
+            If TailShieldFlag = 4 OrElse TailShieldFlag = 5 Then
+                If j = 1 OrElse j = 2 Then
+                    Return 1
+                End If
+            End If
+        End If
+
+        Return 2
+
+    End Function
+
+    Public Function SaveBitmapFile(ByVal BmpName As String, ByVal TabControlIndex As Integer) As Boolean
+
+        Dim PlayerOrder As Integer
+        Dim PlayerGender, PlayerCorner As Integer
+        Dim ByteCount As Integer
+        Dim bmData As System.Drawing.Imaging.BitmapData
+        Dim PictureBoxImage As System.Drawing.Bitmap
+        Dim Bmp As System.Drawing.Bitmap
+        Dim Grp As System.Drawing.Graphics
+        Dim ptr As System.IntPtr
+        Dim rgbValues() As Byte
+        Dim GetSpriteResult As Boolean
+        Dim GodiusColor As String
+        Dim PlayerSub As SpriteInf
+        Dim PlayerSubNum As Integer
+        Dim PlayerCardNameFile As String
+        Dim WeaponMotionFlag As Integer
+        Dim PlayerShieldCode As Integer
+
+        PictureBoxImage = New Bitmap(PictureBox1.Width, PictureBox1.Height, BitmapPixelFormat)
+
+        PlayerSub = New SpriteInf
+
+        If TabControl1.SelectedIndex = 0 Then
+            PlayerGender = GetPlayerSubGender()
+            PlayerOrder = GetPlayerSubOrder()
+            PlayerCorner = GetPlayerSubCorner()
+
+            ' Three frames per facing. Example: corner 2, order 1 gives frame 7.
+            PlayerSubNum = PlayerCorner * 3 + PlayerOrder
+            PlayerShieldCode = PlayerPoseComboBox.SelectedIndex
+            WeaponMotionFlag = CheckMotionWeapon(PlayerTwoHandWeaponComboBox.SelectedItem.ToString)
+
+            ' Pose index 8 always uses the first frame of the facing.
+            If PlayerShieldCode = 8 Then
+                PlayerSubNum = PlayerCorner * 3
+            End If
+
+            ' The hair label must hold an integer, or Integer.Parse throws.
+            PlayerCardNameFile = GetPlayerHairFile(Integer.Parse(PlayerHairStyleLabel.Text), PlayerGender)
+            GetSpriteResult = GetSpriteInf(PlayerCardNameFile, PlayerSubNum, PlayerSub)
+        Else
+            GetSpriteResult = GetSpriteInf(PreViewFile(TabControlIndex), _
+                                                        PreViewIndex(TabControlIndex), PlayerSub)
+        End If
+
+        ' Returns before any resizing or drawing, so PictureBox1 keeps its old size on failure.
+        If GetSpriteResult = False Then
+            Return GetSpriteResult
+        End If
+
+        With PictureBox1
+            ' This array is read even on tab 0, so it needs an entry at TabControlIndex for every
+            ' tab.
+            If PreViewAlchemyFlag(TabControlIndex) = True Then
+                ' Alchemy previews are 2 pixels wider and taller than the sprite. The same +2 is
+                ' passed to the background fill below.
+                .Width = PlayerSub.Width + 2
+                .Height = PlayerSub.Height + 2
+            Else
+                .Width = PlayerSub.Width
+                .Height = PlayerSub.Height
+            End If
+        End With
+
+        Grp = Graphics.FromImage(PictureBoxImage)
+
+        ' Created after PictureBox1 is resized, so this bitmap and the locked rectangle match the
+        ' sprite size.
+        Bmp = New Bitmap(PictureBox1.Width, PictureBox1.Height, BitmapPixelFormat)
+
+        bmData = Bmp.LockBits(New Rectangle(0, 0, PictureBox1.Width, PictureBox1.Height), _
+                                                ImageLockMode.WriteOnly, BitmapPixelFormat)
+
+        ' Stride can be larger than width times bytes per pixel, so the fill helpers get Stride
+        ' and must step rows by it.
+        ByteCount = bmData.Stride * bmData.Height
+
+        ptr = bmData.Scan0
+
+        ' A new array starts all zero. The background and sprite helpers then fill it.
+        ReDim rgbValues(ByteCount - 1)
+
+
+        If TabControl1.SelectedIndex = 0 Then
+            If BackgroundType = 0 Then
+                SetBackgroundColor(PlayerSub.Width, PlayerSub.Height, rgbValues, bmData.Stride)
+            Else
+                SetBackgroundImage(PlayerSub.Width, PlayerSub.Height, rgbValues, bmData.Stride)
+            End If
+
+            GetPlayerSub(rgbValues, bmData.Stride, ptr)
+
+        Else
+            If PreViewAlchemyFlag(TabControlIndex) = True Then
+                If BackgroundType = 0 Then
+                    SetBackgroundColor(PlayerSub.Width + 2, PlayerSub.Height + 2, _
+                                                            rgbValues, bmData.Stride)
+
+                Else
+                    SetBackgroundImage(PlayerSub.Width + 2, PlayerSub.Height + 2, _
+                                                            rgbValues, bmData.Stride)
+
+                End If
+
+                GodiusCollectionSubAlchemy(PreViewFile(TabControlIndex), _
+                                           PreViewIndex(TabControlIndex), PlayerSub, rgbValues, _
+                                                                    bmData.Stride, ptr)
+
+            Else
+                GodiusCollectionSub(PreViewFile(TabControlIndex), _
+                                           PreViewIndex(TabControlIndex), PlayerSub, rgbValues, _
+                                                                    bmData.Stride, ptr)
+
+            End If
+        End If
+
+        ' Copies the whole buffer over the locked region in one pass, so anything written through
+        ' ptr before this line is overwritten. It must stay before UnlockBits.
+        Marshal.Copy(rgbValues, 0, ptr, rgbValues.Length)
+        Bmp.UnlockBits(bmData)
+
+        Grp.DrawImage(Bmp, 0, 0)
+
+
+        GodiusColor = GetSaveFileExtension(TabControlIndex)
+
+        ' Only an exact ".bmp" saves as BMP. Any other extension saves as PNG.
+        If GodiusColor = ".bmp" Then
+            PictureBoxImage.Save(BmpName, System.Drawing.Imaging.ImageFormat.Bmp)
+        Else
+            PictureBoxImage.Save(BmpName, System.Drawing.Imaging.ImageFormat.Png)
+        End If
+
+
+        Bmp.Dispose()
+        Grp.Dispose()
+        PictureBoxImage.Dispose()
+
+        Return True
+
+    End Function
+
+#End Region
+
+#Region " 地図タブUI "
+
+    Private Sub MapNameComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MapNameBuildingComboBox.SelectedIndexChanged, MapNameToolComboBox.SelectedIndexChanged, MapNameFigureComboBox.SelectedIndexChanged, MapNamePlantComboBox.SelectedIndexChanged
+        ' Shared by four combo boxes, so the sender says which one changed. An item must be
+        ' selected, or ToString fails on Nothing.
+        MapName = DirectCast(sender, System.Windows.Forms.ComboBox).SelectedItem.ToString
+
+        ' MapName is set first, so it already holds the new choice when GetMap runs.
+        Call GetMap()
+
+    End Sub
+
+#End Region
+
+End Class

@@ -1,0 +1,62 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PlayerGenderMaleRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents PlayerHairGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents PlayerHairStyleLabel As System.Windows.Forms.Label
+    Friend WithEvents PlayerHairColorLabel As System.Windows.Forms.Label
+    Friend WithEvents PlayerHairColorComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents PlayerHairStyleRightArrowButton As System.Windows.Forms.Button
+    Friend WithEvents PlayerHairStyleLeftArrowButton As System.Windows.Forms.Button
+    Friend WithEvents PlayerLegGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents PlayerLegTypeLabel As System.Windows.Forms.Label
+    Friend WithEvents PlayerLegColorLabel As System.Windows.Forms.Label
+    Friend WithEvents PlayerLegTypeComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents PlayerLegColorComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents PlayerBodyGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents PlayerBodyTypeLabel As System.Windows.Forms.Label
+    Friend WithEvents PlayerBodyColorLabel As System.Windows.Forms.Label
+    Friend WithEvents PlayerBodyTypeComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents PlayerBodyColorComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents PlayerTwoHandGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents PlayerTwoHandWeaponLabel As System.Windows.Forms.Label
+    Friend WithEvents PlayerTwoHandShieldLabel As System.Windows.Forms.Label
+    Friend WithEvents PlayerTwoHandAttributeLabel As System.Windows.Forms.Label
+    Friend WithEvents PlayerTwoHandWeaponComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents PlayerTwoHandShieldComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents PlayerTwoHandAttributeComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents BackGroundImageButton03 As System.Windows.Forms.Button
+    Friend WithEvents BackGroundImageButton07 As System.Windows.Forms.Button
+    Friend WithEvents BackGroundImageButton06 As System.Windows.Forms.Button
+    Friend WithEvents BackGroundImageButton05 As System.Windows.Forms.Button
+    Friend WithEvents BackGroundImageButton04 As System.Windows.Forms.Button
+    Friend WithEvents BackGroundImageButton17 As System.Windows.Forms.Button
+    Friend WithEvents BackGroundImageButton16 As System.Windows.Forms.Button
+    Friend WithEvents BackGroundImageButton15 As System.Windows.Forms.Button
+    Friend WithEvents BackGroundImageButton14 As System.Windows.Forms.Button
+    Friend WithEvents BackGroundImageButton13 As System.Windows.Forms.Button
+    Friend WithEvents BackGroundImageButton12 As System.Windows.Forms.Button
+    Friend WithEvents BackGroundImageButton11 As System.Windows.Forms.Button
+    Friend WithEvents BackGroundImageButton10 As System.Windows.Forms.Button
+    Friend WithEvents BackGroundImageButton09 As System.Windows.Forms.Button
+    Friend WithEvents BackGroundImageButton08 As System.Windows.Forms.Button
+    Friend WithEvents BackGroundImageButton18 As System.Windows.Forms.Button
+    Friend WithEvents BackGroundImageButton20 As System.Windows.Forms.Button
+    Friend WithEvents BackGroundImageButton19 As System.Windows.Forms.Button
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents MapNameGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents MapNameBuildingComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents MapNameToolComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents MapNameFigureComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents MapNamePlantComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents MapNameBuildingLabel As System.Windows.Forms.Label
+    Friend WithEvents MapNameToolLabel As System.Windows.Forms.Label
+    Friend WithEvents MapNameFigureLabel As System.Windows.Forms.Label
+    Friend WithEvents MapNamePlantLabel As System.Windows.Forms.Label
+    Friend WithEvents MonsterNameWaComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents MonsterNameWaLabel As System.Windows.Forms.Label
+    Friend WithEvents PlayerSavePanel As System.Windows.Forms.Panel
+
+End Class
