@@ -141,6 +141,16 @@ Partial Public Class Form1
         End If
     End Sub
 
+    'ギルドマークの取得
+    Sub GetGuildMark(ByVal Index As Integer)
+        If Index < 0 Then Exit Sub
+        SpriteName = InstallPath + "Data\" + GuildMarkNameListBox.Items(Index).ToString + SpriteExtension
+        If GodiusCollectionMain(SpriteName, 0) = True Then
+            PreViewFile(5) = SpriteName
+            PreViewIndex(5) = 0
+        End If
+    End Sub
+
     'キャラクター情報（陣営と姿勢)の取得
     Enum CORNER_NUM
         ''' <summary>

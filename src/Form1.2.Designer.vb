@@ -464,7 +464,7 @@ Partial Class Form1
         'ItemNameGeneralComboBox
         '
         Me.ItemNameGeneralComboBox.FormattingEnabled = True
-        Me.ItemNameGeneralComboBox.Items.AddRange(New Object() {"パン", "干肉", "魔法の角笛", "タウンポータル", "フィールドポータル", "ダンジョンポータル", "悪魔の角", "竜の鱗", "チョコレート(2003)", "チョコレート(2004)", "キャンディー(2003)", "キャンディー(2004)", "３周年記念コイン", "昇銀竜五段雷", "虎の尾万花雷", "ラインハート", "宝くじ(2004)", "サイコロ", "宝くじ(2005)", "オーラの玉", "宝石ルーレット.", "ルビータイル", "メノウタイル", "トパーズタイル", "エメラルドタイル", "アクアタイル", "サファイアタイル", "アメジストタイル", "タイル"})
+        Me.ItemNameGeneralComboBox.Items.AddRange(New Object() {"パン", "干肉", "魔法の角笛", "タウンポータル", "フィールドポータル", "ダンジョンポータル", "悪魔の角", "竜の鱗", "チョコレート(2003)", "チョコレート(2004)", "キャンディー(2003)", "キャンディー(2004)", "３周年記念コイン", "昇銀竜五段雷", "虎の尾万花雷", "ラインハート", "宝くじ(2004)", "サイコロ", "宝くじ(2005)", "オーラの玉", "宝石ルーレット", "ルビータイル", "メノウタイル", "トパーズタイル", "エメラルドタイル", "アクアタイル", "サファイアタイル", "アメジストタイル", "タイル"})
         Me.ItemNameGeneralComboBox.Location = New System.Drawing.Point(51, 264)
         Me.ItemNameGeneralComboBox.Name = "ItemNameGeneralComboBox"
         Me.ItemNameGeneralComboBox.Size = New System.Drawing.Size(129, 20)

@@ -7,6 +7,9 @@ Partial Public Class Form1
         '
         'TabPageMagic
         '
+        Me.TabPageMagic.Controls.Add(Me.MagicSaveGroupBox)
+        Me.TabPageMagic.Controls.Add(Me.MagicFrameGroupBox)
+        Me.TabPageMagic.Controls.Add(Me.MagicPatternGroupBox)
         Me.TabPageMagic.Controls.Add(Me.MagicCornerGroupBox)
         Me.TabPageMagic.Controls.Add(Me.MagicNameGroupBox)
         Me.TabPageMagic.Cursor = System.Windows.Forms.Cursors.Default
@@ -119,7 +122,6 @@ Partial Public Class Form1
         '
         'MagicCornerGroupBox
         '
-        Me.MagicCornerGroupBox.Controls.Add(Me.MagicPatternGroupBox)
         Me.MagicCornerGroupBox.Controls.Add(Me.MagicCornerRightRadioButton)
         Me.MagicCornerGroupBox.Controls.Add(Me.MagicCornerBottomRadioButton)
         Me.MagicCornerGroupBox.Controls.Add(Me.MagicCornerTopRadioButton)
@@ -135,7 +137,7 @@ Partial Public Class Form1
         '
         Me.MagicPatternGroupBox.Controls.Add(Me.MagicPatternRadioButton2)
         Me.MagicPatternGroupBox.Controls.Add(Me.MagicPatternRadioButton1)
-        Me.MagicPatternGroupBox.Location = New System.Drawing.Point(0, 0)
+        Me.MagicPatternGroupBox.Location = New System.Drawing.Point(334, 5)
         Me.MagicPatternGroupBox.Name = "MagicPatternGroupBox"
         Me.MagicPatternGroupBox.Size = New System.Drawing.Size(91, 83)
         Me.MagicPatternGroupBox.TabIndex = 2

@@ -72,7 +72,7 @@ Partial Public Class Form1
         ' Kept at form level, so a list position can be mapped back to a full path.
         DirListFullPath = System.IO.Directory.GetFiles(InstallPath, "*.spr.NCS", System.IO.SearchOption.AllDirectories)
 
-        ReDim FileList(DirListFullPath.Length)
+        ReDim FileList(DirListFullPath.Length - 1)
 
         For i = 0 To DirListFullPath.Length - 1
 
