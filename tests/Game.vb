@@ -53,6 +53,16 @@ Friend NotInheritable Class Game
         Return Load(FileName)
     End Function
 
+    ' A file the program saves in the background, read back once the save is done.
+    Public Function Saved(ByVal FileName As String) As Bitmap
+        Dim Watch As Stopwatch = Stopwatch.StartNew()
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop While Form.BackgroundWorker1.IsBusy AndAlso Watch.ElapsedMilliseconds < 10000
+        Return Load(Path.Combine(Work, FileName))
+    End Function
+
     Public Shared Function Load(ByVal FileName As String) As Bitmap
         Using Saved As New Bitmap(FileName)
             Return New Bitmap(Saved)
