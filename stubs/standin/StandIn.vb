@@ -4,7 +4,7 @@
 ' The list holds one file a line: its path under the install folder without the extension, then
 ' its frame count (12 where none is given).
 ' Every frame is BarWidth x BarHeight. It draws one bar BarRows rows tall, placed by the file's
-' band (its line in the list), so the layers of a character show side by side. The bar has a
+' band (its line in the list), so the layers of a character show one above another. The bar has a
 ' transparent left margin of Margin(frame) pixels and is filled with palette index Ink(frame, band).
 Imports System.Collections.Generic
 Imports System.IO
