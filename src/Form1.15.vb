@@ -515,8 +515,6 @@ Partial Public Class Form1
         Dim WeaponMotionFlag As Integer
         Dim PlayerShieldCode As Integer
 
-        PictureBoxImage = New Bitmap(PictureBox1.Width, PictureBox1.Height, BitmapPixelFormat)
-
         PlayerSub = New SpriteInf
 
         If TabControl1.SelectedIndex = 0 Then
@@ -561,6 +559,8 @@ Partial Public Class Form1
             End If
         End With
 
+        ' Made after the resize, so the saved picture has the sprite's size.
+        PictureBoxImage = New Bitmap(PictureBox1.Width, PictureBox1.Height, BitmapPixelFormat)
         Grp = Graphics.FromImage(PictureBoxImage)
 
         ' Created after PictureBox1 is resized, so this bitmap and the locked rectangle match the
