@@ -646,15 +646,16 @@ Partial Public Class Form1
         'フォルダの作成、フォルダ名、ファイル名、保存先、ファイル比較を行う
         If Not SetSaveFileName(SaveFileName, SaveFileExtension) Then Exit Sub
 
+        'スレッドを起動していない場合は起動する
+        ' RunWorkerAsync throws InvalidOperationException while the worker is running, so a click
+        ' during a save starts nothing new and leaves the running save's fields alone.
+        If BackgroundWorker1.IsBusy = True Then Exit Sub
+
         ' The worker takes the file name and tab from these fields, so they are set before it
         ' starts.
         ThreadIFBitmapFile = SaveFileName
         ThreadIFTabControl = TabControlIndex
 
-        'スレッドを起動していない場合は起動する
-        If BackgroundWorker1.IsBusy = True Then Exit Sub
-        ' RunWorkerAsync throws InvalidOperationException while the worker is running, so a click
-        ' during a save starts nothing new.
         BackgroundWorker1.RunWorkerAsync()
 
     End Sub

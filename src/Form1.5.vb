@@ -21,7 +21,7 @@ Partial Public Class Form1
 
         ' This runs on a worker thread. It reads only the two fields set on the UI thread just
         ' before RunWorkerAsync, so the file name and tab are the ones chosen at the key press.
-        SaveBitmapFile(ThreadIFBitmapFile, ThreadIFTabControl)
+        e.Result = SaveBitmapFile(ThreadIFBitmapFile, ThreadIFTabControl)
 
     End Sub
 
@@ -41,8 +41,13 @@ Partial Public Class Form1
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
 
         ' RunWorkerCompleted is raised on the thread that started the worker, here the UI thread,
-        ' so the status label can be set directly.
-        ToolStripStatusLabel1.Text = "Save as :" & ThreadIFBitmapFile
+        ' so the status label can be set directly. A save that threw or drew nothing is not
+        ' reported as saved.
+        If e.Error IsNot Nothing Then
+            ToolStripStatusLabel1.Text = e.Error.Message
+        ElseIf CBool(e.Result) Then
+            ToolStripStatusLabel1.Text = "Save as :" & ThreadIFBitmapFile
+        End If
 
     End Sub
 
@@ -115,15 +120,15 @@ Partial Public Class Form1
         ' consistent.
         TabIF = TabControl1.SelectedIndex
 
-        ' update form controls information
-        ThreadIFBitmapFile = SaveFileName
-        ThreadIFTabControl = TabIF
-
         ' RunWorkerAsync throws InvalidOperationException on a busy worker, so a press during a
-        ' running save starts nothing.
+        ' running save starts nothing and leaves the running save's fields alone.
         If (BackgroundWorker1.IsBusy) Then
             Return
         End If
+
+        ' update form controls information
+        ThreadIFBitmapFile = SaveFileName
+        ThreadIFTabControl = TabIF
 
         BackgroundWorker1.RunWorkerAsync()
 

@@ -55,13 +55,19 @@ Friend NotInheritable Class Game
 
     ' A file the program saves in the background, read back once the save is done.
     Public Function Saved(ByVal FileName As String) As Bitmap
+        Settle()
+        Return Load(Path.Combine(Work, FileName))
+    End Function
+
+    ' Waits for the background save and its completed event.
+    Public Sub Settle()
         Dim Watch As Stopwatch = Stopwatch.StartNew()
         Do
             Application.DoEvents()
             Threading.Thread.Sleep(10)
         Loop While Form.BackgroundWorker1.IsBusy AndAlso Watch.ElapsedMilliseconds < 10000
-        Return Load(Path.Combine(Work, FileName))
-    End Function
+        Application.DoEvents()
+    End Sub
 
     Public Shared Function Load(ByVal FileName As String) As Bitmap
         Using Saved As New Bitmap(FileName)

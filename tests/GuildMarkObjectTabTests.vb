@@ -13,10 +13,15 @@ Public Class GuildMarkObjectTabTests
     End Sub
 
     <Fact>
-    Public Sub GuildMarkTabWithoutItsFileLeavesTheBoxAtOnePixel()
+    Public Sub GuildMarkTabWithoutItsFileLeavesTheBoxAtOnePixelAndSavesNothing()
         Using G As New Game("Data\GBY")
             G.Tab(5)
             Assert.Equal(New Size(1, 1), G.Form.PictureBox1.Size)
+            G.Form.GuildMarkSaveTextBox.Text = "mark"
+            G.Form.GuildMarkSaveButton.PerformClick()
+            G.Settle()
+            Assert.False(File.Exists("mark.bmp"))
+            Assert.DoesNotContain("mark.bmp", G.Form.ToolStripStatusLabel1.Text)
         End Using
     End Sub
 
