@@ -1225,8 +1225,8 @@ Partial Public Class Form1
 
         'ビットマップ変換処理用変数宣言
         GraphicsValue = PictureBox1.CreateGraphics()
-        ' Paint draws through e.Graphics, which belongs to the event, so only the bitmap is
-        ' disposed here.
+        ' Paint draws through e.Graphics, which belongs to the event; GraphicsValue and the bitmap
+        ' are disposed here.
         BitmapValue = New Bitmap(PictureBox1.Width, PictureBox1.Height, BitmapPixelFormat)
 
         BitmapData = BitmapValue.LockBits( _
@@ -1300,6 +1300,7 @@ Partial Public Class Form1
 
         'リソース解放
         BitmapValue.Dispose()
+        GraphicsValue.Dispose()
 
         '処理時間計測終了
         Sw.Stop()
