@@ -1,848 +1,800 @@
-Partial Public Class Form1
+Partial Class Form1
     Inherits System.Windows.Forms.Form
 
+    '''<summary>
+    '''デザイナー サポートに必要なメソッドです。
+    '''このメソッドの内容をコード エディターで変更しないでください。
+    '''</summary>
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeComponent()
+        Me.TabControl1 = New System.Windows.Forms.TabControl
+        Me.TabPagePlayer = New System.Windows.Forms.TabPage
+        Me.PlayerLegGroupBox = New System.Windows.Forms.GroupBox
+        Me.PlayerLegTypeLabel = New System.Windows.Forms.Label
+        Me.PlayerLegColorLabel = New System.Windows.Forms.Label
+        Me.PlayerLegTypeComboBox = New System.Windows.Forms.ComboBox
+        Me.PlayerLegColorComboBox = New System.Windows.Forms.ComboBox
+        Me.PlayerBodyGroupBox = New System.Windows.Forms.GroupBox
+        Me.PlayerBodyTypeLabel = New System.Windows.Forms.Label
+        Me.PlayerBodyColorLabel = New System.Windows.Forms.Label
+        Me.PlayerBodyTypeComboBox = New System.Windows.Forms.ComboBox
+        Me.PlayerBodyColorComboBox = New System.Windows.Forms.ComboBox
+        Me.PlayerTwoHandGroupBox = New System.Windows.Forms.GroupBox
+        Me.PlayerTwoHandWeaponLabel = New System.Windows.Forms.Label
+        Me.PlayerTwoHandShieldLabel = New System.Windows.Forms.Label
+        Me.PlayerTwoHandAttributeLabel = New System.Windows.Forms.Label
+        Me.PlayerTwoHandWeaponComboBox = New System.Windows.Forms.ComboBox
+        Me.PlayerTwoHandShieldComboBox = New System.Windows.Forms.ComboBox
+        Me.PlayerTwoHandAttributeComboBox = New System.Windows.Forms.ComboBox
+        Me.PlayerHairGroupBox = New System.Windows.Forms.GroupBox
+        Me.PlayerHairStyleLabel = New System.Windows.Forms.Label
+        Me.PlayerHairColorLabel = New System.Windows.Forms.Label
+        Me.PlayerHairColorComboBox = New System.Windows.Forms.ComboBox
+        Me.PlayerHairStyleRightArrowButton = New System.Windows.Forms.Button
+        Me.PlayerHairStyleLeftArrowButton = New System.Windows.Forms.Button
+        Me.PlayerGenderGroupBox = New System.Windows.Forms.GroupBox
+        Me.PlayerGenderFemaleRadioButton = New System.Windows.Forms.RadioButton
+        Me.PlayerGenderMaleRadioButton = New System.Windows.Forms.RadioButton
+        Me.PlayerSaveGroupBox = New System.Windows.Forms.GroupBox
+        Me.PlayerSavePanel = New System.Windows.Forms.Panel
+        Me.PlayerSaveBmpRadioButton = New System.Windows.Forms.RadioButton
+        Me.PlayerSavePngRadioButton = New System.Windows.Forms.RadioButton
+        Me.PlayerSaveButton = New System.Windows.Forms.Button
+        Me.PlayerSaveTextBox = New System.Windows.Forms.TextBox
+        Me.PlayerCornerGroupBox = New System.Windows.Forms.GroupBox
+        Me.PlayerCornerRightRadioButton = New System.Windows.Forms.RadioButton
+        Me.PlayerCornerBottomRadioButton = New System.Windows.Forms.RadioButton
+        Me.PlayerCornerTopRadioButton = New System.Windows.Forms.RadioButton
+        Me.PlayerCornerRadioButtonLeft = New System.Windows.Forms.RadioButton
+        Me.PlayerPoseGroupBox = New System.Windows.Forms.GroupBox
+        Me.PlayerPoseComboBox = New System.Windows.Forms.ComboBox
+        Me.PlayerPoseRadioButton3 = New System.Windows.Forms.RadioButton
+        Me.PlayerPoseRadioButton2 = New System.Windows.Forms.RadioButton
+        Me.PlayerPoseRadioButton1 = New System.Windows.Forms.RadioButton
+        Me.TabPageMonster = New System.Windows.Forms.TabPage
+        Me.MonsterSaveGroupBox = New System.Windows.Forms.GroupBox
+        Me.MonsterSavePanel = New System.Windows.Forms.Panel
+        Me.MonsterSaveBmpRadioButton = New System.Windows.Forms.RadioButton
+        Me.MonsterSavePngRadioButton = New System.Windows.Forms.RadioButton
+        Me.MonsterSaveButton = New System.Windows.Forms.Button
+        Me.MonsterSaveTextBox = New System.Windows.Forms.TextBox
+        Me.MonsterCornerGroupBox = New System.Windows.Forms.GroupBox
+        Me.MonsterCornerRightRadioButton = New System.Windows.Forms.RadioButton
+        Me.MonsterCornerBottomRadioButton = New System.Windows.Forms.RadioButton
+        Me.MonsterCornerTopRadioButton = New System.Windows.Forms.RadioButton
+        Me.MonsterCornerLeftRadioButton = New System.Windows.Forms.RadioButton
+        Me.MonsterPoseGroupBox = New System.Windows.Forms.GroupBox
+        Me.MonsterPoseComboBox = New System.Windows.Forms.ComboBox
+        Me.MonsterPoseRadioButton3 = New System.Windows.Forms.RadioButton
+        Me.MonsterPoseRadioButton2 = New System.Windows.Forms.RadioButton
+        Me.MonsterPoseRadioButton1 = New System.Windows.Forms.RadioButton
+        Me.MonsterNameGroupBox = New System.Windows.Forms.GroupBox
+        Me.MonsterNameWaComboBox = New System.Windows.Forms.ComboBox
+        Me.MonsterNameSoulComboBox = New System.Windows.Forms.ComboBox
+        Me.MonsterNameRaComboBox = New System.Windows.Forms.ComboBox
+        Me.MonsterNameMaComboBox = New System.Windows.Forms.ComboBox
+        Me.MonsterNameHaComboBox = New System.Windows.Forms.ComboBox
+        Me.MonsterNameNaComboBox = New System.Windows.Forms.ComboBox
+        Me.MonsterNameTaComboBox = New System.Windows.Forms.ComboBox
+        Me.MonsterNameSaComboBox = New System.Windows.Forms.ComboBox
+        Me.MonsterNameKaComboBox = New System.Windows.Forms.ComboBox
+        Me.MonsterNameWaLabel = New System.Windows.Forms.Label
+        Me.MonsterNameSoulLabel = New System.Windows.Forms.Label
+        Me.MonsterNameRaLabel = New System.Windows.Forms.Label
+        Me.MonsterNameMaLabel = New System.Windows.Forms.Label
+        Me.MonsterNameHaLabel = New System.Windows.Forms.Label
+        Me.MonsterNameNaLabel = New System.Windows.Forms.Label
+        Me.MonsterNameTaLabel = New System.Windows.Forms.Label
+        Me.MonsterNameSaLabel = New System.Windows.Forms.Label
+        Me.MonsterNameKaLabel = New System.Windows.Forms.Label
+        Me.MonsterNameAComboBox = New System.Windows.Forms.ComboBox
+        Me.MonsterNameALabel = New System.Windows.Forms.Label
+        Me.TabPageNpc = New System.Windows.Forms.TabPage
+        Me.NpcSaveGroupBox = New System.Windows.Forms.GroupBox
+        Me.NpcSavePanel = New System.Windows.Forms.Panel
+        Me.NpcSaveBmpRadioButton = New System.Windows.Forms.RadioButton
+        Me.NpcSavePngRadioButton = New System.Windows.Forms.RadioButton
+        Me.NpcSaveButton = New System.Windows.Forms.Button
+        Me.NpcSaveTextBox = New System.Windows.Forms.TextBox
+        Me.NpcCornerGroupBox = New System.Windows.Forms.GroupBox
+        Me.NpcCornerRightRadioButton = New System.Windows.Forms.RadioButton
+        Me.NpcCornerBottomRadioButton = New System.Windows.Forms.RadioButton
+        Me.NpcCornerTopRadioButton = New System.Windows.Forms.RadioButton
+        Me.NpcCornerLeftRadioButton = New System.Windows.Forms.RadioButton
+        Me.NpcPoseGroupBox = New System.Windows.Forms.GroupBox
+        Me.NpcPoseComboBox = New System.Windows.Forms.ComboBox
+        Me.NpcPoseRadioButton3 = New System.Windows.Forms.RadioButton
+        Me.NpcPoseRadioButton2 = New System.Windows.Forms.RadioButton
+        Me.NpcPoseRadioButton1 = New System.Windows.Forms.RadioButton
+        Me.NpcNameGroupBox = New System.Windows.Forms.GroupBox
+        Me.NpcNameOtherComboBox = New System.Windows.Forms.ComboBox
+        Me.NpcNameInstitutionComboBox = New System.Windows.Forms.ComboBox
+        Me.NpcNameFlagComboBox = New System.Windows.Forms.ComboBox
+        Me.NpcNameAnotherComboBox = New System.Windows.Forms.ComboBox
+        Me.NpcNameGuildMasterComboBox = New System.Windows.Forms.ComboBox
+        Me.NpcNameClerkComboBox = New System.Windows.Forms.ComboBox
+        Me.NpcNameOtherLabel = New System.Windows.Forms.Label
+        Me.NpcNameInstitutionLabel = New System.Windows.Forms.Label
+        Me.NpcNameFlagLabel = New System.Windows.Forms.Label
+        Me.NpcNameAnotherLabel = New System.Windows.Forms.Label
+        Me.NpcNameGuildMasterLabel = New System.Windows.Forms.Label
+        Me.NpcNameClerkLabel = New System.Windows.Forms.Label
+        Me.TabPageEquipment = New System.Windows.Forms.TabPage
+        Me.EquipmentSaveGroupBox = New System.Windows.Forms.GroupBox
+        Me.EquipmentSavePanel = New System.Windows.Forms.Panel
+        Me.EquipmentSaveBmpRadioButton = New System.Windows.Forms.RadioButton
+        Me.EquipmentSavePngRadioButton = New System.Windows.Forms.RadioButton
+        Me.EquipmentSaveButton = New System.Windows.Forms.Button
+        Me.EquipmentSaveTextBox = New System.Windows.Forms.TextBox
+        Me.EquipmentNameGroupBox = New System.Windows.Forms.GroupBox
+        Me.EquipmentNameShoesColorComboBox = New System.Windows.Forms.ComboBox
+        Me.EquipmentNameArmorColorComboBox = New System.Windows.Forms.ComboBox
+        Me.EquipmentNameShoesComboBox = New System.Windows.Forms.ComboBox
+        Me.EquipmentNameNecklaceComboBox = New System.Windows.Forms.ComboBox
+        Me.EquipmentNameRingComboBox = New System.Windows.Forms.ComboBox
+        Me.EquipmentNameArmorComboBox = New System.Windows.Forms.ComboBox
+        Me.EquipmentNameShieldComboBox = New System.Windows.Forms.ComboBox
+        Me.EquipmentNameShoesColorLabel = New System.Windows.Forms.Label
+        Me.EquipmentNameWeaponComboBox = New System.Windows.Forms.ComboBox
+        Me.EquipmentNameArmorColorLabel = New System.Windows.Forms.Label
+        Me.EquipmentNameNecklaceLabel = New System.Windows.Forms.Label
+        Me.EquipmentNameRingLabel = New System.Windows.Forms.Label
+        Me.EquipmentNameShoesLabel = New System.Windows.Forms.Label
+        Me.EquipmentNameArmorLabel = New System.Windows.Forms.Label
+        Me.EquipmentNameShieldLabel = New System.Windows.Forms.Label
+        Me.EquipmentNameWeaponLabel = New System.Windows.Forms.Label
+        Me.EquipmentNameArmorColorPanel = New System.Windows.Forms.Panel
+        Me.EquipmentNameArmorGenderMaleRadioButton = New System.Windows.Forms.RadioButton
+        Me.EquipmentNameArmorGenderFemaleRadioButton = New System.Windows.Forms.RadioButton
+        Me.EquipmentNameShoesColorPanel = New System.Windows.Forms.Panel
+        Me.EquipmentNameShoesGenderMaleRadioButton = New System.Windows.Forms.RadioButton
+        Me.EquipmentNameShoesGenderFemaleRadioButton = New System.Windows.Forms.RadioButton
+        Me.TabPageItem = New System.Windows.Forms.TabPage
+        Me.ItemSaveGroupBox = New System.Windows.Forms.GroupBox
+        Me.ItemSavePanel = New System.Windows.Forms.Panel
+        Me.ItemSaveBmpRadioButton = New System.Windows.Forms.RadioButton
+        Me.ItemSavePngRadioButton = New System.Windows.Forms.RadioButton
+        Me.ItemSaveButton = New System.Windows.Forms.Button
+        Me.ItemSaveTextBox = New System.Windows.Forms.TextBox
+        Me.ItemNameGroupBox = New System.Windows.Forms.GroupBox
+        Me.ItemNameKoreaComboBox = New System.Windows.Forms.ComboBox
+        Me.ItemNameMallComboBox = New System.Windows.Forms.ComboBox
+        Me.ItemNameMaterialComboBox = New System.Windows.Forms.ComboBox
+        Me.ItemNameEventComboBox = New System.Windows.Forms.ComboBox
+        Me.ItemNameSoulComboBox = New System.Windows.Forms.ComboBox
+        Me.ItemNameJewelComboBox = New System.Windows.Forms.ComboBox
+        Me.ItemNameGeneralComboBox = New System.Windows.Forms.ComboBox
+        Me.ItemNameMedicineAlchemyComboBox = New System.Windows.Forms.ComboBox
+        Me.ItemNameDyeComboBox = New System.Windows.Forms.ComboBox
+        Me.ItemNameMedicineComboBox = New System.Windows.Forms.ComboBox
+        Me.ItemNameKoreaLabel = New System.Windows.Forms.Label
+        Me.ItemNameMallLabel = New System.Windows.Forms.Label
+        Me.ItemNameMaterialLabel = New System.Windows.Forms.Label
+        Me.ItemNameEventLabel = New System.Windows.Forms.Label
+        Me.ItemNameSoulLabel = New System.Windows.Forms.Label
+        Me.ItemNameJewelLabel = New System.Windows.Forms.Label
+        Me.ItemNameGeneralLabel = New System.Windows.Forms.Label
+        Me.ItemNameMedicineAlchemyLabel = New System.Windows.Forms.Label
+        Me.ItemNameDyeLabel = New System.Windows.Forms.Label
+        Me.ItemNameMedicineLabel = New System.Windows.Forms.Label
+        Me.TabPageGuildMark = New System.Windows.Forms.TabPage
+        Me.GuildMarkSaveGroupBox = New System.Windows.Forms.GroupBox
+        Me.GuildMarkSavePanel = New System.Windows.Forms.Panel
+        Me.GuildMarkSaveBmpRadioButton = New System.Windows.Forms.RadioButton
+        Me.GuildMarkSavePngRadioButton = New System.Windows.Forms.RadioButton
+        Me.GuildMarkSaveButton = New System.Windows.Forms.Button
+        Me.GuildMarkSaveTextBox = New System.Windows.Forms.TextBox
+        Me.GuildMarkNameGroupBox = New System.Windows.Forms.GroupBox
+        Me.GuildMarkNameListBox = New System.Windows.Forms.ListBox
+        Me.TabPageMap = New System.Windows.Forms.TabPage
+        Me.MapNameGroupBox = New System.Windows.Forms.GroupBox
+        Me.MapNameBuildingComboBox = New System.Windows.Forms.ComboBox
+        Me.MapNameToolComboBox = New System.Windows.Forms.ComboBox
+        Me.MapNameFigureComboBox = New System.Windows.Forms.ComboBox
+        Me.MapNamePlantComboBox = New System.Windows.Forms.ComboBox
+        Me.MapNameBuildingLabel = New System.Windows.Forms.Label
+        Me.MapNameToolLabel = New System.Windows.Forms.Label
+        Me.MapNameFigureLabel = New System.Windows.Forms.Label
+        Me.MapNamePlantLabel = New System.Windows.Forms.Label
+        Me.MapSaveGroupBox = New System.Windows.Forms.GroupBox
+        Me.MapSavePanel = New System.Windows.Forms.Panel
+        Me.MapSaveBmpRadioButton = New System.Windows.Forms.RadioButton
+        Me.MapSavePngRadioButton = New System.Windows.Forms.RadioButton
+        Me.MapSaveButton = New System.Windows.Forms.Button
+        Me.MapSaveTextBox = New System.Windows.Forms.TextBox
+        Me.TabPageObject = New System.Windows.Forms.TabPage
+        Me.ObjectFrameGroupBox = New System.Windows.Forms.GroupBox
+        Me.ObjectFrameRightArrowButton = New System.Windows.Forms.Button
+        Me.ObjectFrameLeftArrowButton = New System.Windows.Forms.Button
+        Me.ObjectFrameTextBox = New System.Windows.Forms.TextBox
+        Me.ObjectSaveGroupBox = New System.Windows.Forms.GroupBox
+        Me.ObjectSavePanel = New System.Windows.Forms.Panel
+        Me.ObjectSaveBmpRadioButton = New System.Windows.Forms.RadioButton
+        Me.ObjectSavePngRadioButton = New System.Windows.Forms.RadioButton
+        Me.ObjectSaveButton = New System.Windows.Forms.Button
+        Me.ObjectSaveTextBox = New System.Windows.Forms.TextBox
+        Me.ObjectNameGroupBox = New System.Windows.Forms.GroupBox
+        Me.ObjectNameListBox = New System.Windows.Forms.ListBox
+        Me.TabPageMagic = New System.Windows.Forms.TabPage
+        Me.MagicSaveGroupBox = New System.Windows.Forms.GroupBox
+        Me.MagicSavePanel = New System.Windows.Forms.Panel
+        Me.MagicSaveBmpRadioButton = New System.Windows.Forms.RadioButton
+        Me.MagicSavePngRadioButton = New System.Windows.Forms.RadioButton
+        Me.MagicSaveButton = New System.Windows.Forms.Button
+        Me.MagicSaveTextBox = New System.Windows.Forms.TextBox
+        Me.MagicFrameGroupBox = New System.Windows.Forms.GroupBox
+        Me.MagicFrameRightArrowButton = New System.Windows.Forms.Button
+        Me.MagicFrameLeftArrowButton = New System.Windows.Forms.Button
+        Me.MagicFrameTextBox = New System.Windows.Forms.TextBox
+        Me.MagicCornerGroupBox = New System.Windows.Forms.GroupBox
+        Me.MagicPatternGroupBox = New System.Windows.Forms.GroupBox
+        Me.MagicPatternRadioButton2 = New System.Windows.Forms.RadioButton
+        Me.MagicPatternRadioButton1 = New System.Windows.Forms.RadioButton
+        Me.MagicCornerRightRadioButton = New System.Windows.Forms.RadioButton
+        Me.MagicCornerBottomRadioButton = New System.Windows.Forms.RadioButton
+        Me.MagicCornerTopRadioButton = New System.Windows.Forms.RadioButton
+        Me.MagicCornerLeftRadioButton = New System.Windows.Forms.RadioButton
+        Me.MagicNameGroupBox = New System.Windows.Forms.GroupBox
+        Me.MagicNameHolyComboBox = New System.Windows.Forms.ComboBox
+        Me.MagicNameSupportComboBox = New System.Windows.Forms.ComboBox
+        Me.MagicNameIceComboBox = New System.Windows.Forms.ComboBox
+        Me.MagicNameFireComboBox = New System.Windows.Forms.ComboBox
+        Me.MagicNameHolyLabel = New System.Windows.Forms.Label
+        Me.MagicNameSupportLabel = New System.Windows.Forms.Label
+        Me.MagicNameIceLabel = New System.Windows.Forms.Label
+        Me.MagicNameFireLabel = New System.Windows.Forms.Label
+        Me.TabPageSong = New System.Windows.Forms.TabPage
+        Me.SongSaveGroupBox = New System.Windows.Forms.GroupBox
+        Me.SongSavePanel = New System.Windows.Forms.Panel
+        Me.SongSaveBmpRadioButton = New System.Windows.Forms.RadioButton
+        Me.SongSavePngRadioButton = New System.Windows.Forms.RadioButton
+        Me.SongSaveButton = New System.Windows.Forms.Button
+        Me.SongSaveTextBox = New System.Windows.Forms.TextBox
+        Me.SongFrameGroupBox = New System.Windows.Forms.GroupBox
+        Me.SongFrameRightArrowButton = New System.Windows.Forms.Button
+        Me.SongFrameLeftArrowButton = New System.Windows.Forms.Button
+        Me.SongFrameTextBox = New System.Windows.Forms.TextBox
+        Me.SongPatternGroupBox = New System.Windows.Forms.GroupBox
+        Me.SongPatternRadioButton2 = New System.Windows.Forms.RadioButton
+        Me.SongPatternRadioButton1 = New System.Windows.Forms.RadioButton
+        Me.SongNameGroupBox = New System.Windows.Forms.GroupBox
+        Me.SongNameComboBox = New System.Windows.Forms.ComboBox
+        Me.SongNameLabel = New System.Windows.Forms.Label
+        Me.TabPageTrap = New System.Windows.Forms.TabPage
+        Me.TrapSaveGroupBox = New System.Windows.Forms.GroupBox
+        Me.TrapSavePanel = New System.Windows.Forms.Panel
+        Me.TrapSaveBmpRadioButton = New System.Windows.Forms.RadioButton
+        Me.TrapSavePngRadioButton = New System.Windows.Forms.RadioButton
+        Me.TrapSaveButton = New System.Windows.Forms.Button
+        Me.TrapSaveTextBox = New System.Windows.Forms.TextBox
+        Me.TrapFrameGroupBox = New System.Windows.Forms.GroupBox
+        Me.TrapFrameRightArrowButton = New System.Windows.Forms.Button
+        Me.TrapFrameLeftArrowButton = New System.Windows.Forms.Button
+        Me.TrapFrameTextBox = New System.Windows.Forms.TextBox
+        Me.TrapNameGroupBox = New System.Windows.Forms.GroupBox
+        Me.TrapNameComboBox = New System.Windows.Forms.ComboBox
+        Me.TrapNameLabel = New System.Windows.Forms.Label
+        Me.TabPageSkill = New System.Windows.Forms.TabPage
+        Me.SkillSaveGroupBox = New System.Windows.Forms.GroupBox
+        Me.SkillSavePanel = New System.Windows.Forms.Panel
+        Me.SkillSaveBmpRadioButton = New System.Windows.Forms.RadioButton
+        Me.SkillSavePngRadioButton = New System.Windows.Forms.RadioButton
+        Me.SkillSaveButton = New System.Windows.Forms.Button
+        Me.SkillSaveTextBox = New System.Windows.Forms.TextBox
+        Me.SkillNameGroupBox = New System.Windows.Forms.GroupBox
+        Me.SkillNameSongComboBox = New System.Windows.Forms.ComboBox
+        Me.SkillNameHolyComboBox = New System.Windows.Forms.ComboBox
+        Me.SkillNameSongLabel = New System.Windows.Forms.Label
+        Me.SkillNameHolyLabel = New System.Windows.Forms.Label
+        Me.SkillNameSupportComboBox = New System.Windows.Forms.ComboBox
+        Me.SkillNameSupportLabel = New System.Windows.Forms.Label
+        Me.SkillNameIceComboBox = New System.Windows.Forms.ComboBox
+        Me.SkillNameIceLabel = New System.Windows.Forms.Label
+        Me.SkillNameFireComboBox = New System.Windows.Forms.ComboBox
+        Me.SkillNameFireLabel = New System.Windows.Forms.Label
+        Me.SkillNameJobComboBox = New System.Windows.Forms.ComboBox
+        Me.SkillNameJobLabel = New System.Windows.Forms.Label
+        Me.TabPageOther = New System.Windows.Forms.TabPage
+        Me.OtherSaveGroupBox = New System.Windows.Forms.GroupBox
+        Me.OtherSavePanel = New System.Windows.Forms.Panel
+        Me.OtherSaveBmpRadioButton = New System.Windows.Forms.RadioButton
+        Me.OtherSavePngRadioButton = New System.Windows.Forms.RadioButton
+        Me.OtherSaveButton = New System.Windows.Forms.Button
+        Me.OtherSaveTextBox = New System.Windows.Forms.TextBox
+        Me.OtherFrameGroupBox = New System.Windows.Forms.GroupBox
+        Me.OtherFrameRightArrowButton = New System.Windows.Forms.Button
+        Me.OtherFrameLeftArrowButton = New System.Windows.Forms.Button
+        Me.OtherFrameTextBox = New System.Windows.Forms.TextBox
+        Me.OtherNameGroupBox = New System.Windows.Forms.GroupBox
+        Me.OtherNameEtcetraComboBox = New System.Windows.Forms.ComboBox
+        Me.OtherNameEtcetraLabel = New System.Windows.Forms.Label
+        Me.OtherNameDropItemComboBox = New System.Windows.Forms.ComboBox
+        Me.OtherNameDropItemLabel = New System.Windows.Forms.Label
+        Me.OtherNameMouseCursorComboBox = New System.Windows.Forms.ComboBox
+        Me.OtherNameMouseCursorLabel = New System.Windows.Forms.Label
+        Me.OtherNameEffectComboBox = New System.Windows.Forms.ComboBox
+        Me.OtherNameEffectLabel = New System.Windows.Forms.Label
+        Me.BackColorGroupBox = New System.Windows.Forms.GroupBox
+        Me.BackGroundImageButton17 = New System.Windows.Forms.Button
+        Me.BackGroundImageButton16 = New System.Windows.Forms.Button
+        Me.BackGroundImageButton15 = New System.Windows.Forms.Button
+        Me.BackGroundImageButton14 = New System.Windows.Forms.Button
+        Me.BackGroundImageButton20 = New System.Windows.Forms.Button
+        Me.BackGroundImageButton13 = New System.Windows.Forms.Button
+        Me.BackGroundImageButton19 = New System.Windows.Forms.Button
+        Me.BackGroundImageButton12 = New System.Windows.Forms.Button
+        Me.BackGroundImageButton18 = New System.Windows.Forms.Button
+        Me.BackGroundImageButton11 = New System.Windows.Forms.Button
+        Me.BackGroundImageButton10 = New System.Windows.Forms.Button
+        Me.BackGroundImageButton09 = New System.Windows.Forms.Button
+        Me.BackGroundImageButton08 = New System.Windows.Forms.Button
+        Me.BackGroundImageButton07 = New System.Windows.Forms.Button
+        Me.BackGroundImageButton06 = New System.Windows.Forms.Button
+        Me.BackGroundImageButton05 = New System.Windows.Forms.Button
+        Me.BackGroundImageButton04 = New System.Windows.Forms.Button
+        Me.BackGroundImageButton03 = New System.Windows.Forms.Button
+        Me.BackGroundImageButton02 = New System.Windows.Forms.Button
+        Me.BackGroundImageButton01 = New System.Windows.Forms.Button
+        Me.BackGroundColorBlackButton = New System.Windows.Forms.Button
+        Me.BackGroundColorFuchsiaButton = New System.Windows.Forms.Button
+        Me.BackGroundColorLimeButton = New System.Windows.Forms.Button
+        Me.BackGroundColorWhiteButton = New System.Windows.Forms.Button
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox
+        Me.BackgroundWorker1 = New System.ComponentModel.BackgroundWorker
+        Me.StatusStrip1 = New System.Windows.Forms.StatusStrip
+        Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel
+        Me.TabControl1.SuspendLayout()
+        Me.TabPagePlayer.SuspendLayout()
+        Me.PlayerLegGroupBox.SuspendLayout()
+        Me.PlayerBodyGroupBox.SuspendLayout()
+        Me.PlayerTwoHandGroupBox.SuspendLayout()
+        Me.PlayerHairGroupBox.SuspendLayout()
+        Me.PlayerGenderGroupBox.SuspendLayout()
+        Me.PlayerSaveGroupBox.SuspendLayout()
+        Me.PlayerSavePanel.SuspendLayout()
+        Me.PlayerCornerGroupBox.SuspendLayout()
+        Me.PlayerPoseGroupBox.SuspendLayout()
+        Me.TabPageMonster.SuspendLayout()
+        Me.MonsterSaveGroupBox.SuspendLayout()
+        Me.MonsterSavePanel.SuspendLayout()
+        Me.MonsterCornerGroupBox.SuspendLayout()
+        Me.MonsterPoseGroupBox.SuspendLayout()
+        Me.MonsterNameGroupBox.SuspendLayout()
+        Me.TabPageNpc.SuspendLayout()
+        Me.NpcSaveGroupBox.SuspendLayout()
+        Me.NpcSavePanel.SuspendLayout()
+        Me.NpcCornerGroupBox.SuspendLayout()
+        Me.NpcPoseGroupBox.SuspendLayout()
+        Me.NpcNameGroupBox.SuspendLayout()
+        Me.TabPageEquipment.SuspendLayout()
+        Me.EquipmentSaveGroupBox.SuspendLayout()
+        Me.EquipmentSavePanel.SuspendLayout()
+        Me.EquipmentNameGroupBox.SuspendLayout()
+        Me.EquipmentNameArmorColorPanel.SuspendLayout()
+        Me.EquipmentNameShoesColorPanel.SuspendLayout()
+        Me.TabPageItem.SuspendLayout()
+        Me.ItemSaveGroupBox.SuspendLayout()
+        Me.ItemSavePanel.SuspendLayout()
+        Me.ItemNameGroupBox.SuspendLayout()
+        Me.TabPageGuildMark.SuspendLayout()
+        Me.GuildMarkSaveGroupBox.SuspendLayout()
+        Me.GuildMarkSavePanel.SuspendLayout()
+        Me.GuildMarkNameGroupBox.SuspendLayout()
+        Me.TabPageMap.SuspendLayout()
+        Me.MapNameGroupBox.SuspendLayout()
+        Me.MapSaveGroupBox.SuspendLayout()
+        Me.MapSavePanel.SuspendLayout()
+        Me.TabPageObject.SuspendLayout()
+        Me.ObjectFrameGroupBox.SuspendLayout()
+        Me.ObjectSaveGroupBox.SuspendLayout()
+        Me.ObjectSavePanel.SuspendLayout()
+        Me.ObjectNameGroupBox.SuspendLayout()
+        Me.TabPageMagic.SuspendLayout()
+        Me.MagicSaveGroupBox.SuspendLayout()
+        Me.MagicSavePanel.SuspendLayout()
+        Me.MagicFrameGroupBox.SuspendLayout()
+        Me.MagicCornerGroupBox.SuspendLayout()
+        Me.MagicPatternGroupBox.SuspendLayout()
+        Me.MagicNameGroupBox.SuspendLayout()
+        Me.TabPageSong.SuspendLayout()
+        Me.SongSaveGroupBox.SuspendLayout()
+        Me.SongSavePanel.SuspendLayout()
+        Me.SongFrameGroupBox.SuspendLayout()
+        Me.SongPatternGroupBox.SuspendLayout()
+        Me.SongNameGroupBox.SuspendLayout()
+        Me.TabPageTrap.SuspendLayout()
+        Me.TrapSaveGroupBox.SuspendLayout()
+        Me.TrapSavePanel.SuspendLayout()
+        Me.TrapFrameGroupBox.SuspendLayout()
+        Me.TrapNameGroupBox.SuspendLayout()
+        Me.TabPageSkill.SuspendLayout()
+        Me.SkillSaveGroupBox.SuspendLayout()
+        Me.SkillSavePanel.SuspendLayout()
+        Me.SkillNameGroupBox.SuspendLayout()
+        Me.TabPageOther.SuspendLayout()
+        Me.OtherSaveGroupBox.SuspendLayout()
+        Me.OtherSavePanel.SuspendLayout()
+        Me.OtherFrameGroupBox.SuspendLayout()
+        Me.OtherNameGroupBox.SuspendLayout()
+        Me.BackColorGroupBox.SuspendLayout()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.StatusStrip1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'TabControl1
+        '
+        Me.TabControl1.Appearance = System.Windows.Forms.TabAppearance.Buttons
+        Me.TabControl1.Controls.Add(Me.TabPagePlayer)
+        Me.TabControl1.Controls.Add(Me.TabPageMonster)
+        Me.TabControl1.Controls.Add(Me.TabPageNpc)
+        Me.TabControl1.Controls.Add(Me.TabPageEquipment)
+        Me.TabControl1.Controls.Add(Me.TabPageItem)
+        Me.TabControl1.Controls.Add(Me.TabPageGuildMark)
+        Me.TabControl1.Controls.Add(Me.TabPageMap)
+        Me.TabControl1.Controls.Add(Me.TabPageObject)
+        Me.TabControl1.Controls.Add(Me.TabPageMagic)
+        Me.TabControl1.Controls.Add(Me.TabPageSong)
+        Me.TabControl1.Controls.Add(Me.TabPageTrap)
+        Me.TabControl1.Controls.Add(Me.TabPageSkill)
+        Me.TabControl1.Controls.Add(Me.TabPageOther)
+        Me.TabControl1.ItemSize = New System.Drawing.Size(80, 20)
+        Me.TabControl1.Location = New System.Drawing.Point(0, 0)
+        Me.TabControl1.Multiline = True
+        Me.TabControl1.Name = "TabControl1"
+        Me.TabControl1.Padding = New System.Drawing.Point(0, 0)
+        Me.TabControl1.SelectedIndex = 0
+        Me.TabControl1.Size = New System.Drawing.Size(653, 447)
+        Me.TabControl1.TabIndex = 0
+        '
+        'TabPagePlayer
+        '
+        Me.TabPagePlayer.Controls.Add(Me.PlayerLegGroupBox)
+        Me.TabPagePlayer.Controls.Add(Me.PlayerBodyGroupBox)
+        Me.TabPagePlayer.Controls.Add(Me.PlayerTwoHandGroupBox)
+        Me.TabPagePlayer.Controls.Add(Me.PlayerHairGroupBox)
+        Me.TabPagePlayer.Controls.Add(Me.PlayerGenderGroupBox)
+        Me.TabPagePlayer.Controls.Add(Me.PlayerSaveGroupBox)
+        Me.TabPagePlayer.Controls.Add(Me.PlayerCornerGroupBox)
+        Me.TabPagePlayer.Controls.Add(Me.PlayerPoseGroupBox)
+        Me.TabPagePlayer.Location = New System.Drawing.Point(4, 24)
+        Me.TabPagePlayer.Name = "TabPagePlayer"
+        Me.TabPagePlayer.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPagePlayer.Size = New System.Drawing.Size(645, 419)
+        Me.TabPagePlayer.TabIndex = 0
+        Me.TabPagePlayer.Text = "プレイヤー"
+        Me.TabPagePlayer.UseVisualStyleBackColor = True
+        '
+        'PlayerLegGroupBox
+        '
+        Me.PlayerLegGroupBox.Controls.Add(Me.PlayerLegTypeLabel)
+        Me.PlayerLegGroupBox.Controls.Add(Me.PlayerLegColorLabel)
+        Me.PlayerLegGroupBox.Controls.Add(Me.PlayerLegTypeComboBox)
+        Me.PlayerLegGroupBox.Controls.Add(Me.PlayerLegColorComboBox)
+        Me.PlayerLegGroupBox.Location = New System.Drawing.Point(3, 345)
+        Me.PlayerLegGroupBox.Name = "PlayerLegGroupBox"
+        Me.PlayerLegGroupBox.Size = New System.Drawing.Size(186, 68)
+        Me.PlayerLegGroupBox.TabIndex = 4
+        Me.PlayerLegGroupBox.TabStop = False
+        Me.PlayerLegGroupBox.Text = "足"
+        '
+        'PlayerLegTypeLabel
+        '
+        Me.PlayerLegTypeLabel.AutoSize = True
+        Me.PlayerLegTypeLabel.Location = New System.Drawing.Point(6, 17)
+        Me.PlayerLegTypeLabel.Name = "PlayerLegTypeLabel"
+        Me.PlayerLegTypeLabel.Size = New System.Drawing.Size(29, 12)
+        Me.PlayerLegTypeLabel.TabIndex = 0
+        Me.PlayerLegTypeLabel.Text = "種類"
+        '
+        'PlayerLegColorLabel
+        '
+        Me.PlayerLegColorLabel.AutoSize = True
+        Me.PlayerLegColorLabel.Location = New System.Drawing.Point(6, 43)
+        Me.PlayerLegColorLabel.Name = "PlayerLegColorLabel"
+        Me.PlayerLegColorLabel.Size = New System.Drawing.Size(17, 12)
+        Me.PlayerLegColorLabel.TabIndex = 2
+        Me.PlayerLegColorLabel.Text = "色"
+        '
+        'PlayerLegTypeComboBox
+        '
+        Me.PlayerLegTypeComboBox.FormattingEnabled = True
+        Me.PlayerLegTypeComboBox.Items.AddRange(New Object() {"裸足", "ビギナーシューズ", "レザーブーツ", "ロングブーツ", "チェインブーツ", "グリーブシューズ", "スチールブーツ", "パワーブーツ", "ウィングブーツ", "チェインシューズ", "チタンシューズ", "プレートシューズ", "ライトシューズ", "ミスリルシューズ", "ヘビーシューズ", "タルロスシューズ", "レイダンシューズ", "サッカー靴（青）", "サッカー靴（赤）", "サッカー靴（緑）", "草履", "疾風草履", "バロンシューズ"})
+        Me.PlayerLegTypeComboBox.Location = New System.Drawing.Point(51, 13)
+        Me.PlayerLegTypeComboBox.Name = "PlayerLegTypeComboBox"
+        Me.PlayerLegTypeComboBox.Size = New System.Drawing.Size(129, 20)
+        Me.PlayerLegTypeComboBox.TabIndex = 1
+        '
+        'PlayerLegColorComboBox
+        '
+        Me.PlayerLegColorComboBox.FormattingEnabled = True
+        Me.PlayerLegColorComboBox.Items.AddRange(New Object() {"ゴールド", "シルバー", "ブロンズ", "レッド", "ブルー", "ブラウン", "アイアン"})
+        Me.PlayerLegColorComboBox.Location = New System.Drawing.Point(51, 39)
+        Me.PlayerLegColorComboBox.Name = "PlayerLegColorComboBox"
+        Me.PlayerLegColorComboBox.Size = New System.Drawing.Size(129, 20)
+        Me.PlayerLegColorComboBox.TabIndex = 3
+        '
+        'PlayerBodyGroupBox
+        '
+        Me.PlayerBodyGroupBox.Controls.Add(Me.PlayerBodyTypeLabel)
+        Me.PlayerBodyGroupBox.Controls.Add(Me.PlayerBodyColorLabel)
+        Me.PlayerBodyGroupBox.Controls.Add(Me.PlayerBodyTypeComboBox)
+        Me.PlayerBodyGroupBox.Controls.Add(Me.PlayerBodyColorComboBox)
+        Me.PlayerBodyGroupBox.Location = New System.Drawing.Point(3, 271)
+        Me.PlayerBodyGroupBox.Name = "PlayerBodyGroupBox"
+        Me.PlayerBodyGroupBox.Size = New System.Drawing.Size(186, 68)
+        Me.PlayerBodyGroupBox.TabIndex = 3
+        Me.PlayerBodyGroupBox.TabStop = False
+        Me.PlayerBodyGroupBox.Text = "体"
+        '
+        'PlayerBodyTypeLabel
+        '
+        Me.PlayerBodyTypeLabel.AutoSize = True
+        Me.PlayerBodyTypeLabel.Location = New System.Drawing.Point(6, 17)
+        Me.PlayerBodyTypeLabel.Name = "PlayerBodyTypeLabel"
+        Me.PlayerBodyTypeLabel.Size = New System.Drawing.Size(29, 12)
+        Me.PlayerBodyTypeLabel.TabIndex = 0
+        Me.PlayerBodyTypeLabel.Text = "種類"
+        '
+        'PlayerBodyColorLabel
+        '
+        Me.PlayerBodyColorLabel.AutoSize = True
+        Me.PlayerBodyColorLabel.Location = New System.Drawing.Point(6, 43)
+        Me.PlayerBodyColorLabel.Name = "PlayerBodyColorLabel"
+        Me.PlayerBodyColorLabel.Size = New System.Drawing.Size(17, 12)
+        Me.PlayerBodyColorLabel.TabIndex = 2
+        Me.PlayerBodyColorLabel.Text = "色"
+        '
+        'PlayerBodyTypeComboBox
+        '
+        Me.PlayerBodyTypeComboBox.FormattingEnabled = True
+        Me.PlayerBodyTypeComboBox.Items.AddRange(New Object() {"下着", "ノーマルアーマー", "レザーアーマー", "リベットアーマー", "スケイルアーマー", "チェインアーマー", "チタンアーマー", "プレートアーマー", "テブートアーマー", "ブリガンディ", "ミスリルアーマー", "ヘビーアーマー", "タルロスアーマー", "レイダンアーマー", "ローブ", "ヒップホップ", "マント", "ケープ", "タキシード", "ドレス", "レオタード", "道着", "パンク", "ミニスカート", "チョガ", "ストライプ", "チーパオ", "ホイ", "テクノ", "キルト", "ロイヤルガード", "ウィボス", "エシーロ", "リフラン", "アイウェス", "マシーヴ", "羽織袴", "振袖", "ユニフォーム（青）", "ユニフォーム（赤）", "ユニフォーム（緑）", "パヂチョゴリ", "チマチョゴリ", "ハウスメイドクロウズ", "プティ・ソンム", "アルショコラ", "サンタクロウズ", "ウェディングスーツ", "ウェディングドレス", "法衣", "モールヒップホップ", "モールケープ", "モールパンク", "モールミニスカート", "モールチョガ", "モールホイ", "モールテクノ", "モールキルト", "モールウィボス", "モールエシーロ", "モールリフラン", "モールアイウェス", "モールマシーヴ", "バロンアーマー", "バロンプレート", "モールバロンプレート", "ライトプリンス", "ライトプリンセス", "モールライトプリンス", "モールライトプリンセス", "ドラゴンメイル", "源氏の鎧", "カイザークロス", "モールドラゴンメイル", "モール源氏の鎧", "モールカイザークロス"})
+        Me.PlayerBodyTypeComboBox.Location = New System.Drawing.Point(51, 13)
+        Me.PlayerBodyTypeComboBox.Name = "PlayerBodyTypeComboBox"
+        Me.PlayerBodyTypeComboBox.Size = New System.Drawing.Size(129, 20)
+        Me.PlayerBodyTypeComboBox.TabIndex = 1
+        '
+        'PlayerBodyColorComboBox
+        '
+        Me.PlayerBodyColorComboBox.FormattingEnabled = True
+        Me.PlayerBodyColorComboBox.Items.AddRange(New Object() {"ハニー", "ピュア", "ブリーチ", "クリーム", "ロイヤル"})
+        Me.PlayerBodyColorComboBox.Location = New System.Drawing.Point(51, 39)
+        Me.PlayerBodyColorComboBox.Name = "PlayerBodyColorComboBox"
+        Me.PlayerBodyColorComboBox.Size = New System.Drawing.Size(129, 20)
+        Me.PlayerBodyColorComboBox.TabIndex = 3
+        '
+        'PlayerTwoHandGroupBox
+        '
+        Me.PlayerTwoHandGroupBox.Controls.Add(Me.PlayerTwoHandWeaponLabel)
+        Me.PlayerTwoHandGroupBox.Controls.Add(Me.PlayerTwoHandShieldLabel)
+        Me.PlayerTwoHandGroupBox.Controls.Add(Me.PlayerTwoHandAttributeLabel)
+        Me.PlayerTwoHandGroupBox.Controls.Add(Me.PlayerTwoHandWeaponComboBox)
+        Me.PlayerTwoHandGroupBox.Controls.Add(Me.PlayerTwoHandShieldComboBox)
+        Me.PlayerTwoHandGroupBox.Controls.Add(Me.PlayerTwoHandAttributeComboBox)
+        Me.PlayerTwoHandGroupBox.Location = New System.Drawing.Point(3, 171)
+        Me.PlayerTwoHandGroupBox.Name = "PlayerTwoHandGroupBox"
+        Me.PlayerTwoHandGroupBox.Size = New System.Drawing.Size(186, 94)
+        Me.PlayerTwoHandGroupBox.TabIndex = 2
+        Me.PlayerTwoHandGroupBox.TabStop = False
+        Me.PlayerTwoHandGroupBox.Text = "両手"
+        '
+        'PlayerTwoHandWeaponLabel
+        '
+        Me.PlayerTwoHandWeaponLabel.AutoSize = True
+        Me.PlayerTwoHandWeaponLabel.Location = New System.Drawing.Point(6, 17)
+        Me.PlayerTwoHandWeaponLabel.Name = "PlayerTwoHandWeaponLabel"
+        Me.PlayerTwoHandWeaponLabel.Size = New System.Drawing.Size(29, 12)
+        Me.PlayerTwoHandWeaponLabel.TabIndex = 0
+        Me.PlayerTwoHandWeaponLabel.Text = "武器"
+        '
+        'PlayerTwoHandShieldLabel
+        '
+        Me.PlayerTwoHandShieldLabel.AutoSize = True
+        Me.PlayerTwoHandShieldLabel.Location = New System.Drawing.Point(6, 69)
+        Me.PlayerTwoHandShieldLabel.Name = "PlayerTwoHandShieldLabel"
+        Me.PlayerTwoHandShieldLabel.Size = New System.Drawing.Size(17, 12)
+        Me.PlayerTwoHandShieldLabel.TabIndex = 4
+        Me.PlayerTwoHandShieldLabel.Text = "盾"
+        '
+        'PlayerTwoHandAttributeLabel
+        '
+        Me.PlayerTwoHandAttributeLabel.AutoSize = True
+        Me.PlayerTwoHandAttributeLabel.Location = New System.Drawing.Point(6, 43)
+        Me.PlayerTwoHandAttributeLabel.Name = "PlayerTwoHandAttributeLabel"
+        Me.PlayerTwoHandAttributeLabel.Size = New System.Drawing.Size(29, 12)
+        Me.PlayerTwoHandAttributeLabel.TabIndex = 2
+        Me.PlayerTwoHandAttributeLabel.Text = "属性"
+        '
+        'PlayerTwoHandWeaponComboBox
+        '
+        Me.PlayerTwoHandWeaponComboBox.FormattingEnabled = True
+        Me.PlayerTwoHandWeaponComboBox.Items.AddRange(New Object() {"なし", "ダガー", "ショートソード", "レイピア", "プレートソード", "ファルシオン", "ロングソード", "ブロードソード", "バスタードソード", "ナーガブレード", "テラブレード", "ビスター", "古代ビスター", "ティナブレード", "スタッフ", "クラブ", "メイス", "ロングメイス", "ウォーハンマ", "フレイル", "モール", "ヘビーモール", "オークハンマー", "スパイクフレイル", "バトルハンマー", "古代バトルハンマー", "ギィーガーメイス", "ハンドアクス", "スモールアクス", "バトルアクス", "クレセントアクス", "ラージアクス", "グレートアクス", "バーサーカーアクス", "ウォーアクス", "ジェニックス", "古代ジェニックス", "ディラーアクス", "シャムシェール", "クレイモア", "ツーハンドソード", "タイタンソード", "サージソード", "エクスソード", "古代エクスソード", "サーメディソード", "スピア", "トライデント", "ランス", "パイク", "ハルベルド", "サラマンダーパイク", "バーブスピア", "エックスハルバード", "古代エクスハルバード", "アビゴルランス", "グラブ", "フィスト", "ガントレット", "パタ", "ゴーレムフィスト", "ソーンズフィスト", "スクリューパタ", "古代スクリューパタ", "ゲイモスフィスト", "フレイムタン", "アイスブランド", "イフリート", "マーメイド", "ドラゴンブレス", "シルフィードリング", "魔法の杖", "クライズロッド", "魂の杖（炎）", "魂の杖（氷）", "クリスタルスタッフ", "古代クリスタルロッド", "ティンクルスター", "大司祭の杖", "フェンリルの杖", "フェニクスの杖", "のぼり", "ブーケ", "シルフィードソード", "シルフィードブレード", "シルフィードランス", "シルフィードメイス", "シルフィードアックス", "シルフィードフィスト", "シルフィードスタッフ", "ギィーガチェイン", "ティナカトラス", "ディーラーチョップ", "ファルスピアー", "ゲイモスクロー", "ンゴールファング", "クラウンロッド", "ブレイジングダガー", "クロスガーディアン", "グレイブボム", "トールハンマー", "デスサイズ", "ムラマサ", "サクラソード", "スライムリング", "スネークリング", "ビーストリング", "ドラゴンリング", "ミュータントリング", "ミミックリング", "シビライズリング", "ストーンリング", "カースリング", "バグキャッチャー", "アニバーサリーテン", "大司教の杖", "ガーゴイルロッド", "スレイプニルロッド", "スラッシュダガー(炎)", "スラッシュダガー(氷)", "スラッシュダガー(聖)", "クロスシューター(炎)", "クロスシューター(氷)", "クロスシューター(聖)", "グレイブボム(炎)", "グレイブボム(氷)", "グレイブボム(聖)", "トールハンマー(炎)", "トールハンマー(氷)", "トールハンマー(聖)", "デスサイズ(炎)", "デスサイズ(氷)", "デスサイズ(聖)", "ムラマサ(炎)", "ムラマサ(氷)", "ムラマサ(聖)"})
+        Me.PlayerTwoHandWeaponComboBox.Location = New System.Drawing.Point(51, 13)
+        Me.PlayerTwoHandWeaponComboBox.Name = "PlayerTwoHandWeaponComboBox"
+        Me.PlayerTwoHandWeaponComboBox.Size = New System.Drawing.Size(129, 20)
+        Me.PlayerTwoHandWeaponComboBox.TabIndex = 1
+        '
+        'PlayerTwoHandShieldComboBox
+        '
+        Me.PlayerTwoHandShieldComboBox.FormattingEnabled = True
+        Me.PlayerTwoHandShieldComboBox.Items.AddRange(New Object() {"なし", "ウッドシールド", "ラウンドシールド", "カイトシールド", "タワーシールド", "リーフシールド", "ゴシックシールド", "アイアンシールド", "ホワイトシールド", "レッドシールド", "ドラゴンテイル", "アイアンシールド改", "ホワイトシールド改", "タイタンシールド", "レッドシールド改", "ドラゴンテイル改", "回避の盾", "ドリームガーダー", "サクラシールド"})
+        Me.PlayerTwoHandShieldComboBox.Location = New System.Drawing.Point(51, 65)
+        Me.PlayerTwoHandShieldComboBox.Name = "PlayerTwoHandShieldComboBox"
+        Me.PlayerTwoHandShieldComboBox.Size = New System.Drawing.Size(129, 20)
+        Me.PlayerTwoHandShieldComboBox.TabIndex = 5
+        '
+        'PlayerTwoHandAttributeComboBox
+        '
+        Me.PlayerTwoHandAttributeComboBox.FormattingEnabled = True
+        Me.PlayerTwoHandAttributeComboBox.Items.AddRange(New Object() {"なし", "氷", "炎", "援護", "聖"})
+        Me.PlayerTwoHandAttributeComboBox.Location = New System.Drawing.Point(51, 39)
+        Me.PlayerTwoHandAttributeComboBox.Name = "PlayerTwoHandAttributeComboBox"
+        Me.PlayerTwoHandAttributeComboBox.Size = New System.Drawing.Size(129, 20)
+        Me.PlayerTwoHandAttributeComboBox.TabIndex = 3
+        '
+        'PlayerHairGroupBox
+        '
+        Me.PlayerHairGroupBox.Controls.Add(Me.PlayerHairStyleLabel)
+        Me.PlayerHairGroupBox.Controls.Add(Me.PlayerHairColorLabel)
+        Me.PlayerHairGroupBox.Controls.Add(Me.PlayerHairColorComboBox)
+        Me.PlayerHairGroupBox.Controls.Add(Me.PlayerHairStyleRightArrowButton)
+        Me.PlayerHairGroupBox.Controls.Add(Me.PlayerHairStyleLeftArrowButton)
+        Me.PlayerHairGroupBox.Location = New System.Drawing.Point(3, 92)
+        Me.PlayerHairGroupBox.Name = "PlayerHairGroupBox"
+        Me.PlayerHairGroupBox.Size = New System.Drawing.Size(186, 73)
+        Me.PlayerHairGroupBox.TabIndex = 1
+        Me.PlayerHairGroupBox.TabStop = False
+        Me.PlayerHairGroupBox.Text = "髪型"
+        '
+        'PlayerHairStyleLabel
+        '
+        Me.PlayerHairStyleLabel.AutoSize = True
+        Me.PlayerHairStyleLabel.Location = New System.Drawing.Point(16, 21)
+        Me.PlayerHairStyleLabel.Name = "PlayerHairStyleLabel"
+        Me.PlayerHairStyleLabel.Size = New System.Drawing.Size(0, 12)
+        Me.PlayerHairStyleLabel.TabIndex = 0
+        '
+        'PlayerHairColorLabel
+        '
+        Me.PlayerHairColorLabel.AutoSize = True
+        Me.PlayerHairColorLabel.Location = New System.Drawing.Point(6, 49)
+        Me.PlayerHairColorLabel.Name = "PlayerHairColorLabel"
+        Me.PlayerHairColorLabel.Size = New System.Drawing.Size(17, 12)
+        Me.PlayerHairColorLabel.TabIndex = 3
+        Me.PlayerHairColorLabel.Text = "色"
+        '
+        'PlayerHairColorComboBox
+        '
+        Me.PlayerHairColorComboBox.FormattingEnabled = True
+        Me.PlayerHairColorComboBox.Items.AddRange(New Object() {"レモン", "ホワイト", "チェリー", "ブラック", "ブルー", "ココア", "グリーン", "ワイン", "バイオレット"})
+        Me.PlayerHairColorComboBox.Location = New System.Drawing.Point(51, 45)
+        Me.PlayerHairColorComboBox.Name = "PlayerHairColorComboBox"
+        Me.PlayerHairColorComboBox.Size = New System.Drawing.Size(129, 20)
+        Me.PlayerHairColorComboBox.TabIndex = 4
+        '
+        'PlayerHairStyleRightArrowButton
+        '
+        Me.PlayerHairStyleRightArrowButton.Location = New System.Drawing.Point(77, 14)
+        Me.PlayerHairStyleRightArrowButton.Name = "PlayerHairStyleRightArrowButton"
+        Me.PlayerHairStyleRightArrowButton.Size = New System.Drawing.Size(26, 29)
+        Me.PlayerHairStyleRightArrowButton.TabIndex = 2
+        Me.PlayerHairStyleRightArrowButton.Text = "→"
+        Me.PlayerHairStyleRightArrowButton.UseVisualStyleBackColor = True
+        '
+        'PlayerHairStyleLeftArrowButton
+        '
+        Me.PlayerHairStyleLeftArrowButton.Location = New System.Drawing.Point(51, 14)
+        Me.PlayerHairStyleLeftArrowButton.Name = "PlayerHairStyleLeftArrowButton"
+        Me.PlayerHairStyleLeftArrowButton.Size = New System.Drawing.Size(26, 29)
+        Me.PlayerHairStyleLeftArrowButton.TabIndex = 1
+        Me.PlayerHairStyleLeftArrowButton.Text = "←"
+        Me.PlayerHairStyleLeftArrowButton.UseVisualStyleBackColor = True
+        '
+        'PlayerGenderGroupBox
+        '
+        Me.PlayerGenderGroupBox.Controls.Add(Me.PlayerGenderFemaleRadioButton)
+        Me.PlayerGenderGroupBox.Controls.Add(Me.PlayerGenderMaleRadioButton)
+        Me.PlayerGenderGroupBox.Location = New System.Drawing.Point(3, 5)
+        Me.PlayerGenderGroupBox.Name = "PlayerGenderGroupBox"
+        Me.PlayerGenderGroupBox.Size = New System.Drawing.Size(186, 83)
+        Me.PlayerGenderGroupBox.TabIndex = 0
+        Me.PlayerGenderGroupBox.TabStop = False
+        Me.PlayerGenderGroupBox.Text = "性別"
+        '
+        'PlayerGenderFemaleRadioButton
+        '
+        Me.PlayerGenderFemaleRadioButton.Appearance = System.Windows.Forms.Appearance.Button
+        Me.PlayerGenderFemaleRadioButton.Location = New System.Drawing.Point(93, 28)
+        Me.PlayerGenderFemaleRadioButton.Name = "PlayerGenderFemaleRadioButton"
+        Me.PlayerGenderFemaleRadioButton.Size = New System.Drawing.Size(71, 29)
+        Me.PlayerGenderFemaleRadioButton.TabIndex = 1
+        Me.PlayerGenderFemaleRadioButton.Text = "女"
+        Me.PlayerGenderFemaleRadioButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.PlayerGenderFemaleRadioButton.UseVisualStyleBackColor = True
+        '
+        'PlayerGenderMaleRadioButton
+        '
+        Me.PlayerGenderMaleRadioButton.Appearance = System.Windows.Forms.Appearance.Button
+        Me.PlayerGenderMaleRadioButton.Location = New System.Drawing.Point(22, 28)
+        Me.PlayerGenderMaleRadioButton.Name = "PlayerGenderMaleRadioButton"
+        Me.PlayerGenderMaleRadioButton.Size = New System.Drawing.Size(71, 29)
+        Me.PlayerGenderMaleRadioButton.TabIndex = 0
+        Me.PlayerGenderMaleRadioButton.Text = "男"
+        Me.PlayerGenderMaleRadioButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.PlayerGenderMaleRadioButton.UseVisualStyleBackColor = True
+        '
+        'PlayerSaveGroupBox
+        '
+        Me.PlayerSaveGroupBox.Controls.Add(Me.PlayerSavePanel)
+        Me.PlayerSaveGroupBox.Controls.Add(Me.PlayerSaveButton)
+        Me.PlayerSaveGroupBox.Controls.Add(Me.PlayerSaveTextBox)
+        Me.PlayerSaveGroupBox.Location = New System.Drawing.Point(427, 5)
+        Me.PlayerSaveGroupBox.Name = "PlayerSaveGroupBox"
+        Me.PlayerSaveGroupBox.Size = New System.Drawing.Size(215, 83)
+        Me.PlayerSaveGroupBox.TabIndex = 7
+        Me.PlayerSaveGroupBox.TabStop = False
+        Me.PlayerSaveGroupBox.Text = "保存"
+        '
+        'PlayerSavePanel
+        '
+        Me.PlayerSavePanel.Controls.Add(Me.PlayerSaveBmpRadioButton)
+        Me.PlayerSavePanel.Controls.Add(Me.PlayerSavePngRadioButton)
+        Me.PlayerSavePanel.Location = New System.Drawing.Point(6, 52)
+        Me.PlayerSavePanel.Name = "PlayerSavePanel"
+        Me.PlayerSavePanel.Size = New System.Drawing.Size(115, 25)
+        Me.PlayerSavePanel.TabIndex = 9
+        '
+        'PlayerSaveBmpRadioButton
+        '
+        Me.PlayerSaveBmpRadioButton.AutoSize = True
+        Me.PlayerSaveBmpRadioButton.Checked = True
+        Me.PlayerSaveBmpRadioButton.Location = New System.Drawing.Point(3, 3)
+        Me.PlayerSaveBmpRadioButton.Name = "PlayerSaveBmpRadioButton"
+        Me.PlayerSaveBmpRadioButton.Size = New System.Drawing.Size(47, 16)
+        Me.PlayerSaveBmpRadioButton.TabIndex = 0
+        Me.PlayerSaveBmpRadioButton.TabStop = True
+        Me.PlayerSaveBmpRadioButton.Text = "BMP"
+        Me.PlayerSaveBmpRadioButton.UseVisualStyleBackColor = True
+        '
+        'PlayerSavePngRadioButton
+        '
+        Me.PlayerSavePngRadioButton.AutoSize = True
+        Me.PlayerSavePngRadioButton.Location = New System.Drawing.Point(58, 3)
+        Me.PlayerSavePngRadioButton.Name = "PlayerSavePngRadioButton"
+        Me.PlayerSavePngRadioButton.Size = New System.Drawing.Size(46, 16)
+        Me.PlayerSavePngRadioButton.TabIndex = 1
+        Me.PlayerSavePngRadioButton.Text = "PNG"
+        Me.PlayerSavePngRadioButton.UseVisualStyleBackColor = True
+        '
+        'PlayerSaveButton
+        '
+        Me.PlayerSaveButton.Location = New System.Drawing.Point(143, 28)
+        Me.PlayerSaveButton.Name = "PlayerSaveButton"
+        Me.PlayerSaveButton.Size = New System.Drawing.Size(66, 27)
+        Me.PlayerSaveButton.TabIndex = 2
+        Me.PlayerSaveButton.Text = "撮影"
+        Me.PlayerSaveButton.UseVisualStyleBackColor = True
+        '
+        'PlayerSaveTextBox
+        '
+        Me.PlayerSaveTextBox.Location = New System.Drawing.Point(6, 32)
+        Me.PlayerSaveTextBox.Name = "PlayerSaveTextBox"
+        Me.PlayerSaveTextBox.Size = New System.Drawing.Size(131, 19)
+        Me.PlayerSaveTextBox.TabIndex = 0
         '
         'PlayerCornerGroupBox
         '
-        Me.PlayerCornerGroupBox.TabIndex = 6
-        Me.PlayerCornerGroupBox.TabStop = False
-        Me.PlayerCornerGroupBox.Text = "方向"
-        '
-        'PlayerCornerRightRadioButton
-        '
-        Me.PlayerCornerRightRadioButton.Appearance = System.Windows.Forms.Appearance.Button
-        Me.PlayerCornerRightRadioButton.Checked = True
-        Me.PlayerCornerRightRadioButton.Location = New System.Drawing.Point(46, 46)
-        Me.PlayerCornerRightRadioButton.Name = "PlayerCornerRightRadioButton"
-        Me.PlayerCornerRightRadioButton.Size = New System.Drawing.Size(37, 25)
-        Me.PlayerCornerRightRadioButton.TabIndex = 0
-        Me.PlayerCornerRightRadioButton.TabStop = True
-        Me.PlayerCornerRightRadioButton.Text = "＼"
-        Me.PlayerCornerRightRadioButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PlayerCornerRightRadioButton.UseVisualStyleBackColor = True
-        '
-        'PlayerCornerBottomRadioButton
-        '
-        Me.PlayerCornerBottomRadioButton.Appearance = System.Windows.Forms.Appearance.Button
-        Me.PlayerCornerBottomRadioButton.Location = New System.Drawing.Point(9, 46)
-        Me.PlayerCornerBottomRadioButton.Name = "PlayerCornerBottomRadioButton"
-        Me.PlayerCornerBottomRadioButton.Size = New System.Drawing.Size(37, 25)
-        Me.PlayerCornerBottomRadioButton.TabIndex = 1
-        Me.PlayerCornerBottomRadioButton.TabStop = True
-        Me.PlayerCornerBottomRadioButton.Text = "／"
-        Me.PlayerCornerBottomRadioButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PlayerCornerBottomRadioButton.UseVisualStyleBackColor = True
-        '
-        'PlayerCornerTopRadioButton
-        '
-        Me.PlayerCornerTopRadioButton.Appearance = System.Windows.Forms.Appearance.Button
-        Me.PlayerCornerTopRadioButton.Location = New System.Drawing.Point(46, 21)
-        Me.PlayerCornerTopRadioButton.Name = "PlayerCornerTopRadioButton"
-        Me.PlayerCornerTopRadioButton.Size = New System.Drawing.Size(37, 25)
-        Me.PlayerCornerTopRadioButton.TabIndex = 3
-        Me.PlayerCornerTopRadioButton.TabStop = True
-        Me.PlayerCornerTopRadioButton.Text = "／"
-        Me.PlayerCornerTopRadioButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PlayerCornerTopRadioButton.UseVisualStyleBackColor = True
-        '
-        'PlayerCornerRadioButtonLeft
-        '
-        Me.PlayerCornerRadioButtonLeft.Appearance = System.Windows.Forms.Appearance.Button
-        Me.PlayerCornerRadioButtonLeft.Location = New System.Drawing.Point(9, 21)
-        Me.PlayerCornerRadioButtonLeft.Name = "PlayerCornerRadioButtonLeft"
-        Me.PlayerCornerRadioButtonLeft.Size = New System.Drawing.Size(37, 25)
-        Me.PlayerCornerRadioButtonLeft.TabIndex = 2
-        Me.PlayerCornerRadioButtonLeft.TabStop = True
-        Me.PlayerCornerRadioButtonLeft.Text = "＼"
-        Me.PlayerCornerRadioButtonLeft.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PlayerCornerRadioButtonLeft.UseVisualStyleBackColor = True
-        '
-        'PlayerPoseGroupBox
-        '
-        Me.PlayerPoseGroupBox.Controls.Add(Me.PlayerPoseComboBox)
-        Me.PlayerPoseGroupBox.Controls.Add(Me.PlayerPoseRadioButton3)
-        Me.PlayerPoseGroupBox.Controls.Add(Me.PlayerPoseRadioButton2)
-        Me.PlayerPoseGroupBox.Controls.Add(Me.PlayerPoseRadioButton1)
-        Me.PlayerPoseGroupBox.Location = New System.Drawing.Point(195, 5)
-        Me.PlayerPoseGroupBox.Name = "PlayerPoseGroupBox"
-        Me.PlayerPoseGroupBox.Size = New System.Drawing.Size(136, 83)
-        Me.PlayerPoseGroupBox.TabIndex = 5
-        Me.PlayerPoseGroupBox.TabStop = False
-        Me.PlayerPoseGroupBox.Text = "ポーズ"
-        '
-        'PlayerPoseComboBox
-        '
-        Me.PlayerPoseComboBox.DropDownWidth = 111
-        Me.PlayerPoseComboBox.FormattingEnabled = True
-        Me.PlayerPoseComboBox.Items.AddRange(New Object() {"歩行", "片手攻撃", "両手攻撃", "槍攻撃", "攻撃魔法", "援護魔法", "ダメージ", "死亡", "静止"})
-        Me.PlayerPoseComboBox.Location = New System.Drawing.Point(13, 20)
-        Me.PlayerPoseComboBox.Name = "PlayerPoseComboBox"
-        Me.PlayerPoseComboBox.Size = New System.Drawing.Size(112, 20)
-        Me.PlayerPoseComboBox.TabIndex = 0
-        '
-        'PlayerPoseRadioButton3
-        '
-        Me.PlayerPoseRadioButton3.Appearance = System.Windows.Forms.Appearance.Button
-        Me.PlayerPoseRadioButton3.Location = New System.Drawing.Point(87, 48)
-        Me.PlayerPoseRadioButton3.Name = "PlayerPoseRadioButton3"
-        Me.PlayerPoseRadioButton3.Size = New System.Drawing.Size(37, 25)
-        Me.PlayerPoseRadioButton3.TabIndex = 3
-        Me.PlayerPoseRadioButton3.Text = "3"
-        Me.PlayerPoseRadioButton3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PlayerPoseRadioButton3.UseVisualStyleBackColor = True
-        '
-        'PlayerPoseRadioButton2
-        '
-        Me.PlayerPoseRadioButton2.Appearance = System.Windows.Forms.Appearance.Button
-        Me.PlayerPoseRadioButton2.Location = New System.Drawing.Point(50, 48)
-        Me.PlayerPoseRadioButton2.Name = "PlayerPoseRadioButton2"
-        Me.PlayerPoseRadioButton2.Size = New System.Drawing.Size(37, 25)
-        Me.PlayerPoseRadioButton2.TabIndex = 2
-        Me.PlayerPoseRadioButton2.Text = "2"
-        Me.PlayerPoseRadioButton2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PlayerPoseRadioButton2.UseVisualStyleBackColor = True
-        '
-        'PlayerPoseRadioButton1
-        '
-        Me.PlayerPoseRadioButton1.Appearance = System.Windows.Forms.Appearance.Button
-        Me.PlayerPoseRadioButton1.Checked = True
-        Me.PlayerPoseRadioButton1.Location = New System.Drawing.Point(13, 48)
-        Me.PlayerPoseRadioButton1.Name = "PlayerPoseRadioButton1"
-        Me.PlayerPoseRadioButton1.Size = New System.Drawing.Size(37, 25)
-        Me.PlayerPoseRadioButton1.TabIndex = 1
-        Me.PlayerPoseRadioButton1.TabStop = True
-        Me.PlayerPoseRadioButton1.Text = "1"
-        Me.PlayerPoseRadioButton1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PlayerPoseRadioButton1.UseVisualStyleBackColor = True
-        '
-        'TabPageMonster
-        '
-        Me.TabPageMonster.Controls.Add(Me.MonsterSaveGroupBox)
-        Me.TabPageMonster.Controls.Add(Me.MonsterCornerGroupBox)
-        Me.TabPageMonster.Controls.Add(Me.MonsterPoseGroupBox)
-        Me.TabPageMonster.Controls.Add(Me.MonsterNameGroupBox)
-        Me.TabPageMonster.Location = New System.Drawing.Point(4, 24)
-        Me.TabPageMonster.Name = "TabPageMonster"
-        Me.TabPageMonster.Padding = New System.Windows.Forms.Padding(3)
-        Me.TabPageMonster.Size = New System.Drawing.Size(645, 419)
-        Me.TabPageMonster.TabIndex = 1
-        Me.TabPageMonster.Text = "モンスター"
-        Me.TabPageMonster.UseVisualStyleBackColor = True
-        '
-        'MonsterSaveGroupBox
-        '
-        Me.MonsterSaveGroupBox.Controls.Add(Me.MonsterSavePanel)
-        Me.MonsterSaveGroupBox.Controls.Add(Me.MonsterSaveButton)
-        Me.MonsterSaveGroupBox.Controls.Add(Me.MonsterSaveTextBox)
-        Me.MonsterSaveGroupBox.Location = New System.Drawing.Point(427, 5)
-        Me.MonsterSaveGroupBox.Name = "MonsterSaveGroupBox"
-        Me.MonsterSaveGroupBox.Size = New System.Drawing.Size(215, 83)
-        Me.MonsterSaveGroupBox.TabIndex = 3
-        Me.MonsterSaveGroupBox.TabStop = False
-        Me.MonsterSaveGroupBox.Text = "保存"
-        '
-        'MonsterSavePanel
-        '
-        Me.MonsterSavePanel.Controls.Add(Me.MonsterSaveBmpRadioButton)
-        Me.MonsterSavePanel.Controls.Add(Me.MonsterSavePngRadioButton)
-        Me.MonsterSavePanel.Location = New System.Drawing.Point(6, 52)
-        Me.MonsterSavePanel.Name = "MonsterSavePanel"
-        Me.MonsterSavePanel.Size = New System.Drawing.Size(115, 25)
-        Me.MonsterSavePanel.TabIndex = 2
-        '
-        'MonsterSaveBmpRadioButton
-        '
-        Me.MonsterSaveBmpRadioButton.AutoSize = True
-        Me.MonsterSaveBmpRadioButton.Checked = True
-        Me.MonsterSaveBmpRadioButton.Location = New System.Drawing.Point(3, 3)
-        Me.MonsterSaveBmpRadioButton.Name = "MonsterSaveBmpRadioButton"
-        Me.MonsterSaveBmpRadioButton.Size = New System.Drawing.Size(47, 16)
-        Me.MonsterSaveBmpRadioButton.TabIndex = 0
-        Me.MonsterSaveBmpRadioButton.TabStop = True
-        Me.MonsterSaveBmpRadioButton.Text = "BMP"
-        Me.MonsterSaveBmpRadioButton.UseVisualStyleBackColor = True
-        '
-        'MonsterSavePngRadioButton
-        '
-        Me.MonsterSavePngRadioButton.AutoSize = True
-        Me.MonsterSavePngRadioButton.Location = New System.Drawing.Point(58, 3)
-        Me.MonsterSavePngRadioButton.Name = "MonsterSavePngRadioButton"
-        Me.MonsterSavePngRadioButton.Size = New System.Drawing.Size(46, 16)
-        Me.MonsterSavePngRadioButton.TabIndex = 1
-        Me.MonsterSavePngRadioButton.Text = "PNG"
-        Me.MonsterSavePngRadioButton.UseVisualStyleBackColor = True
-        '
-        'MonsterSaveButton
-        '
-        Me.MonsterSaveButton.Location = New System.Drawing.Point(143, 28)
-        Me.MonsterSaveButton.Name = "MonsterSaveButton"
-        Me.MonsterSaveButton.Size = New System.Drawing.Size(66, 27)
-        Me.MonsterSaveButton.TabIndex = 1
-        Me.MonsterSaveButton.Text = "撮影"
-        Me.MonsterSaveButton.UseVisualStyleBackColor = True
-        '
-        'MonsterSaveTextBox
-        '
-        Me.MonsterSaveTextBox.Location = New System.Drawing.Point(6, 32)
-        Me.MonsterSaveTextBox.Name = "MonsterSaveTextBox"
-        Me.MonsterSaveTextBox.Size = New System.Drawing.Size(131, 19)
-        Me.MonsterSaveTextBox.TabIndex = 0
-        '
-        'MonsterCornerGroupBox
-        '
-        Me.MonsterCornerGroupBox.Controls.Add(Me.MonsterCornerRightRadioButton)
-        Me.MonsterCornerGroupBox.Controls.Add(Me.MonsterCornerBottomRadioButton)
-        Me.MonsterCornerGroupBox.Controls.Add(Me.MonsterCornerTopRadioButton)
-        Me.MonsterCornerGroupBox.Controls.Add(Me.MonsterCornerLeftRadioButton)
-        Me.MonsterCornerGroupBox.Location = New System.Drawing.Point(334, 5)
-        Me.MonsterCornerGroupBox.Name = "MonsterCornerGroupBox"
-        Me.MonsterCornerGroupBox.Size = New System.Drawing.Size(91, 83)
-        Me.MonsterCornerGroupBox.TabIndex = 2
-        Me.MonsterCornerGroupBox.TabStop = False
-        Me.MonsterCornerGroupBox.Text = "方向"
-        '
-        'MonsterCornerRightRadioButton
-        '
-        Me.MonsterCornerRightRadioButton.Appearance = System.Windows.Forms.Appearance.Button
-        Me.MonsterCornerRightRadioButton.Checked = True
-        Me.MonsterCornerRightRadioButton.Location = New System.Drawing.Point(46, 46)
-        Me.MonsterCornerRightRadioButton.Name = "MonsterCornerRightRadioButton"
-        Me.MonsterCornerRightRadioButton.Size = New System.Drawing.Size(37, 25)
-        Me.MonsterCornerRightRadioButton.TabIndex = 0
-        Me.MonsterCornerRightRadioButton.TabStop = True
-        Me.MonsterCornerRightRadioButton.Text = "＼"
-        Me.MonsterCornerRightRadioButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.MonsterCornerRightRadioButton.UseVisualStyleBackColor = True
-        '
-        'MonsterCornerBottomRadioButton
-        '
-        Me.MonsterCornerBottomRadioButton.Appearance = System.Windows.Forms.Appearance.Button
-        Me.MonsterCornerBottomRadioButton.Location = New System.Drawing.Point(9, 46)
-        Me.MonsterCornerBottomRadioButton.Name = "MonsterCornerBottomRadioButton"
-        Me.MonsterCornerBottomRadioButton.Size = New System.Drawing.Size(37, 25)
-        Me.MonsterCornerBottomRadioButton.TabIndex = 1
-        Me.MonsterCornerBottomRadioButton.TabStop = True
-        Me.MonsterCornerBottomRadioButton.Text = "／"
-        Me.MonsterCornerBottomRadioButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.MonsterCornerBottomRadioButton.UseVisualStyleBackColor = True
-        '
-        'MonsterCornerTopRadioButton
-        '
-        Me.MonsterCornerTopRadioButton.Appearance = System.Windows.Forms.Appearance.Button
-        Me.MonsterCornerTopRadioButton.Location = New System.Drawing.Point(46, 21)
-        Me.MonsterCornerTopRadioButton.Name = "MonsterCornerTopRadioButton"
-        Me.MonsterCornerTopRadioButton.Size = New System.Drawing.Size(37, 25)
-        Me.MonsterCornerTopRadioButton.TabIndex = 3
-        Me.MonsterCornerTopRadioButton.TabStop = True
-        Me.MonsterCornerTopRadioButton.Text = "／"
-        Me.MonsterCornerTopRadioButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.MonsterCornerTopRadioButton.UseVisualStyleBackColor = True
-        '
-        'MonsterCornerLeftRadioButton
-        '
-        Me.MonsterCornerLeftRadioButton.Appearance = System.Windows.Forms.Appearance.Button
-        Me.MonsterCornerLeftRadioButton.Location = New System.Drawing.Point(9, 21)
-        Me.MonsterCornerLeftRadioButton.Name = "MonsterCornerLeftRadioButton"
-        Me.MonsterCornerLeftRadioButton.Size = New System.Drawing.Size(37, 25)
-        Me.MonsterCornerLeftRadioButton.TabIndex = 2
-        Me.MonsterCornerLeftRadioButton.TabStop = True
-        Me.MonsterCornerLeftRadioButton.Text = "＼"
-        Me.MonsterCornerLeftRadioButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.MonsterCornerLeftRadioButton.UseVisualStyleBackColor = True
-        '
-        'MonsterPoseGroupBox
-        '
-        Me.MonsterPoseGroupBox.Controls.Add(Me.MonsterPoseComboBox)
-        Me.MonsterPoseGroupBox.Controls.Add(Me.MonsterPoseRadioButton3)
-        Me.MonsterPoseGroupBox.Controls.Add(Me.MonsterPoseRadioButton2)
-        Me.MonsterPoseGroupBox.Controls.Add(Me.MonsterPoseRadioButton1)
-        Me.MonsterPoseGroupBox.Location = New System.Drawing.Point(195, 5)
-        Me.MonsterPoseGroupBox.Name = "MonsterPoseGroupBox"
-        Me.MonsterPoseGroupBox.Size = New System.Drawing.Size(136, 83)
-        Me.MonsterPoseGroupBox.TabIndex = 1
-        Me.MonsterPoseGroupBox.TabStop = False
-        Me.MonsterPoseGroupBox.Text = "ポーズ"
-        '
-        'MonsterPoseComboBox
-        '
-        Me.MonsterPoseComboBox.DropDownWidth = 111
-        Me.MonsterPoseComboBox.FormattingEnabled = True
-        Me.MonsterPoseComboBox.Items.AddRange(New Object() {"歩行", "攻撃", "魔法", "ダメージ", "死亡"})
-        Me.MonsterPoseComboBox.Location = New System.Drawing.Point(13, 20)
-        Me.MonsterPoseComboBox.Name = "MonsterPoseComboBox"
-        Me.MonsterPoseComboBox.Size = New System.Drawing.Size(112, 20)
-        Me.MonsterPoseComboBox.TabIndex = 0
-        '
-        'MonsterPoseRadioButton3
-        '
-        Me.MonsterPoseRadioButton3.Appearance = System.Windows.Forms.Appearance.Button
-        Me.MonsterPoseRadioButton3.Location = New System.Drawing.Point(87, 48)
-        Me.MonsterPoseRadioButton3.Name = "MonsterPoseRadioButton3"
-        Me.MonsterPoseRadioButton3.Size = New System.Drawing.Size(37, 25)
-        Me.MonsterPoseRadioButton3.TabIndex = 3
-        Me.MonsterPoseRadioButton3.Text = "3"
-        Me.MonsterPoseRadioButton3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.MonsterPoseRadioButton3.UseVisualStyleBackColor = True
-        '
-        'MonsterPoseRadioButton2
-        '
-        Me.MonsterPoseRadioButton2.Appearance = System.Windows.Forms.Appearance.Button
-        Me.MonsterPoseRadioButton2.Location = New System.Drawing.Point(50, 48)
-        Me.MonsterPoseRadioButton2.Name = "MonsterPoseRadioButton2"
-        Me.MonsterPoseRadioButton2.Size = New System.Drawing.Size(37, 25)
-        Me.MonsterPoseRadioButton2.TabIndex = 2
-        Me.MonsterPoseRadioButton2.Text = "2"
-        Me.MonsterPoseRadioButton2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.MonsterPoseRadioButton2.UseVisualStyleBackColor = True
-        '
-        'MonsterPoseRadioButton1
-        '
-        Me.MonsterPoseRadioButton1.Appearance = System.Windows.Forms.Appearance.Button
-        Me.MonsterPoseRadioButton1.Checked = True
-        Me.MonsterPoseRadioButton1.Location = New System.Drawing.Point(13, 48)
-        Me.MonsterPoseRadioButton1.Name = "MonsterPoseRadioButton1"
-        Me.MonsterPoseRadioButton1.Size = New System.Drawing.Size(37, 25)
-        Me.MonsterPoseRadioButton1.TabIndex = 1
-        Me.MonsterPoseRadioButton1.TabStop = True
-        Me.MonsterPoseRadioButton1.Text = "1"
-        Me.MonsterPoseRadioButton1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.MonsterPoseRadioButton1.UseVisualStyleBackColor = True
-        '
-        'MonsterNameGroupBox
-        '
-        Me.MonsterNameGroupBox.Controls.Add(Me.MonsterNameWaComboBox)
-        Me.MonsterNameGroupBox.Controls.Add(Me.MonsterNameSoulComboBox)
-        Me.MonsterNameGroupBox.Controls.Add(Me.MonsterNameRaComboBox)
-        Me.MonsterNameGroupBox.Controls.Add(Me.MonsterNameMaComboBox)
-        Me.MonsterNameGroupBox.Controls.Add(Me.MonsterNameHaComboBox)
-        Me.MonsterNameGroupBox.Controls.Add(Me.MonsterNameNaComboBox)
-        Me.MonsterNameGroupBox.Controls.Add(Me.MonsterNameTaComboBox)
-        Me.MonsterNameGroupBox.Controls.Add(Me.MonsterNameSaComboBox)
-        Me.MonsterNameGroupBox.Controls.Add(Me.MonsterNameKaComboBox)
-        Me.MonsterNameGroupBox.Controls.Add(Me.MonsterNameWaLabel)
-        Me.MonsterNameGroupBox.Controls.Add(Me.MonsterNameSoulLabel)
-        Me.MonsterNameGroupBox.Controls.Add(Me.MonsterNameRaLabel)
-        Me.MonsterNameGroupBox.Controls.Add(Me.MonsterNameMaLabel)
-        Me.MonsterNameGroupBox.Controls.Add(Me.MonsterNameHaLabel)
-        Me.MonsterNameGroupBox.Controls.Add(Me.MonsterNameNaLabel)
-        Me.MonsterNameGroupBox.Controls.Add(Me.MonsterNameTaLabel)
-        Me.MonsterNameGroupBox.Controls.Add(Me.MonsterNameSaLabel)
-        Me.MonsterNameGroupBox.Controls.Add(Me.MonsterNameKaLabel)
-        Me.MonsterNameGroupBox.Controls.Add(Me.MonsterNameAComboBox)
-        Me.MonsterNameGroupBox.Controls.Add(Me.MonsterNameALabel)
-        Me.MonsterNameGroupBox.Location = New System.Drawing.Point(3, 5)
-        Me.MonsterNameGroupBox.Name = "MonsterNameGroupBox"
-        Me.MonsterNameGroupBox.Size = New System.Drawing.Size(186, 413)
-        Me.MonsterNameGroupBox.TabIndex = 0
-        Me.MonsterNameGroupBox.TabStop = False
-        Me.MonsterNameGroupBox.Text = "モンスター"
-        '
-        'MonsterNameWaComboBox
-        '
-        Me.MonsterNameWaComboBox.FormattingEnabled = True
-        Me.MonsterNameWaComboBox.Items.AddRange(New Object() {"ンゴール"})
-        Me.MonsterNameWaComboBox.Location = New System.Drawing.Point(51, 340)
-        Me.MonsterNameWaComboBox.Name = "MonsterNameWaComboBox"
-        Me.MonsterNameWaComboBox.Size = New System.Drawing.Size(129, 20)
-        Me.MonsterNameWaComboBox.TabIndex = 17
-        '
-        'MonsterNameSoulComboBox
-        '
-        Me.MonsterNameSoulComboBox.FormattingEnabled = True
-        Me.MonsterNameSoulComboBox.Items.AddRange(New Object() {"スライムリング", "スネークリング", "ビーストリング", "ドラゴンリング", "ミュータントリング", "ミミックリング", "シビライズリング", "ストーンリング", "カースリング"})
-        Me.MonsterNameSoulComboBox.Location = New System.Drawing.Point(51, 378)
-        Me.MonsterNameSoulComboBox.Name = "MonsterNameSoulComboBox"
-        Me.MonsterNameSoulComboBox.Size = New System.Drawing.Size(129, 20)
-        Me.MonsterNameSoulComboBox.TabIndex = 19
-        '
-        'MonsterNameRaComboBox
-        '
-        Me.MonsterNameRaComboBox.FormattingEnabled = True
-        Me.MonsterNameRaComboBox.Items.AddRange(New Object() {"リッチ", "レイス", "レッドドラゴン"})
-        Me.MonsterNameRaComboBox.Location = New System.Drawing.Point(51, 302)
-        Me.MonsterNameRaComboBox.Name = "MonsterNameRaComboBox"
-        Me.MonsterNameRaComboBox.Size = New System.Drawing.Size(129, 20)
-        Me.MonsterNameRaComboBox.TabIndex = 15
-        '
-        'MonsterNameMaComboBox
-        '
-        Me.MonsterNameMaComboBox.FormattingEnabled = True
-        Me.MonsterNameMaComboBox.Items.AddRange(New Object() {"マッドスライム", "マミー", "マルアレス", "マンティコア", "マンティコア（魔）", "ミストドラゴン", "ミノタウロス", "ミノタウロス（紫）", "ミミック", "メルクルガ", "モアイ"})
-        Me.MonsterNameMaComboBox.Location = New System.Drawing.Point(51, 264)
-        Me.MonsterNameMaComboBox.Name = "MonsterNameMaComboBox"
-        Me.MonsterNameMaComboBox.Size = New System.Drawing.Size(129, 20)
-        Me.MonsterNameMaComboBox.TabIndex = 13
-        '
-        'MonsterNameHaComboBox
-        '
-        Me.MonsterNameHaComboBox.FormattingEnabled = True
-        Me.MonsterNameHaComboBox.Items.AddRange(New Object() {"バーサーカー", "ハーピー", "バシリスク", "バット", "バトルマスター", "バンデット", "ハンマーオーク", "ヒドラ", "ファイアエレメンタル", "ファイターキング", "ファルカス", "フィノフェット", "ブラックドラゴン", "ブラックプルームス", "ブラッディバッド", "ブルハデス", "フレイムハウンド", "フロストナーガ", "ベノムドラゴン", "ヘルハウンド", "ヘルメイデン", "プラチナパンザー", "ポイズンオーク", "ボニオス", "ボニオス(赤)", "ホルス", "ボルノワル", "ホワイトドラゴン"})
-        Me.MonsterNameHaComboBox.Location = New System.Drawing.Point(51, 226)
-        Me.MonsterNameHaComboBox.Name = "MonsterNameHaComboBox"
-        Me.MonsterNameHaComboBox.Size = New System.Drawing.Size(129, 20)
-        Me.MonsterNameHaComboBox.TabIndex = 11
-        '
-        'MonsterNameNaComboBox
-        '
-        Me.MonsterNameNaComboBox.FormattingEnabled = True
-        Me.MonsterNameNaComboBox.Items.AddRange(New Object() {"ナーガ", "ナーガ（魔）", "ナーガレディ", "ナーガレディ（魔）"})
-        Me.MonsterNameNaComboBox.Location = New System.Drawing.Point(51, 188)
-        Me.MonsterNameNaComboBox.Name = "MonsterNameNaComboBox"
-        Me.MonsterNameNaComboBox.Size = New System.Drawing.Size(129, 20)
-        Me.MonsterNameNaComboBox.TabIndex = 9
-        '
-        'MonsterNameTaComboBox
-        '
-        Me.MonsterNameTaComboBox.FormattingEnabled = True
-        Me.MonsterNameTaComboBox.Items.AddRange(New Object() {"ダークサイズ", "ダークビショップ", "タイタン", "タランチュラ", "チョンチョン", "チョンチョン（魔）", "ティアー", "ティナデイン", "ティナミラージュ", "ディブリース", "ディラブリーズ", "ディラブレイズ", "デーモン", "デスナイト", "ドゥームデーモン", "ドッペルゲンガー", "ドラゴンゾンビ", "トロル"})
-        Me.MonsterNameTaComboBox.Location = New System.Drawing.Point(51, 150)
-        Me.MonsterNameTaComboBox.Name = "MonsterNameTaComboBox"
-        Me.MonsterNameTaComboBox.Size = New System.Drawing.Size(129, 20)
-        Me.MonsterNameTaComboBox.TabIndex = 7
-        '
-        'MonsterNameSaComboBox
-        '
-        Me.MonsterNameSaComboBox.FormattingEnabled = True
-        Me.MonsterNameSaComboBox.Items.AddRange(New Object() {"サーメディ", "サクラエレメンタル", "サスカッチ", "サラマンダー", "ジュピタル", "スイカフェイス", "スケルトン", "スケルトン（緑）", "スコーピオン", "ストーンゴーレム", "スノーサイズ", "スフィンクス", "スモグール", "スモグールキャプテン", "スライム", "スライム（赤）", "スライム（紫）", "セベク", "ゾンビ"})
-        Me.MonsterNameSaComboBox.Location = New System.Drawing.Point(51, 112)
-        Me.MonsterNameSaComboBox.Name = "MonsterNameSaComboBox"
-        Me.MonsterNameSaComboBox.Size = New System.Drawing.Size(129, 20)
-        Me.MonsterNameSaComboBox.TabIndex = 5
-        '
-        'MonsterNameKaComboBox
-        '
-        Me.MonsterNameKaComboBox.FormattingEnabled = True
-        Me.MonsterNameKaComboBox.Items.AddRange(New Object() {"ガーゴイル", "ガイテルス", "ギィーガー", "ギィーガグランデ", "クラブ", "グリーンプルームス", "グリフォン", "グリフォン（赤）", "グリフォン（黒）", "グレーターデーモン", "クロノス", "ゲイモス", "ゲノクライ", "ゲノクラウン", "ケルベロス", "ケルベロス（魔）", "ケルベロスキング", "ケンタウロス", "コウアトル", "コウアトル（魔）", "ゴースト", "ゴールドエレメンタル", "ゴールドドラゴン", "ゴールドパンザー", "ゴーレム", "ゴブリン", "コボルト"})
-        Me.MonsterNameKaComboBox.Location = New System.Drawing.Point(51, 74)
-        Me.MonsterNameKaComboBox.Name = "MonsterNameKaComboBox"
-        Me.MonsterNameKaComboBox.Size = New System.Drawing.Size(129, 20)
-        Me.MonsterNameKaComboBox.TabIndex = 3
-        '
-        'MonsterNameWaLabel
-        '
-        Me.MonsterNameWaLabel.AutoSize = True
-        Me.MonsterNameWaLabel.Location = New System.Drawing.Point(6, 344)
-        Me.MonsterNameWaLabel.Name = "MonsterNameWaLabel"
-        Me.MonsterNameWaLabel.Size = New System.Drawing.Size(26, 12)
-        Me.MonsterNameWaLabel.TabIndex = 16
-        Me.MonsterNameWaLabel.Text = "ワ行"
-        '
-        'MonsterNameSoulLabel
-        '
-        Me.MonsterNameSoulLabel.AutoSize = True
-        Me.MonsterNameSoulLabel.Location = New System.Drawing.Point(6, 382)
-        Me.MonsterNameSoulLabel.Name = "MonsterNameSoulLabel"
-        Me.MonsterNameSoulLabel.Size = New System.Drawing.Size(41, 12)
-        Me.MonsterNameSoulLabel.TabIndex = 18
-        Me.MonsterNameSoulLabel.Text = "魂武器"
-        '
-        'MonsterNameRaLabel
-        '
-        Me.MonsterNameRaLabel.AutoSize = True
-        Me.MonsterNameRaLabel.Location = New System.Drawing.Point(6, 306)
-        Me.MonsterNameRaLabel.Name = "MonsterNameRaLabel"
-        Me.MonsterNameRaLabel.Size = New System.Drawing.Size(25, 12)
-        Me.MonsterNameRaLabel.TabIndex = 14
-        Me.MonsterNameRaLabel.Text = "ラ行"
-        '
-        'MonsterNameMaLabel
-        '
-        Me.MonsterNameMaLabel.AutoSize = True
-        Me.MonsterNameMaLabel.Location = New System.Drawing.Point(6, 268)
-        Me.MonsterNameMaLabel.Name = "MonsterNameMaLabel"
-        Me.MonsterNameMaLabel.Size = New System.Drawing.Size(26, 12)
-        Me.MonsterNameMaLabel.TabIndex = 12
-        Me.MonsterNameMaLabel.Text = "マ行"
-        '
-        'MonsterNameHaLabel
-        '
-        Me.MonsterNameHaLabel.AutoSize = True
-        Me.MonsterNameHaLabel.Location = New System.Drawing.Point(6, 230)
-        Me.MonsterNameHaLabel.Name = "MonsterNameHaLabel"
-        Me.MonsterNameHaLabel.Size = New System.Drawing.Size(27, 12)
-        Me.MonsterNameHaLabel.TabIndex = 10
-        Me.MonsterNameHaLabel.Text = "ハ行"
-        '
-        'MonsterNameNaLabel
-        '
-        Me.MonsterNameNaLabel.AutoSize = True
-        Me.MonsterNameNaLabel.Location = New System.Drawing.Point(6, 192)
-        Me.MonsterNameNaLabel.Name = "MonsterNameNaLabel"
-        Me.MonsterNameNaLabel.Size = New System.Drawing.Size(27, 12)
-        Me.MonsterNameNaLabel.TabIndex = 8
-        Me.MonsterNameNaLabel.Text = "ナ行"
-        '
-        'MonsterNameTaLabel
-        '
-        Me.MonsterNameTaLabel.AutoSize = True
-        Me.MonsterNameTaLabel.Location = New System.Drawing.Point(6, 154)
-        Me.MonsterNameTaLabel.Name = "MonsterNameTaLabel"
-        Me.MonsterNameTaLabel.Size = New System.Drawing.Size(25, 12)
-        Me.MonsterNameTaLabel.TabIndex = 6
-        Me.MonsterNameTaLabel.Text = "タ行"
-        '
-        'MonsterNameSaLabel
-        '
-        Me.MonsterNameSaLabel.AutoSize = True
-        Me.MonsterNameSaLabel.Location = New System.Drawing.Point(6, 116)
-        Me.MonsterNameSaLabel.Name = "MonsterNameSaLabel"
-        Me.MonsterNameSaLabel.Size = New System.Drawing.Size(27, 12)
-        Me.MonsterNameSaLabel.TabIndex = 4
-        Me.MonsterNameSaLabel.Text = "サ行"
-        '
-        'MonsterNameKaLabel
-        '
-        Me.MonsterNameKaLabel.AutoSize = True
-        Me.MonsterNameKaLabel.Location = New System.Drawing.Point(6, 78)
-        Me.MonsterNameKaLabel.Name = "MonsterNameKaLabel"
-        Me.MonsterNameKaLabel.Size = New System.Drawing.Size(26, 12)
-        Me.MonsterNameKaLabel.TabIndex = 2
-        Me.MonsterNameKaLabel.Text = "カ行"
-        '
-        'MonsterNameAComboBox
-        '
-        Me.MonsterNameAComboBox.FormattingEnabled = True
-        Me.MonsterNameAComboBox.Items.AddRange(New Object() {"アイスエレメンタル", "アイスガーゴイル", "アイネット", "アクアマリンゴーレム", "アヌビス", "アビゴル", "アークデーモン", "アークリッチ", "アースエレメンタル", "悪魔の宝箱", "イエティ", "イエローマミー", "ウィンドエレメンタル", "ウェヌス", "ウォータエレメンタル", "ウォーム", "ウォームキング", "ウォームキング（魔）", "ウォームロード", "ウッドエレメンタル", "ウンディーネ", "エルダーゲイモス", "オーク", "オークメイジ", "オークロード", "オークロード（魔）", "大ムカデ", "オブシディアス"})
-        Me.MonsterNameAComboBox.Location = New System.Drawing.Point(51, 36)
-        Me.MonsterNameAComboBox.Name = "MonsterNameAComboBox"
-        Me.MonsterNameAComboBox.Size = New System.Drawing.Size(129, 20)
-        Me.MonsterNameAComboBox.TabIndex = 1
-        '
-        'MonsterNameALabel
-        '
-        Me.MonsterNameALabel.AutoSize = True
-        Me.MonsterNameALabel.Location = New System.Drawing.Point(6, 40)
-        Me.MonsterNameALabel.Name = "MonsterNameALabel"
-        Me.MonsterNameALabel.Size = New System.Drawing.Size(26, 12)
-        Me.MonsterNameALabel.TabIndex = 0
-        Me.MonsterNameALabel.Text = "ア行"
-        '
-        'TabPageNpc
-        '
-        Me.TabPageNpc.Controls.Add(Me.NpcSaveGroupBox)
-        Me.TabPageNpc.Controls.Add(Me.NpcCornerGroupBox)
-        Me.TabPageNpc.Controls.Add(Me.NpcPoseGroupBox)
-        Me.TabPageNpc.Controls.Add(Me.NpcNameGroupBox)
-        Me.TabPageNpc.Location = New System.Drawing.Point(4, 24)
-        Me.TabPageNpc.Name = "TabPageNpc"
-        Me.TabPageNpc.Size = New System.Drawing.Size(645, 419)
-        Me.TabPageNpc.TabIndex = 2
-        Me.TabPageNpc.Text = "NPC"
-        Me.TabPageNpc.UseVisualStyleBackColor = True
-        '
-        'NpcSaveGroupBox
-        '
-        Me.NpcSaveGroupBox.Controls.Add(Me.NpcSavePanel)
-        Me.NpcSaveGroupBox.Controls.Add(Me.NpcSaveButton)
-        Me.NpcSaveGroupBox.Controls.Add(Me.NpcSaveTextBox)
-        Me.NpcSaveGroupBox.Location = New System.Drawing.Point(427, 5)
-        Me.NpcSaveGroupBox.Name = "NpcSaveGroupBox"
-        Me.NpcSaveGroupBox.Size = New System.Drawing.Size(215, 83)
-        Me.NpcSaveGroupBox.TabIndex = 3
-        Me.NpcSaveGroupBox.TabStop = False
-        Me.NpcSaveGroupBox.Text = "保存"
-        '
-        'NpcSavePanel
-        '
-        Me.NpcSavePanel.Controls.Add(Me.NpcSaveBmpRadioButton)
-        Me.NpcSavePanel.Controls.Add(Me.NpcSavePngRadioButton)
-        Me.NpcSavePanel.Location = New System.Drawing.Point(6, 52)
-        Me.NpcSavePanel.Name = "NpcSavePanel"
-        Me.NpcSavePanel.Size = New System.Drawing.Size(115, 25)
-        Me.NpcSavePanel.TabIndex = 11
-        '
-        'NpcSaveBmpRadioButton
-        '
-        Me.NpcSaveBmpRadioButton.AutoSize = True
-        Me.NpcSaveBmpRadioButton.Checked = True
-        Me.NpcSaveBmpRadioButton.Location = New System.Drawing.Point(3, 3)
-        Me.NpcSaveBmpRadioButton.Name = "NpcSaveBmpRadioButton"
-        Me.NpcSaveBmpRadioButton.Size = New System.Drawing.Size(47, 16)
-        Me.NpcSaveBmpRadioButton.TabIndex = 0
-        Me.NpcSaveBmpRadioButton.TabStop = True
-        Me.NpcSaveBmpRadioButton.Text = "BMP"
-        Me.NpcSaveBmpRadioButton.UseVisualStyleBackColor = True
-        '
-        'NpcSavePngRadioButton
-        '
-        Me.NpcSavePngRadioButton.AutoSize = True
-        Me.NpcSavePngRadioButton.Location = New System.Drawing.Point(58, 3)
-        Me.NpcSavePngRadioButton.Name = "NpcSavePngRadioButton"
-        Me.NpcSavePngRadioButton.Size = New System.Drawing.Size(46, 16)
-        Me.NpcSavePngRadioButton.TabIndex = 1
-        Me.NpcSavePngRadioButton.Text = "PNG"
-        Me.NpcSavePngRadioButton.UseVisualStyleBackColor = True
-        '
-        'NpcSaveButton
-        '
-        Me.NpcSaveButton.Location = New System.Drawing.Point(143, 28)
-        Me.NpcSaveButton.Name = "NpcSaveButton"
-        Me.NpcSaveButton.Size = New System.Drawing.Size(66, 27)
-        Me.NpcSaveButton.TabIndex = 2
-        Me.NpcSaveButton.Text = "撮影"
-        Me.NpcSaveButton.UseVisualStyleBackColor = True
-        '
-        'NpcSaveTextBox
-        '
-        Me.NpcSaveTextBox.Location = New System.Drawing.Point(6, 32)
-        Me.NpcSaveTextBox.Name = "NpcSaveTextBox"
-        Me.NpcSaveTextBox.Size = New System.Drawing.Size(131, 19)
-        Me.NpcSaveTextBox.TabIndex = 0
-        '
-        'NpcCornerGroupBox
-        '
-        Me.NpcCornerGroupBox.Controls.Add(Me.NpcCornerRightRadioButton)
-        Me.NpcCornerGroupBox.Controls.Add(Me.NpcCornerBottomRadioButton)
-        Me.NpcCornerGroupBox.Controls.Add(Me.NpcCornerTopRadioButton)
-        Me.NpcCornerGroupBox.Controls.Add(Me.NpcCornerLeftRadioButton)
-        Me.NpcCornerGroupBox.Location = New System.Drawing.Point(334, 5)
-        Me.NpcCornerGroupBox.Name = "NpcCornerGroupBox"
-        Me.NpcCornerGroupBox.Size = New System.Drawing.Size(91, 83)
-        Me.NpcCornerGroupBox.TabIndex = 2
-        Me.NpcCornerGroupBox.TabStop = False
-        Me.NpcCornerGroupBox.Text = "方向"
-        '
-        'NpcCornerRightRadioButton
-        '
-        Me.NpcCornerRightRadioButton.Appearance = System.Windows.Forms.Appearance.Button
-        Me.NpcCornerRightRadioButton.Checked = True
-        Me.NpcCornerRightRadioButton.Location = New System.Drawing.Point(46, 46)
-        Me.NpcCornerRightRadioButton.Name = "NpcCornerRightRadioButton"
-        Me.NpcCornerRightRadioButton.Size = New System.Drawing.Size(37, 25)
-        Me.NpcCornerRightRadioButton.TabIndex = 0
-        Me.NpcCornerRightRadioButton.TabStop = True
-        Me.NpcCornerRightRadioButton.Text = "＼"
-        Me.NpcCornerRightRadioButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NpcCornerRightRadioButton.UseVisualStyleBackColor = True
-        '
-        'NpcCornerBottomRadioButton
-        '
-        Me.NpcCornerBottomRadioButton.Appearance = System.Windows.Forms.Appearance.Button
-        Me.NpcCornerBottomRadioButton.Location = New System.Drawing.Point(9, 46)
-        Me.NpcCornerBottomRadioButton.Name = "NpcCornerBottomRadioButton"
-        Me.NpcCornerBottomRadioButton.Size = New System.Drawing.Size(37, 25)
-        Me.NpcCornerBottomRadioButton.TabIndex = 1
-        Me.NpcCornerBottomRadioButton.TabStop = True
-        Me.NpcCornerBottomRadioButton.Text = "／"
-        Me.NpcCornerBottomRadioButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NpcCornerBottomRadioButton.UseVisualStyleBackColor = True
-        '
-        'NpcCornerTopRadioButton
-        '
-        Me.NpcCornerTopRadioButton.Appearance = System.Windows.Forms.Appearance.Button
-        Me.NpcCornerTopRadioButton.Location = New System.Drawing.Point(46, 21)
-        Me.NpcCornerTopRadioButton.Name = "NpcCornerTopRadioButton"
-        Me.NpcCornerTopRadioButton.Size = New System.Drawing.Size(37, 25)
-        Me.NpcCornerTopRadioButton.TabIndex = 3
-        Me.NpcCornerTopRadioButton.TabStop = True
-        Me.NpcCornerTopRadioButton.Text = "／"
-        Me.NpcCornerTopRadioButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NpcCornerTopRadioButton.UseVisualStyleBackColor = True
-        '
-        'NpcCornerLeftRadioButton
-        '
-        Me.NpcCornerLeftRadioButton.Appearance = System.Windows.Forms.Appearance.Button
-        Me.NpcCornerLeftRadioButton.Location = New System.Drawing.Point(9, 21)
-        Me.NpcCornerLeftRadioButton.Name = "NpcCornerLeftRadioButton"
-        Me.NpcCornerLeftRadioButton.Size = New System.Drawing.Size(37, 25)
-        Me.NpcCornerLeftRadioButton.TabIndex = 2
-        Me.NpcCornerLeftRadioButton.TabStop = True
-        Me.NpcCornerLeftRadioButton.Text = "＼"
-        Me.NpcCornerLeftRadioButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NpcCornerLeftRadioButton.UseVisualStyleBackColor = True
-        '
-        'NpcPoseGroupBox
-        '
-        Me.NpcPoseGroupBox.Controls.Add(Me.NpcPoseComboBox)
-        Me.NpcPoseGroupBox.Controls.Add(Me.NpcPoseRadioButton3)
-        Me.NpcPoseGroupBox.Controls.Add(Me.NpcPoseRadioButton2)
-        Me.NpcPoseGroupBox.Controls.Add(Me.NpcPoseRadioButton1)
-        Me.NpcPoseGroupBox.Location = New System.Drawing.Point(195, 5)
-        Me.NpcPoseGroupBox.Name = "NpcPoseGroupBox"
-        Me.NpcPoseGroupBox.Size = New System.Drawing.Size(136, 83)
-        Me.NpcPoseGroupBox.TabIndex = 1
-        Me.NpcPoseGroupBox.TabStop = False
-        Me.NpcPoseGroupBox.Text = "ポーズ"
-        '
-        'NpcPoseComboBox
-        '
-        Me.NpcPoseComboBox.DropDownWidth = 111
-        Me.NpcPoseComboBox.FormattingEnabled = True
-        Me.NpcPoseComboBox.Items.AddRange(New Object() {"歩行・通常", "攻撃・動作", "破壊"})
-        Me.NpcPoseComboBox.Location = New System.Drawing.Point(13, 20)
-        Me.NpcPoseComboBox.Name = "NpcPoseComboBox"
-        Me.NpcPoseComboBox.Size = New System.Drawing.Size(112, 20)
-        Me.NpcPoseComboBox.TabIndex = 0
-        '
-        'NpcPoseRadioButton3
-        '
-        Me.NpcPoseRadioButton3.Appearance = System.Windows.Forms.Appearance.Button
-        Me.NpcPoseRadioButton3.Location = New System.Drawing.Point(87, 48)
-        Me.NpcPoseRadioButton3.Name = "NpcPoseRadioButton3"
-        Me.NpcPoseRadioButton3.Size = New System.Drawing.Size(37, 25)
-        Me.NpcPoseRadioButton3.TabIndex = 3
-        Me.NpcPoseRadioButton3.Text = "3"
-        Me.NpcPoseRadioButton3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NpcPoseRadioButton3.UseVisualStyleBackColor = True
-        '
-        'NpcPoseRadioButton2
-        '
-        Me.NpcPoseRadioButton2.Appearance = System.Windows.Forms.Appearance.Button
-        Me.NpcPoseRadioButton2.Location = New System.Drawing.Point(50, 48)
-        Me.NpcPoseRadioButton2.Name = "NpcPoseRadioButton2"
-        Me.NpcPoseRadioButton2.Size = New System.Drawing.Size(37, 25)
-        Me.NpcPoseRadioButton2.TabIndex = 2
-        Me.NpcPoseRadioButton2.Text = "2"
-        Me.NpcPoseRadioButton2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NpcPoseRadioButton2.UseVisualStyleBackColor = True
-        '
-        'NpcPoseRadioButton1
-        '
-        Me.NpcPoseRadioButton1.Appearance = System.Windows.Forms.Appearance.Button
-        Me.NpcPoseRadioButton1.Checked = True
-        Me.NpcPoseRadioButton1.Location = New System.Drawing.Point(13, 48)
-        Me.NpcPoseRadioButton1.Name = "NpcPoseRadioButton1"
-        Me.NpcPoseRadioButton1.Size = New System.Drawing.Size(37, 25)
-        Me.NpcPoseRadioButton1.TabIndex = 1
-        Me.NpcPoseRadioButton1.TabStop = True
-        Me.NpcPoseRadioButton1.Text = "1"
-        Me.NpcPoseRadioButton1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NpcPoseRadioButton1.UseVisualStyleBackColor = True
-        '
-        'NpcNameGroupBox
-        '
-        Me.NpcNameGroupBox.Controls.Add(Me.NpcNameOtherComboBox)
-        Me.NpcNameGroupBox.Controls.Add(Me.NpcNameInstitutionComboBox)
-        Me.NpcNameGroupBox.Controls.Add(Me.NpcNameFlagComboBox)
-        Me.NpcNameGroupBox.Controls.Add(Me.NpcNameAnotherComboBox)
-        Me.NpcNameGroupBox.Controls.Add(Me.NpcNameGuildMasterComboBox)
-        Me.NpcNameGroupBox.Controls.Add(Me.NpcNameClerkComboBox)
-        Me.NpcNameGroupBox.Controls.Add(Me.NpcNameOtherLabel)
-        Me.NpcNameGroupBox.Controls.Add(Me.NpcNameInstitutionLabel)
-        Me.NpcNameGroupBox.Controls.Add(Me.NpcNameFlagLabel)
-        Me.NpcNameGroupBox.Controls.Add(Me.NpcNameAnotherLabel)
-        Me.NpcNameGroupBox.Controls.Add(Me.NpcNameGuildMasterLabel)
-        Me.NpcNameGroupBox.Controls.Add(Me.NpcNameClerkLabel)
-        Me.NpcNameGroupBox.Location = New System.Drawing.Point(3, 5)
-        Me.NpcNameGroupBox.Name = "NpcNameGroupBox"
-        Me.NpcNameGroupBox.Size = New System.Drawing.Size(186, 413)
-        Me.NpcNameGroupBox.TabIndex = 0
-        Me.NpcNameGroupBox.TabStop = False
-        Me.NpcNameGroupBox.Text = "NPC"
-        '
-        'NpcNameOtherComboBox
-        '
-        Me.NpcNameOtherComboBox.FormattingEnabled = True
-        Me.NpcNameOtherComboBox.Items.AddRange(New Object() {"図書館の本", "洞窟骸骨", "鍛冶台", "機織機", "錬金壷", "クリスマスツリー", "プレゼント", "水晶玉", "祭壇", "カーネリアンの鉱岩石", "カルサイトの鉱岩石", "ターコイズの鉱岩石", "タンザナイトの鉱岩石", "ラピスラズリの鉱岩石", "大型モニター", "ギルドベース表札", "国内3位銅オブジェクト", "国内2位銀オブジェクト", "国内1位金オブジェクト", "全国1位特別オブジェクト（2005）", "カカオの木", "水あめの泉", "全国1位特別オブジェクト（2008）", "全国1位特別オブジェクト（2009）", "全国1位特別オブジェクト（2010）", "全国1位特別オブジェクト（2011）"})
-        Me.NpcNameOtherComboBox.Location = New System.Drawing.Point(51, 226)
-        Me.NpcNameOtherComboBox.Name = "NpcNameOtherComboBox"
-        Me.NpcNameOtherComboBox.Size = New System.Drawing.Size(129, 20)
-        Me.NpcNameOtherComboBox.TabIndex = 11
-        '
-        'NpcNameInstitutionComboBox
-        '
-        Me.NpcNameInstitutionComboBox.FormattingEnabled = True
-        Me.NpcNameInstitutionComboBox.Items.AddRange(New Object() {"掲示板", "地図", "ポスト", "倉庫", "宝箱"})
-        Me.NpcNameInstitutionComboBox.Location = New System.Drawing.Point(51, 150)
-        Me.NpcNameInstitutionComboBox.Name = "NpcNameInstitutionComboBox"
-        Me.NpcNameInstitutionComboBox.Size = New System.Drawing.Size(129, 20)
-        Me.NpcNameInstitutionComboBox.TabIndex = 7
-        '
-        'NpcNameFlagComboBox
-        '
-        Me.NpcNameFlagComboBox.FormattingEnabled = True
-        Me.NpcNameFlagComboBox.Items.AddRange(New Object() {"国家大戦（赤）", "国家大戦（青）", "ベース戦（青）", "ベース戦（赤）"})
-        Me.NpcNameFlagComboBox.Location = New System.Drawing.Point(51, 188)
-        Me.NpcNameFlagComboBox.Name = "NpcNameFlagComboBox"
-        Me.NpcNameFlagComboBox.Size = New System.Drawing.Size(129, 20)
-        Me.NpcNameFlagComboBox.TabIndex = 9
-        '
-        'NpcNameAnotherComboBox
-        '
-        Me.NpcNameAnotherComboBox.FormattingEnabled = True
-        Me.NpcNameAnotherComboBox.Items.AddRange(New Object() {"ガーディアン", "ガーディアン（赤）", "ガーディアン（青）", "兵舎番兵", "役所", "銀行員", "サンタクロース", "審判", "騎士", "侍（赤）", "侍（青）", "神父", "盾交換", "裁縫師ヒヨ", "裁縫師ネコ", "裁縫士ネコ行商中", "裁縫士ヒヨ行商中"})
-        Me.NpcNameAnotherComboBox.Location = New System.Drawing.Point(51, 112)
-        Me.NpcNameAnotherComboBox.Name = "NpcNameAnotherComboBox"
-        Me.NpcNameAnotherComboBox.Size = New System.Drawing.Size(129, 20)
-        Me.NpcNameAnotherComboBox.TabIndex = 5
-        '
-        'NpcNameGuildMasterComboBox
-        '
-        Me.NpcNameGuildMasterComboBox.FormattingEnabled = True
-        Me.NpcNameGuildMasterComboBox.Items.AddRange(New Object() {"盗賊ギルドマスター", "魔法使いギルドマスター", "聖職者ギルドマスター", "戦士ギルドマスター", "剣闘士ギルドマスター", "鍛冶屋ギルドマスター", "バードギルドマスター", "裁縫師ギルドマスター", "錬金術師ギルドマスター"})
-        Me.NpcNameGuildMasterComboBox.Location = New System.Drawing.Point(51, 74)
-        Me.NpcNameGuildMasterComboBox.Name = "NpcNameGuildMasterComboBox"
-        Me.NpcNameGuildMasterComboBox.Size = New System.Drawing.Size(129, 20)
-        Me.NpcNameGuildMasterComboBox.TabIndex = 3
-        '
-        'NpcNameClerkComboBox
-        '
-        Me.NpcNameClerkComboBox.FormattingEnabled = True
-        Me.NpcNameClerkComboBox.Items.AddRange(New Object() {"武器屋", "防具屋", "靴屋", "盾屋", "道具屋", "服屋", "薬屋", "鍛冶屋", "宿屋", "酒場", "ウェイトレス"})
-        Me.NpcNameClerkComboBox.Location = New System.Drawing.Point(51, 36)
-        Me.NpcNameClerkComboBox.Name = "NpcNameClerkComboBox"
-        Me.NpcNameClerkComboBox.Size = New System.Drawing.Size(129, 20)
-        Me.NpcNameClerkComboBox.TabIndex = 1
-        '
-        'NpcNameOtherLabel
-        '
-        Me.NpcNameOtherLabel.AutoSize = True
-        Me.NpcNameOtherLabel.Location = New System.Drawing.Point(6, 230)
-        Me.NpcNameOtherLabel.Name = "NpcNameOtherLabel"
-        Me.NpcNameOtherLabel.Size = New System.Drawing.Size(17, 12)
-        Me.NpcNameOtherLabel.TabIndex = 10
-        Me.NpcNameOtherLabel.Text = "他"
-        '
-        'NpcNameInstitutionLabel
-        '
-        Me.NpcNameInstitutionLabel.AutoSize = True
-        Me.NpcNameInstitutionLabel.Location = New System.Drawing.Point(6, 154)
-        Me.NpcNameInstitutionLabel.Name = "NpcNameInstitutionLabel"
-        Me.NpcNameInstitutionLabel.Size = New System.Drawing.Size(29, 12)
-        Me.NpcNameInstitutionLabel.TabIndex = 6
-        Me.NpcNameInstitutionLabel.Text = "施設"
-        '
-        'NpcNameFlagLabel
-        '
-        Me.NpcNameFlagLabel.AutoSize = True
-        Me.NpcNameFlagLabel.Location = New System.Drawing.Point(6, 192)
-        Me.NpcNameFlagLabel.Name = "NpcNameFlagLabel"
-        Me.NpcNameFlagLabel.Size = New System.Drawing.Size(17, 12)
-        Me.NpcNameFlagLabel.TabIndex = 8
-        Me.NpcNameFlagLabel.Text = "旗"
-        '
-        'NpcNameAnotherLabel
-        '
-        Me.NpcNameAnotherLabel.AutoSize = True
-        Me.NpcNameAnotherLabel.Location = New System.Drawing.Point(6, 116)
-        Me.NpcNameAnotherLabel.Name = "NpcNameAnotherLabel"
-        Me.NpcNameAnotherLabel.Size = New System.Drawing.Size(29, 12)
-        Me.NpcNameAnotherLabel.TabIndex = 4
-        Me.NpcNameAnotherLabel.Text = "他人"
-        '
-        'NpcNameGuildMasterLabel
-        '
-        Me.NpcNameGuildMasterLabel.AutoSize = True
-        Me.NpcNameGuildMasterLabel.Location = New System.Drawing.Point(6, 78)
-        Me.NpcNameGuildMasterLabel.Name = "NpcNameGuildMasterLabel"
-        Me.NpcNameGuildMasterLabel.Size = New System.Drawing.Size(22, 12)
-        Me.NpcNameGuildMasterLabel.TabIndex = 2
-        Me.NpcNameGuildMasterLabel.Text = "GM"
-        '
-        'NpcNameClerkLabel
-        '
-        Me.NpcNameClerkLabel.AutoSize = True
-        Me.NpcNameClerkLabel.Location = New System.Drawing.Point(6, 40)
-        Me.NpcNameClerkLabel.Name = "NpcNameClerkLabel"
-        Me.NpcNameClerkLabel.Size = New System.Drawing.Size(29, 12)
-        Me.NpcNameClerkLabel.TabIndex = 0
-        Me.NpcNameClerkLabel.Text = "店員"
-        '
-        'TabPageEquipment
-        '
-        Me.TabPageEquipment.Controls.Add(Me.EquipmentSaveGroupBox)
-        Me.TabPageEquipment.Controls.Add(Me.EquipmentNameGroupBox)
+        Me.PlayerCornerGroupBox.Controls.Add(Me.PlayerCornerRightRadioButton)
+        Me.PlayerCornerGroupBox.Controls.Add(Me.PlayerCornerBottomRadioButton)
+        Me.PlayerCornerGroupBox.Controls.Add(Me.PlayerCornerTopRadioButton)
+        Me.PlayerCornerGroupBox.Controls.Add(Me.PlayerCornerRadioButtonLeft)
+        Me.PlayerCornerGroupBox.Location = New System.Drawing.Point(334, 5)
+        Me.PlayerCornerGroupBox.Name = "PlayerCornerGroupBox"
+        Me.PlayerCornerGroupBox.Size = New System.Drawing.Size(91, 83)
+        InitializeComponentPart2()
+        InitializeComponentPart3()
+        InitializeComponentPart4()
+        InitializeComponentPart5()
+        InitializeComponentPart6()
     End Sub
+
 End Class
