@@ -1,6 +1,3 @@
-Imports valdevik.Form1
-Imports valdevik.GodiusSpriteManage
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
