@@ -12,7 +12,6 @@ Partial Public Class Form1
         If MonsterName = "" Then Exit Sub
 
         Dim MonsterIDStr As String
-        Dim MonsterID As Integer
         Dim MonsterPose As Integer
         Dim MonsterPose0 As Integer
         Dim i As Integer
@@ -119,7 +118,6 @@ Partial Public Class Form1
         If NpcName = "" Then Exit Sub
 
         Dim NpcIDStr As String
-        Dim NpcID As Integer
         Dim NpcPose As Integer
         Dim NpcPose0 As Integer
         Dim i As Integer

@@ -291,11 +291,7 @@ Partial Public Class Form1
         Dim ReadData() As Byte
         Dim DrawData() As Byte
 
-        Dim i As Integer
-
         Dim ImageNum As Integer
-        Dim ImageOffset(510) As Integer
-        Dim ImageOffsetCnt As Integer
         Dim ImageOffsetMax As Integer
         Dim ImageOffsetIndex As Integer
 
@@ -306,11 +302,9 @@ Partial Public Class Form1
         Dim WidthCnt As Integer     '横の長さカウンタ
 
         Dim SkipLen As Integer      '透過スキップバイト数 
-        Dim ChromaLen As Integer    'クロマチップ長さ
         Dim LengthLen As Integer    'CGチップ長さ
 
         Dim Current As Integer          '現在の処理場所
-        Dim StartPosition As Integer    'クロマチップ&CGチップ開始場所
         Dim HeightCntMax As Byte        'クロマ&レングス設定フラグ発生回数の最大値
 
         Dim InkNum As Byte
@@ -561,11 +555,7 @@ Partial Public Class Form1
         Dim ReadData() As Byte
         Dim DrawData() As Byte
 
-        Dim i As Integer
-
         Dim ImageNum As Integer
-        Dim ImageOffset(510) As Integer
-        Dim ImageOffsetCnt As Integer
         Dim ImageOffsetMax As Integer
         Dim ImageOffsetIndex As Integer
 
@@ -576,17 +566,14 @@ Partial Public Class Form1
         Dim WidthCnt As Integer     '横の長さカウンタ
 
         Dim SkipLen As Integer      '透過スキップバイト数 
-        Dim ChromaLen As Integer    'クロマチップ長さ
         Dim LengthLen As Integer    'CGチップ長さ
 
         Dim Current As Integer          '現在の処理場所
-        Dim StartPosition As Integer    'クロマチップ&CGチップ開始場所
         Dim HeightCntMax As Byte        'クロマ&レングス設定フラグ発生回数の最大値
 
         Dim InkNum As Byte
         Dim InkNumMax As Integer
 
-        Dim BitmapDataIndex As Integer
         Dim BitmapBufferIndex As Integer
 
         Dim StrideSub As Integer
@@ -792,26 +779,16 @@ Partial Public Class Form1
 
         Dim Current1 As Integer
         Dim Current2 As Integer
-        Dim Current3 As Integer
-        Dim Current4 As Integer
 
         Dim WindowHeight As Integer
-        Dim WindowWidth As Integer
         Dim CntSet As Integer
 
         Dim HeightCnt As Integer    'クロマ&レングス設定フラグ発生回数
-        Dim WidthCnt As Integer     '横の長さカウンタ
 
         Dim SkipLen As Integer      '透過スキップバイト数 
-        Dim ChromaLen As Integer    'クロマチップ長さ
         Dim LengthLen As Integer    'CGチップ長さ
 
-        Dim Current As Integer          '現在の処理場所
-        Dim StartPosition As Integer    'クロマチップ&CGチップ開始場所
         Dim HeightCntMax As Byte        'クロマ&レングス設定フラグ発生回数の最大値
-
-        Dim InkNum As Byte
-        Dim InkNumMax As Integer
 
         Dim FileName As String
         Dim SpriteIndex As Integer
@@ -1152,7 +1129,6 @@ Partial Public Class Form1
 
         Dim ProcessingTime As Double
         Dim TempFileName As String
-        Dim TempIndex As Integer
 
         '処理時間計測開始
         Dim Sw As New System.Diagnostics.Stopwatch()
@@ -1316,8 +1292,6 @@ Partial Public Class Form1
     Private Sub BackgroundColorButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
         Handles BackGroundColorLimeButton.Click, BackGroundColorFuchsiaButton.Click, _
                 BackGroundColorWhiteButton.Click, BackGroundColorBlackButton.Click
-
-        Dim BufferName As String
 
         ' 0 selects BgColor; any other value selects the BgImage tile.
         BackgroundType = 0
