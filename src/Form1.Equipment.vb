@@ -40,8 +40,8 @@ Partial Public Class Form1
 
         ' Slot 3 is shared by weapons, shields, armor and shoes, so only the last one shown is
         ' remembered. PreViewFile and PreViewIndex must already hold at least four elements.
-        PreViewFile(3) = SpriteName
-        PreViewIndex(3) = WeaponIndex
+        PreViewFile(TAB_CONTROL_INDEX.EQUIPMENT) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.EQUIPMENT) = WeaponIndex
     End Sub
 
     '*****************************************************
@@ -67,8 +67,8 @@ Partial Public Class Form1
         Next
         SpriteName = InstallPath & "Data\Shields.spr.NCS"
         GodiusCollectionMain(SpriteName, ShieldIndex)
-        PreViewFile(3) = SpriteName
-        PreViewIndex(3) = ShieldIndex
+        PreViewFile(TAB_CONTROL_INDEX.EQUIPMENT) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.EQUIPMENT) = ShieldIndex
 
     End Sub
 
@@ -123,8 +123,8 @@ Partial Public Class Form1
         SpriteName = InstallPath & "Data\Armor" & ColorFile & SpriteExtension
         GodiusCollectionMain(SpriteName, ArmorIndex)
 
-        PreViewFile(3) = SpriteName
-        PreViewIndex(3) = ArmorIndex
+        PreViewFile(TAB_CONTROL_INDEX.EQUIPMENT) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.EQUIPMENT) = ArmorIndex
 
     End Sub
 
@@ -174,8 +174,8 @@ Partial Public Class Form1
         SpriteName = InstallPath & "Data\Shoes" & ColorFile & SpriteExtension
         GodiusCollectionMain(SpriteName, ShoesIndex)
 
-        PreViewFile(3) = SpriteName
-        PreViewIndex(3) = ShoesIndex
+        PreViewFile(TAB_CONTROL_INDEX.EQUIPMENT) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.EQUIPMENT) = ShoesIndex
 
     End Sub
 

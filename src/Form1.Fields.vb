@@ -18,26 +18,26 @@ Partial Public Class Form1
     ''' <summary>
     ''' プレビュー用ファイル名配列です
     ''' </summary>
-    Dim PreViewFile(12) As String
+    Dim PreViewFile(TAB_CONTROL_INDEX.OTHER) As String
     ''' <summary>
     ''' プレビュー用インデックスデータ配列です
     ''' </summary>
-    Dim PreViewIndex(12) As Integer
+    Dim PreViewIndex(TAB_CONTROL_INDEX.OTHER) As Integer
 
     ''' <summary>
     ''' プレビュー用オブジェクト名配列です
     ''' </summary>
-    Dim PreSelectSenderObjectName(12) As String
+    Dim PreSelectSenderObjectName(TAB_CONTROL_INDEX.OTHER) As String
 
     ''' <summary>
     ''' INI読み込み用切り替えフラグ配列です
     ''' </summary>
-    Dim FormLoadInitFlag(12) As Boolean
+    Dim FormLoadInitFlag(TAB_CONTROL_INDEX.OTHER) As Boolean
 
     ''' <summary>
     ''' プレビュー用錬金フラグ配列です
     ''' </summary>
-    Dim PreViewAlchemyFlag(12) As Boolean
+    Dim PreViewAlchemyFlag(TAB_CONTROL_INDEX.OTHER) As Boolean
 
 
     ''' <summary>

@@ -201,7 +201,7 @@ Partial Public Class Form1
         PlayerGenderMaleRadioButton.Checked = True
 
         ' This is set only after every control above has its initial value.
-        FormLoadInitFlag(0) = True
+        FormLoadInitFlag(TAB_CONTROL_INDEX.PLAYER) = True
 
     End Sub
 

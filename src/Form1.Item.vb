@@ -148,14 +148,14 @@ Partial Public Class Form1
         If ItemType = 0 Then
             GodiusCollectionMain(SpriteName, ItemIndex)
 
-            PreViewFile(4) = SpriteName
-            PreViewIndex(4) = ItemIndex
+            PreViewFile(TAB_CONTROL_INDEX.ITEM) = SpriteName
+            PreViewIndex(TAB_CONTROL_INDEX.ITEM) = ItemIndex
         Else
 
             GodiusCollectionMainAlchemy(SpriteName, ItemIndex)
 
-            PreViewFile(4) = SpriteName
-            PreViewIndex(4) = ItemIndex
+            PreViewFile(TAB_CONTROL_INDEX.ITEM) = SpriteName
+            PreViewIndex(TAB_CONTROL_INDEX.ITEM) = ItemIndex
         End If
 
     End Sub
@@ -219,8 +219,8 @@ Partial Public Class Form1
 
         GodiusCollectionMain(SpriteName, ItemIndex)
 
-        PreViewFile(4) = SpriteName
-        PreViewIndex(4) = ItemIndex
+        PreViewFile(TAB_CONTROL_INDEX.ITEM) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.ITEM) = ItemIndex
 
     End Sub
 
@@ -325,8 +325,8 @@ Partial Public Class Form1
 
         GodiusCollectionMain(SpriteName, ItemIndex)
 
-        PreViewFile(4) = SpriteName
-        PreViewIndex(4) = ItemIndex
+        PreViewFile(TAB_CONTROL_INDEX.ITEM) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.ITEM) = ItemIndex
 
     End Sub
 
@@ -442,8 +442,8 @@ Partial Public Class Form1
 
         GodiusCollectionMain(SpriteName, ItemIndex)
 
-        PreViewFile(4) = SpriteName
-        PreViewIndex(4) = ItemIndex
+        PreViewFile(TAB_CONTROL_INDEX.ITEM) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.ITEM) = ItemIndex
 
     End Sub
 
@@ -544,8 +544,8 @@ Partial Public Class Form1
 
         GodiusCollectionMain(SpriteName, ItemIndex)
 
-        PreViewFile(4) = SpriteName
-        PreViewIndex(4) = ItemIndex
+        PreViewFile(TAB_CONTROL_INDEX.ITEM) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.ITEM) = ItemIndex
 
     End Sub
 
@@ -671,8 +671,8 @@ Partial Public Class Form1
 
         GodiusCollectionMain(SpriteName, ItemIndex)
 
-        PreViewFile(4) = SpriteName
-        PreViewIndex(4) = ItemIndex
+        PreViewFile(TAB_CONTROL_INDEX.ITEM) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.ITEM) = ItemIndex
 
     End Sub
 
@@ -922,8 +922,8 @@ Partial Public Class Form1
         SpriteName = InstallPath & "Data\" & ItemCast & SpriteExtension
         GodiusCollectionMain(SpriteName, ItemIndex)
 
-        PreViewFile(4) = SpriteName
-        PreViewIndex(4) = ItemIndex
+        PreViewFile(TAB_CONTROL_INDEX.ITEM) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.ITEM) = ItemIndex
 
     End Sub
 

@@ -278,8 +278,8 @@ Partial Public Class Form1
         GodiusCollectionMain(SpriteName, intColIndex)
         ' The stored preview always mirrors what was just passed for display, so the two stay in
         ' step.
-        PreViewFile(4) = SpriteName
-        PreViewIndex(4) = intColIndex
+        PreViewFile(TAB_CONTROL_INDEX.ITEM) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.ITEM) = intColIndex
     End Sub
 
     ''' <summary>
@@ -411,8 +411,8 @@ Partial Public Class Form1
         ' The file name is fixed here, so SpriteExtension has no effect on this lookup.
         SpriteName = InstallPath + "Data\eventitem.spr.NCS"
         GodiusCollectionMain(SpriteName, intColIndex)
-        PreViewFile(4) = SpriteName
-        PreViewIndex(4) = intColIndex
+        PreViewFile(TAB_CONTROL_INDEX.ITEM) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.ITEM) = intColIndex
     End Sub
 
 End Class

@@ -117,7 +117,7 @@ Partial Public Class Form1
         ' A changed file resets the counter to "1/1" (MaxIndex is still 0 here). With a maximum of
         ' 0, both a +1 and a -1 step wrap to 0, so a newly chosen file always opens on its first
         ' frame. The real frame count replaces the "/1" only after drawing.
-        If SpriteName <> PreViewFile(8) Then
+        If SpriteName <> PreViewFile(TAB_CONTROL_INDEX.MAGIC) Then
             'フレームフィールドをクリアするプログラムを入れる。以降のフレームフィールドＣ並びも！
             SetFrameTextBoxIndex(MagicFrameTextBox, 0, MaxIndex)
         End If
@@ -138,8 +138,8 @@ Partial Public Class Form1
 
         ' Only the last file is kept. Switching to another option and back counts as a new file
         ' and restarts at frame 1.
-        PreViewFile(8) = SpriteName
-        PreViewIndex(8) = Index
+        PreViewFile(TAB_CONTROL_INDEX.MAGIC) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.MAGIC) = Index
 
 
     End Sub
@@ -266,8 +266,8 @@ Partial Public Class Form1
         Next
         SpriteName = InstallPath & "Data\JopSkill.spr.NCS"
         Call GodiusCollectionMain(SpriteName, SkillLevel)
-        PreViewFile(11) = SpriteName
-        PreViewIndex(11) = SkillLevel
+        PreViewFile(TAB_CONTROL_INDEX.SKILL) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.SKILL) = SkillLevel
     End Sub
     Public Sub GetSkillMagicFire()
         Dim IndexMax As Integer
@@ -298,8 +298,8 @@ Partial Public Class Form1
         ' uses 3. The row number is the frame within that file.
         SpriteName = InstallPath & "Data\MagicSkill0.spr.NCS"
         Call GodiusCollectionMain(SpriteName, SkillLevel)
-        PreViewFile(11) = SpriteName
-        PreViewIndex(11) = SkillLevel
+        PreViewFile(TAB_CONTROL_INDEX.SKILL) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.SKILL) = SkillLevel
     End Sub
     Public Sub GetSkillMagicIce()
         Dim IndexMax As Integer
@@ -328,8 +328,8 @@ Partial Public Class Form1
 
         SpriteName = InstallPath & "Data\MagicSkill1.spr.NCS"
         Call GodiusCollectionMain(SpriteName, SkillLevel)
-        PreViewFile(11) = SpriteName
-        PreViewIndex(11) = SkillLevel
+        PreViewFile(TAB_CONTROL_INDEX.SKILL) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.SKILL) = SkillLevel
     End Sub
     Public Sub GetSkillMagicSupport()
         Dim IndexMax As Integer
@@ -358,8 +358,8 @@ Partial Public Class Form1
 
         SpriteName = InstallPath & "Data\MagicSkill2.spr.NCS"
         Call GodiusCollectionMain(SpriteName, SkillLevel)
-        PreViewFile(11) = SpriteName
-        PreViewIndex(11) = SkillLevel
+        PreViewFile(TAB_CONTROL_INDEX.SKILL) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.SKILL) = SkillLevel
     End Sub
     Public Sub GetSkillMagicHoly()
         Dim IndexMax As Integer
@@ -390,8 +390,8 @@ Partial Public Class Form1
         Next
         SpriteName = InstallPath & "Data\MagicSkill3.spr.NCS"
         Call GodiusCollectionMain(SpriteName, SkillLevel)
-        PreViewFile(11) = SpriteName
-        PreViewIndex(11) = SkillLevel
+        PreViewFile(TAB_CONTROL_INDEX.SKILL) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.SKILL) = SkillLevel
     End Sub
     Public Sub GetSkillSong()
         Dim IndexMax As Integer
@@ -422,8 +422,8 @@ Partial Public Class Form1
         ' This table also lists ギルドの歌, which the song tab's table does not.
         SpriteName = InstallPath & "Data\songSkill.spr.NCS"
         Call GodiusCollectionMain(SpriteName, SkillLevel)
-        PreViewFile(11) = SpriteName
-        PreViewIndex(11) = SkillLevel
+        PreViewFile(TAB_CONTROL_INDEX.SKILL) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.SKILL) = SkillLevel
     End Sub
 
 #Region "音楽家タブ"
@@ -467,7 +467,7 @@ Partial Public Class Form1
 
         ' FrameIndexMax is still 0 here, so a new file resets to "1/1" and starts on frame 0, as
         ' on the magic tab.
-        If SpriteName <> PreViewFile(9) Then
+        If SpriteName <> PreViewFile(TAB_CONTROL_INDEX.SONG) Then
             'フレームフィールドをクリアするプログラムを入れる。以降のフレームフィールドＣ並びも！
             SetFrameTextBoxIndex(SongFrameTextBox, 0, FrameIndexMax)
         End If
@@ -484,8 +484,8 @@ Partial Public Class Form1
         FrameIndexMax = ImageIndexMax - 1
         SetFrameTextBoxIndex(SongFrameTextBox, Index, FrameIndexMax)
 
-        PreViewFile(9) = SpriteName
-        PreViewIndex(9) = Index
+        PreViewFile(TAB_CONTROL_INDEX.SONG) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.SONG) = Index
     End Sub
 #End Region
 
@@ -522,7 +522,7 @@ Partial Public Class Form1
 
         SpriteName = InstallPath & "Char\TRAP" & TrapFileAddition & SpriteExtension
 
-        If SpriteName <> PreViewFile(10) Then
+        If SpriteName <> PreViewFile(TAB_CONTROL_INDEX.TRAP) Then
             'フレームフィールドをクリアするプログラムを入れる。以降のフレームフィールドＣ並びも！
             SetFrameTextBoxIndex(TrapFrameTextBox, 0, FrameIndexMax)
         End If
@@ -539,8 +539,8 @@ Partial Public Class Form1
         FrameIndexMax = ImageIndexMax - 1
         SetFrameTextBoxIndex(TrapFrameTextBox, Index, FrameIndexMax)
 
-        PreViewFile(10) = SpriteName
-        PreViewIndex(10) = Index
+        PreViewFile(TAB_CONTROL_INDEX.TRAP) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.TRAP) = Index
     End Sub
 #End Region
 
@@ -556,12 +556,12 @@ Partial Public Class Form1
                 Call GetOtherEffect(IndexIncrement)
                 ' This is recorded after the draw, so slot 12 changes only if GetOtherEffect
                 ' returns normally.
-                PreSelectSenderObjectName(12) = SenderName
+                PreSelectSenderObjectName(TAB_CONTROL_INDEX.OTHER) = SenderName
             Case OtherNameMouseCursorComboBox.Name
                 OtherFrameGroupBox.Visible = True
                 OtherName = OtherNameMouseCursorComboBox.SelectedItem.ToString
                 Call GetOtherMouseCursor(IndexIncrement)
-                PreSelectSenderObjectName(12) = SenderName
+                PreSelectSenderObjectName(TAB_CONTROL_INDEX.OTHER) = SenderName
             Case OtherNameDropItemComboBox.Name
                 OtherFrameGroupBox.Visible = False
                 OtherName = OtherNameDropItemComboBox.SelectedItem.ToString

@@ -135,9 +135,9 @@ Partial Public Class Form1
         ' Slot 6 of the preview arrays is only overwritten when GodiusCollectionMain returns True;
         ' otherwise the earlier entry stays.
         If GodiusCollectionMain(SpriteName, 0) = True Then
-            PreViewFile(6) = SpriteName
+            PreViewFile(TAB_CONTROL_INDEX.MAP) = SpriteName
             ' Position 0 is the start of the file.
-            PreViewIndex(6) = 0
+            PreViewIndex(TAB_CONTROL_INDEX.MAP) = 0
         End If
     End Sub
 
@@ -146,8 +146,8 @@ Partial Public Class Form1
         If Index < 0 Then Exit Sub
         SpriteName = InstallPath + "Data\" + GuildMarkNameListBox.Items(Index).ToString + SpriteExtension
         If GodiusCollectionMain(SpriteName, 0) = True Then
-            PreViewFile(5) = SpriteName
-            PreViewIndex(5) = 0
+            PreViewFile(TAB_CONTROL_INDEX.GUILDMARK) = SpriteName
+            PreViewIndex(TAB_CONTROL_INDEX.GUILDMARK) = 0
         End If
     End Sub
 

@@ -8,7 +8,7 @@ Partial Public Class Form1
     ''' </summary>
     Public Sub GetMonster()
 
-        If FormLoadInitFlag(1) = False Then Exit Sub
+        If FormLoadInitFlag(TAB_CONTROL_INDEX.MONSTER) = False Then Exit Sub
         If MonsterName = "" Then Exit Sub
 
         Dim MonsterIDStr As String
@@ -72,8 +72,8 @@ Partial Public Class Form1
                 MonsterIDStr = core2(i, 1).ToString
                 SpriteName = InstallPath & "Char\" & MonsterIDStr & SpriteExtension
                 GodiusCollectionMain(SpriteName, MonsterPose0)
-                PreViewFile(1) = SpriteName
-                PreViewIndex(1) = MonsterPose0
+                PreViewFile(TAB_CONTROL_INDEX.MONSTER) = SpriteName
+                PreViewIndex(TAB_CONTROL_INDEX.MONSTER) = MonsterPose0
                 Exit Sub
             End If
         Next i
@@ -104,8 +104,8 @@ Partial Public Class Form1
         ' Char\mon00401 plus the extension.
         SpriteName = InstallPath & "Char\mon" & MonsterIDStr & SpriteExtension
         GodiusCollectionMain(SpriteName, MonsterPose0)
-        PreViewFile(1) = SpriteName
-        PreViewIndex(1) = MonsterPose0
+        PreViewFile(TAB_CONTROL_INDEX.MONSTER) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.MONSTER) = MonsterPose0
 
     End Sub
 
@@ -114,7 +114,7 @@ Partial Public Class Form1
     ''' </summary>
     Public Sub GetNpc()
 
-        If FormLoadInitFlag(2) = False Then Exit Sub
+        If FormLoadInitFlag(TAB_CONTROL_INDEX.NPC) = False Then Exit Sub
         If NpcName = "" Then Exit Sub
 
         Dim NpcIDStr As String
@@ -196,8 +196,8 @@ Partial Public Class Form1
         If (NpcName = "カカオの木") OrElse (NpcName = "水あめの泉") Then NpcPose0 = 0
 
         GodiusCollectionMain(SpriteName, NpcPose0)
-        PreViewFile(2) = SpriteName
-        PreViewIndex(2) = NpcPose0
+        PreViewFile(TAB_CONTROL_INDEX.NPC) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.NPC) = NpcPose0
 
     End Sub
 
@@ -208,7 +208,7 @@ Partial Public Class Form1
     ''' </summary>
     Public Sub GetEquipment(ByVal SenderName As String)
 
-        If FormLoadInitFlag(3) = False Then Exit Sub
+        If FormLoadInitFlag(TAB_CONTROL_INDEX.EQUIPMENT) = False Then Exit Sub
 
         Select Case SenderName
             Case EquipmentNameWeaponComboBox.Name

@@ -101,7 +101,7 @@ Partial Public Class Form1
         SpriteName = InstallPath & "Data\" & SpriteFileName & SpriteExtension
 
         '前回のスプライトファイル名とスプライト画像枚数を異なる場合
-        If SpriteName <> PreViewFile(12) Then
+        If SpriteName <> PreViewFile(TAB_CONTROL_INDEX.OTHER) Then
             ' On a new file the box is reset to frame 0, so the read below does not carry over a
             ' frame number from the previous sprite. The max passed here is still the local's
             ' default of 0.
@@ -123,8 +123,8 @@ Partial Public Class Form1
         SetFrameTextBoxIndex(OtherFrameTextBox, OtherFrameTextBoxIndex, OtherFrameTextBoxIndexMax)
         ' Slot 12 is the Other tab. TabControl1_SelectedIndexChanged draws this file and frame
         ' again when the tab is shown.
-        PreViewFile(12) = SpriteName
-        PreViewIndex(12) = OtherFrameTextBoxIndex
+        PreViewFile(TAB_CONTROL_INDEX.OTHER) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.OTHER) = OtherFrameTextBoxIndex
 
         Return Return_Buffer
     End Function
@@ -176,7 +176,7 @@ Partial Public Class Form1
         ' cursor keeps the table value.
         If OtherName <> "カーソル" Then
             '前回のスプライトファイル名とスプライト画像枚数を異なる場合
-            If SpriteName <> PreViewFile(12) Then
+            If SpriteName <> PreViewFile(TAB_CONTROL_INDEX.OTHER) Then
                 SetFrameTextBoxIndex(OtherFrameTextBox, 0, OtherFrameTextBoxIndexMax)
             End If
             '現在設定されているフレームテキストボックス値を取得し現在のインデックスとスプライトファイルの最大フレーム数を取得
@@ -194,8 +194,8 @@ Partial Public Class Form1
             OtherFrameTextBoxIndexMax = ImageIndexMax - 1
             SetFrameTextBoxIndex(OtherFrameTextBox, SpriteIndex, OtherFrameTextBoxIndexMax)
         End If
-        PreViewFile(12) = SpriteName
-        PreViewIndex(12) = SpriteIndex
+        PreViewFile(TAB_CONTROL_INDEX.OTHER) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.OTHER) = SpriteIndex
 
         Return Return_Buffer
     End Function
@@ -239,8 +239,8 @@ Partial Public Class Form1
         ' name with no match draws frame 0.
         SpriteName = InstallPath & "Data\PlayMenuJ8x6.spr.NCS"
         GodiusCollectionMain(SpriteName, SpriteIndex)
-        PreViewFile(12) = SpriteName
-        PreViewIndex(12) = SpriteIndex
+        PreViewFile(TAB_CONTROL_INDEX.OTHER) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.OTHER) = SpriteIndex
 
     End Sub
 
@@ -289,8 +289,8 @@ Partial Public Class Form1
         Next DropItemIndex
         SpriteName = InstallPath & "Data\" & SpriteFileName & SpriteExtension
         GodiusCollectionMain(SpriteName, SpriteIndex)
-        PreViewFile(12) = SpriteName
-        PreViewIndex(12) = SpriteIndex
+        PreViewFile(TAB_CONTROL_INDEX.OTHER) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.OTHER) = SpriteIndex
 
     End Sub
 
@@ -310,10 +310,10 @@ Partial Public Class Form1
 
         'テンポラリコントロールにデータ値格納
         Select Case Index
-            Case 0
+            Case TAB_CONTROL_INDEX.PLAYER
                 GetPlayerMain()
 
-            Case 1
+            Case TAB_CONTROL_INDEX.MONSTER
                 ' An empty slot means the tab has not drawn anything yet. Setting a default
                 ' selection raises that control's change event, which draws it. Otherwise the
                 ' stored file and frame are drawn again directly.
@@ -327,7 +327,7 @@ Partial Public Class Form1
                     GodiusCollectionMain(PreViewFile(Index), PreViewIndex(Index))
                 End If
 
-            Case 2
+            Case TAB_CONTROL_INDEX.NPC
                 If PreViewFile(Index) = "" Then
                     NpcNameAnotherComboBox.SelectedItem = "ガーディアン"
                     FormLoadInitFlag(Index) = True
@@ -336,7 +336,7 @@ Partial Public Class Form1
                     GodiusCollectionMain(PreViewFile(Index), PreViewIndex(Index))
                 End If
 
-            Case 3
+            Case TAB_CONTROL_INDEX.EQUIPMENT
                 If PreViewFile(Index) = "" Then
                     EquipmentNameShieldComboBox.SelectedIndex = 0
                     EquipmentNameArmorComboBox.SelectedIndex = 0
@@ -351,7 +351,7 @@ Partial Public Class Form1
                     GodiusCollectionMain(PreViewFile(Index), PreViewIndex(Index))
                 End If
 
-            Case 4
+            Case TAB_CONTROL_INDEX.ITEM
                 If PreViewFile(Index) = "" Then
                     ItemNameMedicineComboBox.SelectedItem = "解毒薬"
                 ElseIf PreViewAlchemyFlag(TabControl1.SelectedIndex) Then
@@ -360,21 +360,21 @@ Partial Public Class Form1
                     GodiusCollectionMain(PreViewFile(Index), PreViewIndex(Index))
                 End If
 
-            Case 5
+            Case TAB_CONTROL_INDEX.GUILDMARK
                 If PreViewFile(Index) = "" Then
                     GuildMarkNameListBox.SelectedItem = "GBY"
                 Else
                     GodiusCollectionMain(PreViewFile(Index), PreViewIndex(Index))
                 End If
 
-            Case 6
+            Case TAB_CONTROL_INDEX.MAP
                 If PreViewFile(Index) = "" Then
                     MapNamePlantComboBox.SelectedItem = "草１"
                 Else
                     GodiusCollectionMain(PreViewFile(Index), PreViewIndex(Index))
                 End If
 
-            Case 7
+            Case TAB_CONTROL_INDEX.OBJ
                 If PreViewFile(Index) = "" Then
                     'オブジェクト一覧に１件もない場合は処理を行わない
                     If ObjectNameListBox.Items.Count > 0 Then
@@ -388,35 +388,35 @@ Partial Public Class Form1
                 ' This runs on both branches, so the list takes focus whenever this tab is shown.
                 ObjectNameListBox.Focus()
 
-            Case 8
+            Case TAB_CONTROL_INDEX.MAGIC
                 If PreViewFile(Index) = "" Then
                     MagicNameFireComboBox.SelectedItem = "ファイアミサイル"
                 Else
                     GodiusCollectionMain(PreViewFile(Index), PreViewIndex(Index))
                 End If
 
-            Case 9
+            Case TAB_CONTROL_INDEX.SONG
                 If PreViewFile(Index) = "" Then
                     SongNameComboBox.SelectedItem = "勇気の歌"
                 Else
                     GodiusCollectionMain(PreViewFile(Index), PreViewIndex(Index))
                 End If
 
-            Case 10
+            Case TAB_CONTROL_INDEX.TRAP
                 If PreViewFile(Index) = "" Then
                     TrapNameComboBox.SelectedItem = "竹やり"
                 Else
                     GodiusCollectionMain(PreViewFile(Index), PreViewIndex(Index))
                 End If
 
-            Case 11
+            Case TAB_CONTROL_INDEX.SKILL
                 If PreViewFile(Index) = "" Then
                     SkillNameJobComboBox.SelectedItem = "剣"
                 Else
                     GodiusCollectionMain(PreViewFile(Index), PreViewIndex(Index))
                 End If
 
-            Case 12
+            Case TAB_CONTROL_INDEX.OTHER
                 If PreViewFile(Index) = "" Then
                     OtherNameEffectComboBox.SelectedItem = "クリティカル"
                 Else
@@ -579,7 +579,7 @@ Partial Public Class Form1
             ' kept in PreSelectSenderObjectName(12).
             Case OtherFrameLeftArrowButton.Name
                 'その他コントロールー別テンポラリコントロールに取得
-                SenderObjectName = PreSelectSenderObjectName(12)
+                SenderObjectName = PreSelectSenderObjectName(TAB_CONTROL_INDEX.OTHER)
                 'グループボックスの種類ー別・処理を実行
                 GetOther(SenderObjectName, -1)
         End Select
@@ -602,7 +602,7 @@ Partial Public Class Form1
             ' from the button.
             Case OtherFrameRightArrowButton.Name
                 'その他コントロールー別テンポラリコントロールに取得
-                SenderObjectName = PreSelectSenderObjectName(12)
+                SenderObjectName = PreSelectSenderObjectName(TAB_CONTROL_INDEX.OTHER)
                 'グループボックスの種類ー別・処理を実行
                 GetOther(SenderObjectName, 1)
         End Select
@@ -666,31 +666,31 @@ Partial Public Class Form1
         '対象タブーコントロールー別に処理を実施。
         FileName = ""
         Select Case Index
-            Case 0
+            Case TAB_CONTROL_INDEX.PLAYER
                 FileName = PlayerSaveTextBox.Text
-            Case 1
+            Case TAB_CONTROL_INDEX.MONSTER
                 FileName = MonsterSaveTextBox.Text
-            Case 2
+            Case TAB_CONTROL_INDEX.NPC
                 FileName = NpcSaveTextBox.Text
-            Case 3
+            Case TAB_CONTROL_INDEX.EQUIPMENT
                 FileName = EquipmentSaveTextBox.Text
-            Case 4
+            Case TAB_CONTROL_INDEX.ITEM
                 FileName = ItemSaveTextBox.Text
-            Case 5
+            Case TAB_CONTROL_INDEX.GUILDMARK
                 FileName = GuildMarkSaveTextBox.Text
-            Case 6
+            Case TAB_CONTROL_INDEX.MAP
                 FileName = MapSaveTextBox.Text
-            Case 7
+            Case TAB_CONTROL_INDEX.OBJ
                 FileName = ObjectSaveTextBox.Text
-            Case 8
+            Case TAB_CONTROL_INDEX.MAGIC
                 FileName = MagicSaveTextBox.Text
-            Case 9
+            Case TAB_CONTROL_INDEX.SONG
                 FileName = SongSaveTextBox.Text
-            Case 10
+            Case TAB_CONTROL_INDEX.TRAP
                 FileName = TrapSaveTextBox.Text
-            Case 11
+            Case TAB_CONTROL_INDEX.SKILL
                 FileName = SkillSaveTextBox.Text
-            Case 12
+            Case TAB_CONTROL_INDEX.OTHER
                 FileName = OtherSaveTextBox.Text
         End Select
         Return FileName

@@ -13,31 +13,31 @@ Partial Public Class Form1
     Public Function GetSaveFileExtension(ByVal Index As Integer) As String
         Dim BmpRadioButtonChecked As Boolean = False
         Select Case Index
-            Case 0
+            Case TAB_CONTROL_INDEX.PLAYER
                 BmpRadioButtonChecked = PlayerSaveBmpRadioButton.Checked
-            Case 1
+            Case TAB_CONTROL_INDEX.MONSTER
                 BmpRadioButtonChecked = MonsterSaveBmpRadioButton.Checked
-            Case 2
+            Case TAB_CONTROL_INDEX.NPC
                 BmpRadioButtonChecked = NpcSaveBmpRadioButton.Checked
-            Case 3
+            Case TAB_CONTROL_INDEX.EQUIPMENT
                 BmpRadioButtonChecked = EquipmentSaveBmpRadioButton.Checked
-            Case 4
+            Case TAB_CONTROL_INDEX.ITEM
                 BmpRadioButtonChecked = ItemSaveBmpRadioButton.Checked
-            Case 5
+            Case TAB_CONTROL_INDEX.GUILDMARK
                 BmpRadioButtonChecked = GuildMarkSaveBmpRadioButton.Checked
-            Case 6
+            Case TAB_CONTROL_INDEX.MAP
                 BmpRadioButtonChecked = MapSaveBmpRadioButton.Checked
-            Case 7
+            Case TAB_CONTROL_INDEX.OBJ
                 BmpRadioButtonChecked = ObjectSaveBmpRadioButton.Checked
-            Case 8
+            Case TAB_CONTROL_INDEX.MAGIC
                 BmpRadioButtonChecked = MagicSaveBmpRadioButton.Checked
-            Case 9
+            Case TAB_CONTROL_INDEX.SONG
                 BmpRadioButtonChecked = SongSaveBmpRadioButton.Checked
-            Case 10
+            Case TAB_CONTROL_INDEX.TRAP
                 BmpRadioButtonChecked = TrapSaveBmpRadioButton.Checked
-            Case 11
+            Case TAB_CONTROL_INDEX.SKILL
                 BmpRadioButtonChecked = SkillSaveBmpRadioButton.Checked
-            Case 12
+            Case TAB_CONTROL_INDEX.OTHER
                 BmpRadioButtonChecked = OtherSaveBmpRadioButton.Checked
         End Select
 
@@ -78,31 +78,31 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub SaveTextBox_LostFocus(sender As Object, e As EventArgs) Handles PlayerSaveTextBox.LostFocus, MonsterSaveTextBox.LostFocus, NpcSaveTextBox.LostFocus, EquipmentSaveTextBox.LostFocus, ItemSaveTextBox.LostFocus, GuildMarkSaveTextBox.LostFocus, MapSaveTextBox.LostFocus, ObjectSaveTextBox.LostFocus, MagicSaveTextBox.LostFocus, SongSaveTextBox.LostFocus, TrapSaveTextBox.LostFocus, SkillSaveTextBox.LostFocus, OtherSaveTextBox.LostFocus
         Select Case TabControl1.SelectedIndex
-            Case 0
+            Case TAB_CONTROL_INDEX.PLAYER
                 SaveFileTextBoxText = PlayerSaveTextBox.Text
-            Case 1
+            Case TAB_CONTROL_INDEX.MONSTER
                 SaveFileTextBoxText = MonsterSaveTextBox.Text
-            Case 2
+            Case TAB_CONTROL_INDEX.NPC
                 SaveFileTextBoxText = NpcSaveTextBox.Text
-            Case 3
+            Case TAB_CONTROL_INDEX.EQUIPMENT
                 SaveFileTextBoxText = EquipmentSaveTextBox.Text
-            Case 4
+            Case TAB_CONTROL_INDEX.ITEM
                 SaveFileTextBoxText = ItemSaveTextBox.Text
-            Case 5
+            Case TAB_CONTROL_INDEX.GUILDMARK
                 SaveFileTextBoxText = GuildMarkSaveTextBox.Text
-            Case 6
+            Case TAB_CONTROL_INDEX.MAP
                 SaveFileTextBoxText = MapSaveTextBox.Text
-            Case 7
+            Case TAB_CONTROL_INDEX.OBJ
                 SaveFileTextBoxText = ObjectSaveTextBox.Text
-            Case 8
+            Case TAB_CONTROL_INDEX.MAGIC
                 SaveFileTextBoxText = MagicSaveTextBox.Text
-            Case 9
+            Case TAB_CONTROL_INDEX.SONG
                 SaveFileTextBoxText = SongSaveTextBox.Text
-            Case 10
+            Case TAB_CONTROL_INDEX.TRAP
                 SaveFileTextBoxText = TrapSaveTextBox.Text
-            Case 11
+            Case TAB_CONTROL_INDEX.SKILL
                 SaveFileTextBoxText = SkillSaveTextBox.Text
-            Case 12
+            Case TAB_CONTROL_INDEX.OTHER
                 SaveFileTextBoxText = OtherSaveTextBox.Text
         End Select
     End Sub
@@ -113,31 +113,31 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub SaveBmpRadioButton_LostFocus(sender As Object, e As EventArgs) Handles PlayerSaveBmpRadioButton.LostFocus, PlayerSavePngRadioButton.LostFocus, MonsterSaveBmpRadioButton.LostFocus, MonsterSavePngRadioButton.LostFocus, NpcSaveBmpRadioButton.LostFocus, NpcSavePngRadioButton.LostFocus, EquipmentSaveBmpRadioButton.LostFocus, EquipmentSavePngRadioButton.LostFocus, ItemSaveBmpRadioButton.LostFocus, ItemSavePngRadioButton.LostFocus, GuildMarkSaveBmpRadioButton.LostFocus, GuildMarkSavePngRadioButton.LostFocus, MapSaveBmpRadioButton.LostFocus, MapSavePngRadioButton.LostFocus, ObjectSaveBmpRadioButton.LostFocus, ObjectSavePngRadioButton.LostFocus, MagicSaveBmpRadioButton.LostFocus, MagicSavePngRadioButton.LostFocus, SongSaveBmpRadioButton.LostFocus, SongSavePngRadioButton.LostFocus, TrapSaveBmpRadioButton.LostFocus, TrapSavePngRadioButton.LostFocus, SkillSaveBmpRadioButton.LostFocus, SkillSavePngRadioButton.LostFocus, OtherSaveBmpRadioButton.LostFocus, OtherSavePngRadioButton.LostFocus
         Select Case TabControl1.SelectedIndex
-            Case 0
+            Case TAB_CONTROL_INDEX.PLAYER
                 SaveBmpRadioButtonChecked = PlayerSaveBmpRadioButton.Checked
-            Case 1
+            Case TAB_CONTROL_INDEX.MONSTER
                 SaveBmpRadioButtonChecked = MonsterSaveBmpRadioButton.Checked
-            Case 2
+            Case TAB_CONTROL_INDEX.NPC
                 SaveBmpRadioButtonChecked = NpcSaveBmpRadioButton.Checked
-            Case 3
+            Case TAB_CONTROL_INDEX.EQUIPMENT
                 SaveBmpRadioButtonChecked = EquipmentSaveBmpRadioButton.Checked
-            Case 4
+            Case TAB_CONTROL_INDEX.ITEM
                 SaveBmpRadioButtonChecked = ItemSaveBmpRadioButton.Checked
-            Case 5
+            Case TAB_CONTROL_INDEX.GUILDMARK
                 SaveBmpRadioButtonChecked = GuildMarkSaveBmpRadioButton.Checked
-            Case 6
+            Case TAB_CONTROL_INDEX.MAP
                 SaveBmpRadioButtonChecked = MapSaveBmpRadioButton.Checked
-            Case 7
+            Case TAB_CONTROL_INDEX.OBJ
                 SaveBmpRadioButtonChecked = ObjectSaveBmpRadioButton.Checked
-            Case 8
+            Case TAB_CONTROL_INDEX.MAGIC
                 SaveBmpRadioButtonChecked = MagicSaveBmpRadioButton.Checked
-            Case 9
+            Case TAB_CONTROL_INDEX.SONG
                 SaveBmpRadioButtonChecked = SongSaveBmpRadioButton.Checked
-            Case 10
+            Case TAB_CONTROL_INDEX.TRAP
                 SaveBmpRadioButtonChecked = TrapSaveBmpRadioButton.Checked
-            Case 11
+            Case TAB_CONTROL_INDEX.SKILL
                 SaveBmpRadioButtonChecked = SkillSaveBmpRadioButton.Checked
-            Case 12
+            Case TAB_CONTROL_INDEX.OTHER
                 SaveBmpRadioButtonChecked = OtherSaveBmpRadioButton.Checked
         End Select
     End Sub
@@ -178,7 +178,7 @@ Partial Public Class Form1
     Public Sub GetPlayerMain()
         ' Every control change wired below calls this. It does nothing until FormLoadInitFlag(0)
         ' is set, so values set while the form starts up draw nothing.
-        If FormLoadInitFlag(0) = False Then
+        If FormLoadInitFlag(TAB_CONTROL_INDEX.PLAYER) = False Then
             Exit Sub
         End If
 

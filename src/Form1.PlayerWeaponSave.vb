@@ -517,7 +517,7 @@ Partial Public Class Form1
 
         PlayerSub = New SpriteInf
 
-        If TabControl1.SelectedIndex = 0 Then
+        If TabControl1.SelectedIndex = TAB_CONTROL_INDEX.PLAYER Then
             PlayerGender = GetPlayerSubGender()
             PlayerOrder = GetPlayerSubOrder()
             PlayerCorner = GetPlayerSubCorner()
@@ -580,7 +580,7 @@ Partial Public Class Form1
         ReDim rgbValues(ByteCount - 1)
 
 
-        If TabControl1.SelectedIndex = 0 Then
+        If TabControl1.SelectedIndex = TAB_CONTROL_INDEX.PLAYER Then
             If BackgroundType = 0 Then
                 SetBackgroundColor(PlayerSub.Width, PlayerSub.Height, rgbValues, bmData.Stride)
             Else

@@ -73,8 +73,8 @@ Partial Public Class Form1
         ' This runs only after GodiusCollectionMain returns, so if that call throws, the slot
         ' keeps the previous item. Rings and necklaces share slot 3, so the last piece of
         ' equipment chosen replaces the other.
-        PreViewFile(3) = SpriteName
-        PreViewIndex(3) = SpriteIndex
+        PreViewFile(TAB_CONTROL_INDEX.EQUIPMENT) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.EQUIPMENT) = SpriteIndex
 
     End Sub
 
@@ -121,8 +121,8 @@ Partial Public Class Form1
         Next
         SpriteName = InstallPath & "Data\eitem.spr.NCS"
         GodiusCollectionMain(SpriteName, SpriteIndex)
-        PreViewFile(3) = SpriteName
-        PreViewIndex(3) = SpriteIndex
+        PreViewFile(TAB_CONTROL_INDEX.EQUIPMENT) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.EQUIPMENT) = SpriteIndex
     End Sub
 
     '以下のGetItem〜処理はバッグ　コンボによって使用スプライトが異なる
@@ -202,8 +202,8 @@ Partial Public Class Form1
 
         ' This is stored after the picture is shown, so a failing GodiusCollectionMain leaves slot
         ' 4 unchanged.
-        PreViewFile(4) = SpriteName
-        PreViewIndex(4) = SpriteIndex
+        PreViewFile(TAB_CONTROL_INDEX.ITEM) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.ITEM) = SpriteIndex
     End Sub
 
 End Class

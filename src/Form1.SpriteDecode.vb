@@ -371,7 +371,7 @@ Partial Public Class Form1
                 If InkNum = 0 Then
 
                     'タブが初期表示状態以外の場合の処理
-                    If Not TabControl1.SelectedIndex = 0 Then
+                    If Not TabControl1.SelectedIndex = TAB_CONTROL_INDEX.PLAYER Then
 
                         '背景画像セット
                         If BackgroundType = 1 Then
@@ -440,7 +440,7 @@ Partial Public Class Form1
                         SkipLen = ByteToShort(ReadData, Current, Current)
 
                         'クロマキータブの処理
-                        If TabControl1.SelectedIndex = 0 Then
+                        If TabControl1.SelectedIndex = TAB_CONTROL_INDEX.PLAYER Then
 
                             'クロマキータブの場合X座標をカウントアップして以降の処理は行わない
                             WidthCnt += SkipLen
@@ -1113,7 +1113,7 @@ Partial Public Class Form1
     Private Sub PictureBox1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox1.Paint
 
         ' Nothing is drawn until FormLoadInitFlag(0) is set.
-        If Not FormLoadInitFlag(0) Then Exit Sub
+        If Not FormLoadInitFlag(TAB_CONTROL_INDEX.PLAYER) Then Exit Sub
 
         Dim SpriteInf As SpriteInf
 
@@ -1139,7 +1139,7 @@ Partial Public Class Form1
         'プレービューボタン押下時の処理(起動時もプレビューボタン押下時と同じ動き)
 
         'プレビュー元がキャラクタ画像タブの場合
-        If TabControl1.SelectedIndex = 0 Then
+        If TabControl1.SelectedIndex = TAB_CONTROL_INDEX.PLAYER Then
 
             Dim Gender As Integer
             Dim Corner As Integer
@@ -1220,7 +1220,7 @@ Partial Public Class Form1
         '上記で何のタブを描画するか分岐しているので、それに準じて処理を行う。
 
         'キャラクタ画像可生成の場合
-        If TabControl1.SelectedIndex = 0 Then
+        If TabControl1.SelectedIndex = TAB_CONTROL_INDEX.PLAYER Then
 
             If BackgroundType = 0 Then
 
@@ -1300,7 +1300,7 @@ Partial Public Class Form1
         BgColor = CType(sender, Button).BackColor
 
         'キャラクタ画像生成の場合
-        If TabControl1.SelectedIndex = 0 Then
+        If TabControl1.SelectedIndex = TAB_CONTROL_INDEX.PLAYER Then
 
             ' Redraws at once through the same path this tab last used.
             Call GetPlayerMain()
@@ -1407,7 +1407,7 @@ Partial Public Class Form1
         Loop
 
         'キャラクタ画像生成の場合
-        If TabControl1.SelectedIndex = 0 Then
+        If TabControl1.SelectedIndex = TAB_CONTROL_INDEX.PLAYER Then
 
             Call GetPlayerMain()
 
@@ -1458,7 +1458,7 @@ Partial Public Class Form1
         SpriteName = FileName
 
         ' Choosing a different file resets the frame box to 0 before it is read.
-        If Not SpriteName = PreViewFile(7) Then
+        If Not SpriteName = PreViewFile(TAB_CONTROL_INDEX.OBJ) Then
             Call SetFrameTextBoxIndex(ObjectFrameTextBox, 0, MaxIndex)
         End If
 
@@ -1488,8 +1488,8 @@ Partial Public Class Form1
 
         ' Slot 7 of the per-tab preview arrays, which Paint and the background buttons read by tab
         ' index.
-        PreViewFile(7) = SpriteName
-        PreViewIndex(7) = ImageIndex
+        PreViewFile(TAB_CONTROL_INDEX.OBJ) = SpriteName
+        PreViewIndex(TAB_CONTROL_INDEX.OBJ) = ImageIndex
 
     End Sub
 
