@@ -16,18 +16,18 @@ Partial Public Class Form1
     ''' matching poses.
     ''' </summary>
     Public Function GetPlayerWeaponFile(ByVal SelectedItem As String, ByVal Gender As Integer, ByRef SayaFileName As String) As String
-        Dim Layer As Integer
+        Dim FileHex As Integer
         Dim i As Integer
-        Dim k As Integer
-        Dim WeaponCode As String
-        Dim ShieldCode As Integer
-        Dim TwoHandWeaponCount As Integer
+        Dim SayaFileHex As Integer
+        Dim WeaponFile As String
+        Dim Pose As Integer
+        Dim AttributeFlag As Integer
         Dim MotionWeaponFlag As Integer
-        Dim DataMax As Integer
-        Dim WeaponMax As Integer
+        Dim WeaponTypeItemIndexMax As Integer
+        Dim AttributeTypeItemIndexMax As Integer
 
 
-        Dim Data(,) As Object = {{"なし", CInt(&HFF)}, _
+        Dim WeaponTypeItem(,) As Object = {{"なし", CInt(&HFF)}, _
                                  {"ダガー", CInt(&H0)}, _
                                  {"ショートソード", CInt(&H1)}, _
                                  {"レイピア", CInt(&H2)}, _
@@ -165,33 +165,33 @@ Partial Public Class Form1
                                  {"ムラマサ(聖)", CInt(&H411)}}
         ' Length of a two-dimensional array counts every cell, so with two columns it halves to
         ' the row count, less one for the last index.
-        DataMax = Data.Length \ 2 - 1
+        WeaponTypeItemIndexMax = WeaponTypeItem.Length \ 2 - 1
 
 
         ' Attribute names mapped to codes that replace the pose index in the low byte.
-        Dim Weapon(,) As Object = {{"なし", CInt(&HFF)}, _
+        Dim AttributeTypeItem(,) As Object = {{"なし", CInt(&HFF)}, _
                                    {"氷", CInt(&H8)}, _
                                    {"炎", CInt(&H9)}, _
                                    {"援護", CInt(&H10)}, _
                                    {"聖", CInt(&H11)}}
-        WeaponMax = Weapon.Length \ 2 - 1
+        AttributeTypeItemIndexMax = AttributeTypeItem.Length \ 2 - 1
 
         MotionWeaponFlag = 0
-        TwoHandWeaponCount = 0
+        AttributeFlag = 0
         ' Cleared first, so callers get "" whenever no sheath file applies, including the "なし"
         ' return.
         SayaFileName = ""
 
         If Gender = 1 Then
             ' Bit 24 marks the second gender. For any other gender value the bit stays clear.
-            Layer = &H1000000
+            FileHex = &H1000000
         End If
 
         '順番大丈夫だよね
-        For i = 0 To DataMax
-            ' The first name that matches wins. If nothing matches, Layer keeps only the gender
+        For i = 0 To WeaponTypeItemIndexMax
+            ' The first name that matches wins. If nothing matches, FileHex keeps only the gender
             ' bit and a file name is still built.
-            If Data(i, 0).ToString = SelectedItem Then
+            If WeaponTypeItem(i, 0).ToString = SelectedItem Then
                 If SelectedItem <> "ゲイモスクロー" AndAlso _
                 SelectedItem <> "ンゴールファング" AndAlso _
                 SelectedItem <> "クラウンロッド" AndAlso _
@@ -236,80 +236,80 @@ Partial Public Class Form1
                 SelectedItem <> "ムラマサ(聖)" Then
                     ' Most items put their code in bits 16 and up. Example: ショートソード (&H1) gives
                     ' 0x10000.
-                    Layer = Layer Or (CInt(Data(i, 1)) << 16)
+                    FileHex = FileHex Or (CInt(WeaponTypeItem(i, 1)) << 16)
                 Else
                     ' The items listed above put their code 12 bits up instead. Example: ゲイモスクロー,
                     ' also &H1, gives 0x1000, so it does not land on the same value as ショートソード.
-                    Layer = Layer Or (CInt(Data(i, 1)) << 12)
+                    FileHex = FileHex Or (CInt(WeaponTypeItem(i, 1)) << 12)
                 End If
                 Exit For
             End If
         Next
 
-        ' Checked after the loop, so for "なし" the Layer just built is thrown away and the empty
+        ' Checked after the loop, so for "なし" the FileHex just built is thrown away and the empty
         ' string means no weapon file.
         If SelectedItem = "なし" Then
             Return ""
         End If
 
-        ShieldCode = PlayerPoseComboBox.SelectedIndex
-        Select Case ShieldCode
+        Pose = PlayerPoseComboBox.SelectedIndex
+        Select Case Pose
             Case 8
                 ' Pose index 8 adds 0x100 only for the weapons CheckMotionWeapon lists.
                 MotionWeaponFlag = CheckMotionWeapon(SelectedItem)
                 If MotionWeaponFlag = 1 Then
-                    Layer = Layer Or 256
+                    FileHex = FileHex Or 256
                 Else
-                    Layer = Layer Or 0
+                    FileHex = FileHex Or 0
                 End If
             Case Else
-                If ShieldCode >= 1 AndAlso ShieldCode <= 3 Then
+                If Pose >= 1 AndAlso Pose <= 3 Then
                     ' Only pose indices 1 to 3 read the attribute box, and they need an item
                     ' selected there, or ToString fails on Nothing. With "なし", the pose index
                     ' itself stays as the code.
-                    For i = 0 To WeaponMax
-                        If Weapon(i, 0).ToString = PlayerTwoHandAttributeComboBox.SelectedItem.ToString Then
+                    For i = 0 To AttributeTypeItemIndexMax
+                        If AttributeTypeItem(i, 0).ToString = PlayerTwoHandAttributeComboBox.SelectedItem.ToString Then
                             If PlayerTwoHandAttributeComboBox.SelectedItem.ToString = "なし" Then
                                 Exit For
                             Else
-                                ShieldCode = CInt(Weapon(i, 1))
-                                TwoHandWeaponCount = 1
+                                Pose = CInt(AttributeTypeItem(i, 1))
+                                AttributeFlag = 1
                                 Exit For
                             End If
                         End If
                     Next
                 End If
                 ' Holds either the raw pose index or the attribute code that replaced it. If
-                ' SelectedIndex is -1, Or sets every bit of Layer.
-                Layer = Layer Or ShieldCode
+                ' SelectedIndex is -1, Or sets every bit of FileHex.
+                FileHex = FileHex Or Pose
         End Select
 
 
         ' Seven lowercase hex digits with leading zeros. Example: female, ショートソード, pose index 2,
         ' no attribute gives 0x1010002, so "1010002". A male with the same choices gives
         ' "0010002".
-        WeaponCode = Layer.ToString("x7")
+        WeaponFile = FileHex.ToString("x7")
         ' InstallPath is joined with no separator, so it must end with a backslash.
-        WeaponCode = InstallPath + "Char\" + "W" + WeaponCode + SpriteExtension
+        WeaponFile = InstallPath + "Char\" + "W" + WeaponFile + SpriteExtension
 
         If SelectedItem = "ムラマサ" OrElse _
             SelectedItem = "ムラマサ(炎)" OrElse _
             SelectedItem = "ムラマサ(氷)" OrElse _
             SelectedItem = "ムラマサ(聖)" Then
-            ' ShieldCode is 2 only when pose index 2 was chosen with no attribute, because an
-            ' attribute replaces it with 8 or more. TwoHandWeaponCount covers poses 1 to 3 with an
+            ' Pose is 2 only when pose index 2 was chosen with no attribute, because an
+            ' attribute replaces it with 8 or more. AttributeFlag covers poses 1 to 3 with an
             ' attribute.
-            If ShieldCode = 2 OrElse TwoHandWeaponCount = 1 Then
+            If Pose = 2 OrElse AttributeFlag = 1 Then
                 ' And binds tighter than Or, so this clears the low byte (the pose or attribute
-                ' code) and puts 0x100 there. Example: female, ムラマサ, pose index 2 gives Layer
-                ' 0x1081002, so k is 0x1081100 and the sheath file is W1081100.
-                k = Layer And CInt(&HFFFFF00) Or CInt(&H100)
-                SayaFileName = k.ToString("x7")
+                ' code) and puts 0x100 there. Example: female, ムラマサ, pose index 2 gives FileHex
+                ' 0x1081002, so SayaFileHex is 0x1081100 and the sheath file is W1081100.
+                SayaFileHex = FileHex And CInt(&HFFFFF00) Or CInt(&H100)
+                SayaFileName = SayaFileHex.ToString("x7")
                 SayaFileName = InstallPath + "Char\" + "W" + SayaFileName + SpriteExtension
             End If
         End If
 
-        Return WeaponCode
+        Return WeaponFile
 
     End Function
 
@@ -349,14 +349,14 @@ Partial Public Class Form1
     Public Function GetPlayerDrawLayer() As Integer
 
         Dim i As Integer
-        Dim j As Integer
-        Dim k As Integer
+        Dim Corner As Integer
+        Dim Order As Integer
         Dim FistFlag As Integer
         Dim FistMax As Integer
         Dim TailFlag As Integer
         Dim TailMax As Integer
         Dim Gender As Integer
-        Dim TailShieldFlag As Integer
+        Dim Pose As Integer
         Dim TwoHandWeapon As String
         Dim TwoHandShield As String
 
@@ -407,24 +407,24 @@ Partial Public Class Form1
 
         ' If none of the three facing radios is checked, the facing is 3.
         If PlayerCornerTopRadioButton.Checked = True Then
-            j = 0
+            Corner = 0
         ElseIf PlayerCornerRightRadioButton.Checked = True Then
-            j = 1
+            Corner = 1
         ElseIf PlayerCornerBottomRadioButton.Checked = True Then
-            j = 2
+            Corner = 2
         Else
-            j = 3
+            Corner = 3
         End If
 
         If PlayerPoseRadioButton1.Checked = True Then
-            k = 0
+            Order = 0
         ElseIf PlayerPoseRadioButton2.Checked = True Then
-            k = 1
+            Order = 1
         Else
-            k = 2
+            Order = 2
         End If
 
-        TailShieldFlag = PlayerPoseComboBox.SelectedIndex
+        Pose = PlayerPoseComboBox.SelectedIndex
 
         If TwoHandWeapon = "ムラマサ" OrElse _
             TwoHandWeapon = "ムラマサ(炎)" OrElse _
@@ -432,9 +432,9 @@ Partial Public Class Form1
             TwoHandWeapon = "ムラマサ(聖)" Then
             ' For ムラマサ, pose indices 0, 6, 7 and 8 are settled here, before the gender rules: 2
             ' when facing right or bottom, 1 otherwise. Other indices fall through.
-            Select Case TailShieldFlag
+            Select Case Pose
                 Case 0, 6, 7, 8
-                    If (j = 1 OrElse j = 2) Then
+                    If (Corner = 1 OrElse Corner = 2) Then
                         Return 2
                     Else
                         Return 1
@@ -445,12 +445,12 @@ Partial Public Class Form1
         ' Within each gender, every check returns 1, so their order does not change the result.
         ' Whatever none of them catches gets 2.
         If Gender = 1 Then
-            If TailShieldFlag = 4 OrElse TailShieldFlag = 5 Then
-                If j <> 0 AndAlso j <> 3 Then
+            If Pose = 4 OrElse Pose = 5 Then
+                If Corner <> 0 AndAlso Corner <> 3 Then
                     Return 1
                 End If
             End If
-            If TailShieldFlag = 0 OrElse (6 <= TailShieldFlag AndAlso TailShieldFlag <= 8) Then
+            If Pose = 0 OrElse (6 <= Pose AndAlso Pose <= 8) Then
                 Return 1
             End If
             If FistFlag = 1 Then
@@ -458,35 +458,35 @@ Partial Public Class Form1
             End If
             ' Pose index 1 returns 1 unless a tail shield is held, the first pose radio is checked
             ' and the facing is right or bottom. That case falls through to the later checks.
-            If TailFlag = 0 OrElse k <> 0 OrElse j = 0 OrElse j = 3 Then
-                If TailShieldFlag = 1 Then
+            If TailFlag = 0 OrElse Order <> 0 OrElse Corner = 0 OrElse Corner = 3 Then
+                If Pose = 1 Then
                     Return 1
                 End If
             End If
 
-            If TailShieldFlag = 2 Then
+            If Pose = 2 Then
                 Return 1
             End If
 
-            If TailShieldFlag = 3 Then
-                If j <> 0 AndAlso j <> 3 Then
+            If Pose = 3 Then
+                If Corner <> 0 AndAlso Corner <> 3 Then
                     Return 1
                 End If
             End If
 
         ElseIf Gender = 0 Then
-            If TailShieldFlag = 2 Then
-                If j = 1 OrElse j = 2 Then
+            If Pose = 2 Then
+                If Corner = 1 OrElse Corner = 2 Then
                     Return 1
                 End If
             End If
 
-            If TailShieldFlag = 3 Then
+            If Pose = 3 Then
                 Return 1
             End If
 
-            If TailShieldFlag = 4 OrElse TailShieldFlag = 5 Then
-                If j = 1 OrElse j = 2 Then
+            If Pose = 4 OrElse Pose = 5 Then
+                If Corner = 1 OrElse Corner = 2 Then
                     Return 1
                 End If
             End If
@@ -508,12 +508,12 @@ Partial Public Class Form1
         Dim ptr As System.IntPtr
         Dim rgbValues() As Byte
         Dim GetSpriteResult As Boolean
-        Dim GodiusColor As String
+        Dim SaveFileExtension As String
         Dim PlayerSub As SpriteInf
         Dim PlayerSubNum As Integer
-        Dim PlayerCardNameFile As String
+        Dim PlayerHairFile As String
         Dim WeaponMotionFlag As Integer
-        Dim PlayerShieldCode As Integer
+        Dim PlayerPose As Integer
 
         PlayerSub = New SpriteInf
 
@@ -524,17 +524,17 @@ Partial Public Class Form1
 
             ' Three frames per facing. Example: corner 2, order 1 gives frame 7.
             PlayerSubNum = PlayerCorner * 3 + PlayerOrder
-            PlayerShieldCode = PlayerPoseComboBox.SelectedIndex
+            PlayerPose = PlayerPoseComboBox.SelectedIndex
             WeaponMotionFlag = CheckMotionWeapon(PlayerTwoHandWeaponComboBox.SelectedItem.ToString)
 
             ' Pose index 8 always uses the first frame of the facing.
-            If PlayerShieldCode = 8 Then
+            If PlayerPose = 8 Then
                 PlayerSubNum = PlayerCorner * 3
             End If
 
             ' The hair label must hold an integer, or Integer.Parse throws.
-            PlayerCardNameFile = GetPlayerHairFile(Integer.Parse(PlayerHairStyleLabel.Text), PlayerGender)
-            GetSpriteResult = GetSpriteInf(PlayerCardNameFile, PlayerSubNum, PlayerSub)
+            PlayerHairFile = GetPlayerHairFile(Integer.Parse(PlayerHairStyleLabel.Text), PlayerGender)
+            GetSpriteResult = GetSpriteInf(PlayerHairFile, PlayerSubNum, PlayerSub)
         Else
             GetSpriteResult = GetSpriteInf(PreViewFile(TabControlIndex), _
                                                         PreViewIndex(TabControlIndex), PlayerSub)
@@ -621,10 +621,10 @@ Partial Public Class Form1
         Grp.DrawImage(Bmp, 0, 0)
 
 
-        GodiusColor = GetSaveFileExtension(TabControlIndex)
+        SaveFileExtension = GetSaveFileExtension(TabControlIndex)
 
         ' Only an exact ".bmp" saves as BMP. Any other extension saves as PNG.
-        If GodiusColor = ".bmp" Then
+        If SaveFileExtension = ".bmp" Then
             PictureBoxImage.Save(BmpName, System.Drawing.Imaging.ImageFormat.Bmp)
         Else
             PictureBoxImage.Save(BmpName, System.Drawing.Imaging.ImageFormat.Png)
