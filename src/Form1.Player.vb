@@ -197,7 +197,7 @@ Partial Public Class Form1
         Dim Hairstyle As String
         Dim Result As Boolean
         Pose2handed = CheckMotionWeapon(PlayerTwoHandWeaponComboBox.SelectedItem.ToString())  '持つ右手位置が変わると手の位置もかわるニコ
-        If Pose = 8 Then
+        If Pose = POSE_INDEX.MOTION Then
             ' This must match the choice in GetPlayerSub, so that the hair sprite used for sizing
             ' is the same one that gets drawn.
             SpriteNum = Corner * 3 '炎と震斬りは向き３種類だけニコ
@@ -290,7 +290,7 @@ Partial Public Class Form1
         ShieldSpriteNum = SpriteNum
         Pose = PlayerPoseComboBox.SelectedIndex
         Pose2handed = CheckMotionWeapon(PlayerTwoHandWeaponComboBox.SelectedItem.ToString())  '持つ右手位置が変わると手の位置もかわるニコ
-        If Pose = 8 Then
+        If Pose = POSE_INDEX.MOTION Then
             ' With Pose2handed = 1 only SpriteNum drops to three directions. The weapon keeps
             ' Corner * 3 + Order while body, hair, legs and shield use Corner * 3. Otherwise both
             ' numbers drop.
@@ -457,7 +457,7 @@ Partial Public Class Form1
         BodyTypeItem(74, 0) = "モール源氏の鎧" : BodyTypeItem(74, 1) = &H74 + &H0
         BodyTypeItem(75, 0) = "モールカイザークロス" : BodyTypeItem(75, 1) = &H75 + &H0
 
-        If Gender = 1 Then '女性
+        If Gender = GENDER_NUM.FEMALE Then '女性
             FileHex = &H1000000
         Else '男性
             '何もしないニコ
@@ -486,7 +486,7 @@ Partial Public Class Form1
         Pose = PlayerPoseComboBox.SelectedIndex
         ' Pose 8 leaves the low byte 0, so it loads the same file number as pose 0. It differs
         ' only in the sprite number chosen by the callers.
-        If Pose = 8 Then
+        If Pose = POSE_INDEX.MOTION Then
         Else
             FileHex = FileHex Or Pose
         End If
@@ -508,7 +508,7 @@ Partial Public Class Form1
         Dim HairFile As String
         Dim Pose As Integer
 
-        If Gender = 1 Then '女性
+        If Gender = GENDER_NUM.FEMALE Then '女性
             FileHex = &H1000000
         Else '男性
         End If
@@ -520,7 +520,7 @@ Partial Public Class Form1
         FileHex = FileHex Or (SelectedIndex << 16)
         FileHex = FileHex Or (PlayerHairColorComboBox.SelectedIndex << 8)
         Pose = PlayerPoseComboBox.SelectedIndex
-        If Pose = 8 Then
+        If Pose = POSE_INDEX.MOTION Then
         Else
             FileHex = FileHex Or Pose
         End If
@@ -563,7 +563,7 @@ Partial Public Class Form1
         LegTypeItem(21, 0) = "疾風草履" : LegTypeItem(21, 1) = &H20 + &H0
         LegTypeItem(22, 0) = "バロンシューズ" : LegTypeItem(22, 1) = &H21 + &H0
 
-        If Gender = 1 Then '女性
+        If Gender = GENDER_NUM.FEMALE Then '女性
             FileHex = &H1000000
         Else '男性
             '何もしないニコ
@@ -589,7 +589,7 @@ Partial Public Class Form1
 
 
         Pose = PlayerPoseComboBox.SelectedIndex
-        If Pose = 8 Then
+        If Pose = POSE_INDEX.MOTION Then
         Else
             FileHex = FileHex Or Pose
         End If
@@ -631,7 +631,7 @@ Partial Public Class Form1
         ShieldTypeItem(17, 0) = "ドリームガーダー" : ShieldTypeItem(17, 1) = &H16 + &H0
         ShieldTypeItem(18, 0) = "サクラシールド" : ShieldTypeItem(18, 1) = &H17 + &H0
 
-        If Gender = 1 Then            ' female
+        If Gender = GENDER_NUM.FEMALE Then            ' female
             FileHex = &H1000000
         Else
         End If
@@ -651,7 +651,7 @@ Partial Public Class Form1
             Return ShieldFile
         End If
         Pose = PlayerPoseComboBox.SelectedIndex
-        If Pose = 8 Then
+        If Pose = POSE_INDEX.MOTION Then
         Else
             FileHex = FileHex Or Pose
         End If

@@ -170,10 +170,10 @@ Partial Public Class Form1
 
         ' Attribute names mapped to codes that replace the pose index in the low byte.
         Dim AttributeTypeItem(,) As Object = {{"なし", CInt(&HFF)}, _
-                                   {"氷", CInt(&H8)}, _
-                                   {"炎", CInt(&H9)}, _
-                                   {"援護", CInt(&H10)}, _
-                                   {"聖", CInt(&H11)}}
+                                   {"氷", POSE_INDEX.ATTRIBUTE_ICE}, _
+                                   {"炎", POSE_INDEX.ATTRIBUTE_FIRE}, _
+                                   {"援護", POSE_INDEX.ATTRIBUTE_SUPPORT}, _
+                                   {"聖", POSE_INDEX.ATTRIBUTE_HOLY}}
         AttributeTypeItemIndexMax = AttributeTypeItem.Length \ 2 - 1
 
         MotionWeaponFlag = 0
@@ -182,7 +182,7 @@ Partial Public Class Form1
         ' return.
         SayaFileName = ""
 
-        If Gender = 1 Then
+        If Gender = GENDER_NUM.FEMALE Then
             ' Bit 24 marks the second gender. For any other gender value the bit stays clear.
             FileHex = &H1000000
         End If
@@ -254,7 +254,7 @@ Partial Public Class Form1
 
         Pose = PlayerPoseComboBox.SelectedIndex
         Select Case Pose
-            Case 8
+            Case POSE_INDEX.MOTION
                 ' Pose index 8 adds 0x100 only for the weapons CheckMotionWeapon lists.
                 MotionWeaponFlag = CheckMotionWeapon(SelectedItem)
                 If MotionWeaponFlag = 1 Then
@@ -263,7 +263,7 @@ Partial Public Class Form1
                     FileHex = FileHex Or 0
                 End If
             Case Else
-                If Pose >= 1 AndAlso Pose <= 3 Then
+                If Pose >= POSE_INDEX.ONE_HAND AndAlso Pose <= POSE_INDEX.LANCE Then
                     ' Only pose indices 1 to 3 read the attribute box, and they need an item
                     ' selected there, or ToString fails on Nothing. With "なし", the pose index
                     ' itself stays as the code.
@@ -299,7 +299,7 @@ Partial Public Class Form1
             ' Pose is 2 only when pose index 2 was chosen with no attribute, because an
             ' attribute replaces it with 8 or more. AttributeFlag covers poses 1 to 3 with an
             ' attribute.
-            If Pose = 2 OrElse AttributeFlag = 1 Then
+            If Pose = POSE_INDEX.TWO_HAND OrElse AttributeFlag = 1 Then
                 ' And binds tighter than Or, so this clears the low byte (the pose or attribute
                 ' code) and puts 0x100 there. Example: female, ムラマサ, pose index 2 gives FileHex
                 ' 0x1081002, so SayaFileHex is 0x1081100 and the sheath file is W1081100.
@@ -377,9 +377,9 @@ Partial Public Class Form1
 
         TailFlag = 0
         If PlayerGenderMaleRadioButton.Checked = True Then
-            Gender = 0
+            Gender = GENDER_NUM.MALE
         Else
-            Gender = 1
+            Gender = GENDER_NUM.FEMALE
         End If
 
         TwoHandWeapon = PlayerTwoHandWeaponComboBox.SelectedItem.ToString()
@@ -389,7 +389,7 @@ Partial Public Class Form1
                 FistFlag = 1
                 ' A male with a fist-type weapon returns 0 before the shield, facing or ムラマサ
                 ' checks run. A female only gets the flag here and goes on.
-                If Gender = 0 Then
+                If Gender = GENDER_NUM.MALE Then
                     Return 0
                 End If
             End If
@@ -399,7 +399,7 @@ Partial Public Class Form1
         For i = 0 To TailMax
             If TwoHandShield = TailList(i) Then
                 TailFlag = 1
-                If Gender = 0 Then
+                If Gender = GENDER_NUM.MALE Then
                     Exit For
                 End If
             End If
@@ -407,13 +407,13 @@ Partial Public Class Form1
 
         ' If none of the three facing radios is checked, the facing is 3.
         If PlayerCornerTopRadioButton.Checked = True Then
-            Corner = 0
+            Corner = CORNER_NUM.TOP
         ElseIf PlayerCornerRightRadioButton.Checked = True Then
-            Corner = 1
+            Corner = CORNER_NUM.RIGHT
         ElseIf PlayerCornerBottomRadioButton.Checked = True Then
-            Corner = 2
+            Corner = CORNER_NUM.BOTTOM
         Else
-            Corner = 3
+            Corner = CORNER_NUM.LEFT
         End If
 
         If PlayerPoseRadioButton1.Checked = True Then
@@ -433,8 +433,8 @@ Partial Public Class Form1
             ' For ムラマサ, pose indices 0, 6, 7 and 8 are settled here, before the gender rules: 2
             ' when facing right or bottom, 1 otherwise. Other indices fall through.
             Select Case Pose
-                Case 0, 6, 7, 8
-                    If (Corner = 1 OrElse Corner = 2) Then
+                Case POSE_INDEX.WALK, POSE_INDEX.DAMAGE, POSE_INDEX.DEATH, POSE_INDEX.MOTION
+                    If (Corner = CORNER_NUM.RIGHT OrElse Corner = CORNER_NUM.BOTTOM) Then
                         Return 2
                     Else
                         Return 1
@@ -444,13 +444,13 @@ Partial Public Class Form1
 
         ' Within each gender, every check returns 1, so their order does not change the result.
         ' Whatever none of them catches gets 2.
-        If Gender = 1 Then
-            If Pose = 4 OrElse Pose = 5 Then
-                If Corner <> 0 AndAlso Corner <> 3 Then
+        If Gender = GENDER_NUM.FEMALE Then
+            If Pose = POSE_INDEX.ATTACK_MAGIC OrElse Pose = POSE_INDEX.SUPPORT_MAGIC Then
+                If Corner <> CORNER_NUM.TOP AndAlso Corner <> CORNER_NUM.LEFT Then
                     Return 1
                 End If
             End If
-            If Pose = 0 OrElse (6 <= Pose AndAlso Pose <= 8) Then
+            If Pose = POSE_INDEX.WALK OrElse (POSE_INDEX.DAMAGE <= Pose AndAlso Pose <= POSE_INDEX.MOTION) Then
                 Return 1
             End If
             If FistFlag = 1 Then
@@ -458,35 +458,35 @@ Partial Public Class Form1
             End If
             ' Pose index 1 returns 1 unless a tail shield is held, the first pose radio is checked
             ' and the facing is right or bottom. That case falls through to the later checks.
-            If TailFlag = 0 OrElse Order <> 0 OrElse Corner = 0 OrElse Corner = 3 Then
-                If Pose = 1 Then
+            If TailFlag = 0 OrElse Order <> 0 OrElse Corner = CORNER_NUM.TOP OrElse Corner = CORNER_NUM.LEFT Then
+                If Pose = POSE_INDEX.ONE_HAND Then
                     Return 1
                 End If
             End If
 
-            If Pose = 2 Then
+            If Pose = POSE_INDEX.TWO_HAND Then
                 Return 1
             End If
 
-            If Pose = 3 Then
-                If Corner <> 0 AndAlso Corner <> 3 Then
+            If Pose = POSE_INDEX.LANCE Then
+                If Corner <> CORNER_NUM.TOP AndAlso Corner <> CORNER_NUM.LEFT Then
                     Return 1
                 End If
             End If
 
-        ElseIf Gender = 0 Then
-            If Pose = 2 Then
-                If Corner = 1 OrElse Corner = 2 Then
+        ElseIf Gender = GENDER_NUM.MALE Then
+            If Pose = POSE_INDEX.TWO_HAND Then
+                If Corner = CORNER_NUM.RIGHT OrElse Corner = CORNER_NUM.BOTTOM Then
                     Return 1
                 End If
             End If
 
-            If Pose = 3 Then
+            If Pose = POSE_INDEX.LANCE Then
                 Return 1
             End If
 
-            If Pose = 4 OrElse Pose = 5 Then
-                If Corner = 1 OrElse Corner = 2 Then
+            If Pose = POSE_INDEX.ATTACK_MAGIC OrElse Pose = POSE_INDEX.SUPPORT_MAGIC Then
+                If Corner = CORNER_NUM.RIGHT OrElse Corner = CORNER_NUM.BOTTOM Then
                     Return 1
                 End If
             End If
@@ -528,7 +528,7 @@ Partial Public Class Form1
             WeaponMotionFlag = CheckMotionWeapon(PlayerTwoHandWeaponComboBox.SelectedItem.ToString)
 
             ' Pose index 8 always uses the first frame of the facing.
-            If PlayerPose = 8 Then
+            If PlayerPose = POSE_INDEX.MOTION Then
                 PlayerSubNum = PlayerCorner * 3
             End If
 

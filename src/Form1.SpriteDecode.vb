@@ -1158,7 +1158,7 @@ Partial Public Class Form1
             Pose = PlayerPoseComboBox.SelectedIndex
             Weapon = CheckMotionWeapon(DirectCast(PlayerTwoHandWeaponComboBox.SelectedItem, String))
 
-            If Pose = 8 Then
+            If Pose = POSE_INDEX.MOTION Then
 
                 SpriteIndex = Corner * 3
 
