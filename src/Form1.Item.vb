@@ -686,7 +686,7 @@ Partial Public Class Form1
 
         Dim ItemCount As Integer
 
-        Dim ItemCast As String = ""
+        Dim ItemFile As String = ""
 
         Dim ItemIndex As Integer
 
@@ -898,18 +898,18 @@ Partial Public Class Form1
         ItemCount = (ItemList.Length \ 3) - 1
 
         ' This repeats the declaration's initial value. It means a name that is not found leaves
-        ' ItemCast empty.
-        ItemCast = ""
+        ' ItemFile empty.
+        ItemFile = ""
 
         If ItemName = "" Then
             Return
         End If
 
-        ' If no row matches, ItemCast stays "" and ItemIndex stays 0. The path then becomes
+        ' If no row matches, ItemFile stays "" and ItemIndex stays 0. The path then becomes
         ' InstallPath & "Data\" & SpriteExtension with frame 0.
         For I = 0 To ItemCount
             If ItemList(I, 0).ToString = ItemName Then
-                ItemCast = ItemList(I, 1).ToString
+                ItemFile = ItemList(I, 1).ToString
 
                 ItemIndex = ItemList(I, 2)
 
@@ -919,7 +919,7 @@ Partial Public Class Form1
 
         ' Only this method builds the file name from SpriteExtension. The other lookups use the
         ' fixed ".spr.NCS" suffix.
-        SpriteName = InstallPath & "Data\" & ItemCast & SpriteExtension
+        SpriteName = InstallPath & "Data\" & ItemFile & SpriteExtension
         GodiusCollectionMain(SpriteName, ItemIndex)
 
         PreViewFile(TAB_CONTROL_INDEX.ITEM) = SpriteName

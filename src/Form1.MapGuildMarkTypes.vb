@@ -10,9 +10,9 @@ Partial Public Class Form1
     Sub GetMap()
         ' No name chosen leaves the preview slots untouched.
         If MapName = "" Then Exit Sub
-        Dim SpriteSize As Integer
+        Dim MapInfIndexMax As Integer
         Dim Cnt As Integer
-        Dim Work As String
+        Dim MapFile As String
 
         Dim MapInf(,) As String = {
         {"草１", "h-woodt12"},
@@ -120,18 +120,18 @@ Partial Public Class Form1
         {"道しるべ３", "OI3"}}
         ' MapInf.Length counts every cell, so halving it gives the row count and minus one the
         ' last row index; for example 3 rows make 6 cells and a last index of 2.
-        SpriteSize = MapInf.Length \ 2 - 1
-        Work = ""
-        For Cnt = 0 To SpriteSize
+        MapInfIndexMax = MapInf.Length \ 2 - 1
+        MapFile = ""
+        For Cnt = 0 To MapInfIndexMax
             ' The first row whose name matches wins, so a duplicate name further down is never
             ' reached.
             If MapInf(Cnt, 0) = MapName Then
-                Work = MapInf(Cnt, 1)
+                MapFile = MapInf(Cnt, 1)
                 Exit For
             End If
         Next Cnt
         ' InstallPath is joined directly, so it must already end with a path separator.
-        SpriteName = InstallPath + "Object\" + Work + SpriteExtension
+        SpriteName = InstallPath + "Object\" + MapFile + SpriteExtension
         ' Slot 6 of the preview arrays is only overwritten when GodiusCollectionMain returns True;
         ' otherwise the earlier entry stays.
         If GodiusCollectionMain(SpriteName, 0) = True Then

@@ -14,7 +14,7 @@ Partial Public Class Form1
         Dim SpriteFileName As String
         Dim OtherFrameTextBoxIndex As Integer
         Dim OtherFrameTextBoxIndexMax As Integer
-        Dim Return_Buffer As Boolean
+        Dim Result As Boolean
 
         ' An empty name returns False before any state changes, so PreViewFile(12) keeps the last
         ' sprite.
@@ -117,7 +117,7 @@ Partial Public Class Form1
         ' read from the text box, not the one for the file about to be drawn.
         If OtherFrameTextBoxIndex < 0 Then OtherFrameTextBoxIndex = OtherFrameTextBoxIndexMax
         If OtherFrameTextBoxIndex > OtherFrameTextBoxIndexMax Then OtherFrameTextBoxIndex = 0
-        Return_Buffer = GodiusCollectionMain(SpriteName, OtherFrameTextBoxIndex)
+        Result = GodiusCollectionMain(SpriteName, OtherFrameTextBoxIndex)
         '新スプライトファイル名とスプライト画像枚数をテキストボックスへ設定
         OtherFrameTextBoxIndexMax = ImageIndexMax - 1
         SetFrameTextBoxIndex(OtherFrameTextBox, OtherFrameTextBoxIndex, OtherFrameTextBoxIndexMax)
@@ -126,7 +126,7 @@ Partial Public Class Form1
         PreViewFile(TAB_CONTROL_INDEX.OTHER) = SpriteName
         PreViewIndex(TAB_CONTROL_INDEX.OTHER) = OtherFrameTextBoxIndex
 
-        Return Return_Buffer
+        Return Result
     End Function
 
     ''' <summary>
@@ -140,7 +140,7 @@ Partial Public Class Form1
         Dim SpriteFileName As String
         Dim SpriteIndex As Integer
         Dim OtherFrameTextBoxIndexMax As Integer
-        Dim Return_Buffer As Boolean
+        Dim Result As Boolean
 
         'スプライト名 ＝ 本体スプライト＋インデックス
         MouseCursor(0, 0) = "カーソル" : MouseCursor(0, 1) = "PlayMenuJ8x6" : MouseCursor(0, 2) = 110
@@ -188,7 +188,7 @@ Partial Public Class Form1
             If SpriteIndex > OtherFrameTextBoxIndexMax Then SpriteIndex = 0
         End If
 
-        Return_Buffer = GodiusCollectionMain(SpriteName, SpriteIndex)
+        Result = GodiusCollectionMain(SpriteName, SpriteIndex)
         If OtherName <> "カーソル" Then
             '新スプライトファイル名とスプライト画像枚数をテキストボックスへ設定
             OtherFrameTextBoxIndexMax = ImageIndexMax - 1
@@ -197,7 +197,7 @@ Partial Public Class Form1
         PreViewFile(TAB_CONTROL_INDEX.OTHER) = SpriteName
         PreViewIndex(TAB_CONTROL_INDEX.OTHER) = SpriteIndex
 
-        Return Return_Buffer
+        Return Result
     End Function
 
     ''' <summary>
@@ -280,13 +280,13 @@ Partial Public Class Form1
         If OtherName = "" Then Exit Sub
         ' Several names share one file and differ only by frame. With no match, SpriteIndex stays
         ' 0 and the file name part is empty.
-        For DropItemIndex As Integer = 0 To EtcetraLen
-            If Etcetra(DropItemIndex, 0).ToString = OtherName Then
-                SpriteFileName = Etcetra(DropItemIndex, 1).ToString
-                SpriteIndex = DirectCast(Etcetra(DropItemIndex, 2), Integer)
+        For EtcetraIndex As Integer = 0 To EtcetraLen
+            If Etcetra(EtcetraIndex, 0).ToString = OtherName Then
+                SpriteFileName = Etcetra(EtcetraIndex, 1).ToString
+                SpriteIndex = DirectCast(Etcetra(EtcetraIndex, 2), Integer)
                 Exit For
             End If
-        Next DropItemIndex
+        Next EtcetraIndex
         SpriteName = InstallPath & "Data\" & SpriteFileName & SpriteExtension
         GodiusCollectionMain(SpriteName, SpriteIndex)
         PreViewFile(TAB_CONTROL_INDEX.OTHER) = SpriteName
@@ -609,13 +609,13 @@ Partial Public Class Form1
     End Sub
 
     Private Sub NpcNameComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NpcNameOtherComboBox.SelectedIndexChanged, NpcNameInstitutionComboBox.SelectedIndexChanged, NpcNameFlagComboBox.SelectedIndexChanged, NpcNameAnotherComboBox.SelectedIndexChanged, NpcNameGuildMasterComboBox.SelectedIndexChanged, NpcNameClerkComboBox.SelectedIndexChanged
-        Dim OtherComboBoxBuffer As System.Windows.Forms.ComboBox
+        Dim NpcNameComboBoxBuffer As System.Windows.Forms.ComboBox
         'グループボックスでの選択項目が変化した場合・イベント
 
         '渡されたコントロールの種類をコンバートする
-        OtherComboBoxBuffer = CType(sender, System.Windows.Forms.ComboBox)
+        NpcNameComboBoxBuffer = CType(sender, System.Windows.Forms.ComboBox)
         ' SelectedItem is Nothing when no item is selected, and ToString on it would then throw.
-        NpcName = OtherComboBoxBuffer.SelectedItem.ToString
+        NpcName = NpcNameComboBoxBuffer.SelectedItem.ToString
 
         GetNpc()
     End Sub

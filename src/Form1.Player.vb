@@ -194,7 +194,7 @@ Partial Public Class Form1
         Dim SpriteNum As Integer = Corner * 3 + Order
         Dim Pose As Integer = PlayerPoseComboBox.SelectedIndex
         Dim Pose2handed As Integer
-        Dim Hairstyle As String
+        Dim HairFile As String
         Dim Result As Boolean
         Pose2handed = CheckMotionWeapon(PlayerTwoHandWeaponComboBox.SelectedItem.ToString())  '持つ右手位置が変わると手の位置もかわるニコ
         If Pose = POSE_INDEX.MOTION Then
@@ -202,8 +202,8 @@ Partial Public Class Form1
             ' is the same one that gets drawn.
             SpriteNum = Corner * 3 '炎と震斬りは向き３種類だけニコ
         End If
-        Hairstyle = GetPlayerHairFile(Integer.Parse(PlayerHairStyleLabel.Text), Gender)   'Hair取得
-        Result = GetSpriteInf(Hairstyle, SpriteNum, SpriteInf)    'Hair確認
+        HairFile = GetPlayerHairFile(Integer.Parse(PlayerHairStyleLabel.Text), Gender)   'Hair取得
+        Result = GetSpriteInf(HairFile, SpriteNum, SpriteInf)    'Hair確認
         ' The hair sprite sets the picture size. If it can't be read, nothing is resized or
         ' redrawn and the previous image stays.
         If Result = False Then 'Hair画像がない時

@@ -308,7 +308,7 @@ Partial Public Class Form1
         Dim HeightCntMax As Byte        'クロマ&レングス設定フラグ発生回数の最大値
 
         Dim InkNum As Byte
-        Dim InkNumMax As Integer
+        Dim PaletteIndex As Integer
 
         Dim BitmapDataIndex As Integer
         Dim BitmapBufferIndex As Integer
@@ -501,17 +501,17 @@ Partial Public Class Form1
 
                             For WidthCnt = WidthCnt To WidthCnt + LengthLen - 1
 
-                                InkNumMax = ReadData(Current)
+                                PaletteIndex = ReadData(Current)
                                 Current += 1
 
                                 BitmapDataIndex = (BitmapBufferIndex + WidthCnt) * BitmapPixelFormatByte + BgStrideSub
                                 ' ColorPallet columns 2, 1 and 0 go to bytes 0, 1 and 2, which is
                                 ' GDI+'s blue, green, red byte order, so column 0 holds red.
-                                ' InkNumMax ranges from 0 to 255 and indexes the first dimension
+                                ' PaletteIndex ranges from 0 to 255 and indexes the first dimension
                                 ' directly.
-                                BitmapBuffer(BitmapDataIndex) = ColorPallet((InkNumMax), 2)
-                                BitmapBuffer(BitmapDataIndex + 1) = ColorPallet((InkNumMax), 1)
-                                BitmapBuffer(BitmapDataIndex + 2) = ColorPallet((InkNumMax), 0)
+                                BitmapBuffer(BitmapDataIndex) = ColorPallet(PaletteIndex, 2)
+                                BitmapBuffer(BitmapDataIndex + 1) = ColorPallet(PaletteIndex, 1)
+                                BitmapBuffer(BitmapDataIndex + 2) = ColorPallet(PaletteIndex, 0)
 
                             Next WidthCnt
 
@@ -572,7 +572,7 @@ Partial Public Class Form1
         Dim HeightCntMax As Byte        'クロマ&レングス設定フラグ発生回数の最大値
 
         Dim InkNum As Byte
-        Dim InkNumMax As Integer
+        Dim PaletteIndex As Integer
 
         Dim BitmapBufferIndex As Integer
 
@@ -669,14 +669,14 @@ Partial Public Class Form1
                                 For WidthCnt = WidthCnt To WidthCnt + LengthLen - 1
 
                                     'クロマチップ読込
-                                    InkNumMax = ReadData(Current)
+                                    PaletteIndex = ReadData(Current)
                                     Current += 1
 
                                     'ビットマップデータ生成
                                     BuffIndex = (BitmapBufferIndex + WidthCnt) * BitmapPixelFormatByte + DataStrideSub
-                                    BitmapBuffer(BuffIndex) = ColorPallet((InkNumMax), 2)
-                                    BitmapBuffer(BuffIndex + 1) = ColorPallet((InkNumMax), 1)
-                                    BitmapBuffer(BuffIndex + 2) = ColorPallet((InkNumMax), 0)
+                                    BitmapBuffer(BuffIndex) = ColorPallet(PaletteIndex, 2)
+                                    BitmapBuffer(BuffIndex + 1) = ColorPallet(PaletteIndex, 1)
+                                    BitmapBuffer(BuffIndex + 2) = ColorPallet(PaletteIndex, 0)
 
                                     ' Marks the pixel for the shift pass.
                                     FlagBuffer(HeightCnt, WidthCnt) = True
@@ -758,8 +758,8 @@ Partial Public Class Form1
     End Function
 
     'スプライト情報取得
-    Function GetSpriteInf(ByVal ArgFileName As String, _
-                          ByVal ArgIndex As Integer, _
+    Function GetSpriteInf(ByVal FileName As String, _
+                          ByVal SpriteIndex As Integer, _
                           ByRef SpriteInf As SpriteInf) As Boolean
 
         ' Layout read here: bytes 6 to 9 hold the sprite count N, followed by N + 1 four-byte
@@ -790,14 +790,7 @@ Partial Public Class Form1
 
         Dim HeightCntMax As Byte        'クロマ&レングス設定フラグ発生回数の最大値
 
-        Dim FileName As String
-        Dim SpriteIndex As Integer
-
-
         Try
-            FileName = ArgFileName
-            SpriteIndex = ArgIndex
-
             'ファイルが見つからない場合FALSEを返す
             If Not System.IO.File.Exists(FileName) Then
 
@@ -1128,7 +1121,7 @@ Partial Public Class Form1
         Dim GdicolRet As Boolean
 
         Dim ProcessingTime As Double
-        Dim TempFileName As String
+        Dim HairFile As String
 
         '処理時間計測開始
         Dim Sw As New System.Diagnostics.Stopwatch()
@@ -1164,8 +1157,8 @@ Partial Public Class Form1
 
             End If
 
-            TempFileName = GetPlayerHairFile(Integer.Parse(PlayerHairStyleLabel.Text), Gender)
-            SpriteInfRet = GetSpriteInf(TempFileName, SpriteIndex, SpriteInf)
+            HairFile = GetPlayerHairFile(Integer.Parse(PlayerHairStyleLabel.Text), Gender)
+            SpriteInfRet = GetSpriteInf(HairFile, SpriteIndex, SpriteInf)
 
         Else
 
@@ -1335,7 +1328,6 @@ Partial Public Class Form1
         Dim BitmapPtr As IntPtr
 
         Dim Csr As Integer = 0
-        Dim Object1(,) As Object
 
         BufferName = CType(sender, Button).Name
 
@@ -1362,24 +1354,22 @@ Partial Public Class Form1
                                                 {BackGroundImageButton20.Name, My.Resources.ImageBgButton20}, _
                                                 {"EOR", 0}} '[EOR]=End Of Record
 
-        Object1 = BackgroundImageData
-
         ' Searched by button name up to the "EOR" row. A name not in the table exits with the
         ' background and picture unchanged.
         Do
 
             '終端まで検索して無ければ終了
-            If Object1(Csr, 0).ToString() = "EOR" Then
+            If BackgroundImageData(Csr, 0).ToString() = "EOR" Then
 
                 Exit Sub
 
             End If
 
             '押されたボタンと同じ名称のボタンが見つかった場合、背景にセットする
-            If BufferName = Object1(Csr, 0).ToString() Then
+            If BufferName = BackgroundImageData(Csr, 0).ToString() Then
 
                 BackgroundType = 1
-                BgImage = CType(Object1(Csr, 1), Bitmap)
+                BgImage = CType(BackgroundImageData(Csr, 1), Bitmap)
                 ' Locked in BitmapPixelFormat, the same format as the sprite bitmap, so tile bytes
                 ' copy pixel for pixel into BitmapBuffer.
                 BufferBitmapData = BgImage.LockBits( _
