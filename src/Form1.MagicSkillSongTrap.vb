@@ -152,7 +152,7 @@ Partial Public Class Form1
         Dim IndexChar As Integer
         Dim MaxIndexChar As Integer
 
-        buf = FrameTextBox.Text.ToString
+        buf = FrameTextBox.Text
         ' An empty box reads as frame 0 of a one-frame file, which is the same state a new-file
         ' reset produces.
         If buf = "" Then

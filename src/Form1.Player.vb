@@ -247,7 +247,7 @@ Partial Public Class Form1
 
         ' ElapsedTicks / Frequency gives seconds, and times 1000 gives ms. Left(…, 5) keeps five
         ' characters, so 3.1415926 shows "3.141" and 123.456 shows "123.4".
-        Dim ElapsedTime As Double = CDbl(WatchTime.ElapsedTicks) / CDbl(Stopwatch.Frequency) * 1000.0
+        Dim ElapsedTime As Double = WatchTime.ElapsedTicks / Stopwatch.Frequency * 1000.0
         ToolStripStatusLabel1.Text = Strings.Left(ElapsedTime.ToString, 5) + "ms"
 
     End Sub

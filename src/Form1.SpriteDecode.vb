@@ -1089,9 +1089,9 @@ Partial Public Class Form1
                 BitmapDataIndex = (BitmapBufferLine + x) * BitmapPixelFormatByte + BuffersSubStride
                 BgBufferIndex = (Offset + BufferIndex) * BitmapPixelFormatByte
 
-                BitmapBuffer(BitmapDataIndex) = BgBitmapBuffer((BgBufferIndex))
-                BitmapBuffer(BitmapDataIndex + 1) = BgBitmapBuffer((BgBufferIndex + 1))
-                BitmapBuffer(BitmapDataIndex + 2) = BgBitmapBuffer((BgBufferIndex + 2))
+                BitmapBuffer(BitmapDataIndex) = BgBitmapBuffer(BgBufferIndex)
+                BitmapBuffer(BitmapDataIndex + 1) = BgBitmapBuffer(BgBufferIndex + 1)
+                BitmapBuffer(BitmapDataIndex + 2) = BgBitmapBuffer(BgBufferIndex + 2)
 
             Next x
 
