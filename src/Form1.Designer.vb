@@ -790,11 +790,11 @@ Partial Class Form1
         Me.PlayerCornerGroupBox.Location = New System.Drawing.Point(334, 5)
         Me.PlayerCornerGroupBox.Name = "PlayerCornerGroupBox"
         Me.PlayerCornerGroupBox.Size = New System.Drawing.Size(91, 83)
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
-        InitializeComponentPart6()
+        InitializeMonsterNpcLayout()
+        InitializeEquipmentItemLayout()
+        InitializeGuildMarkMapObjectLayout()
+        InitializeMagicSongTrapSkillOtherLayout()
+        InitializeBackgroundStatusLayout()
     End Sub
 
 End Class

@@ -5,7 +5,7 @@ Partial Class Form1
     'Windows フォーム デザイナーを使用して変更できます。  
     'コード エディターを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeEquipmentItemLayout()
         '
         'TabPageEquipment
         '

@@ -2,7 +2,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeGuildMarkMapObjectLayout()
         Me.ItemNameMaterialLabel.Name = "ItemNameMaterialLabel"
         Me.ItemNameMaterialLabel.Size = New System.Drawing.Size(29, 12)
         Me.ItemNameMaterialLabel.TabIndex = 8
